@@ -1976,7 +1976,7 @@ Namespace Business
 		Return MaterialSafetyDataSheetTable.Instance.GetRecordListCount(whereFilter, Nothing)
 	End Function
 
-	Public Shared Function GetRecord(ByVal where As String) As MaterialSafetyDataSheetRecord
+	Public Shared Shadows Function GetRecord(ByVal where As String) As MaterialSafetyDataSheetRecord
 		' The local is typed so that the call below binds to the shared (String,
 		' SqlBuilderSortOrder) overload. A bare Nothing also converts to Boolean, so it would fit
 		' the instance GetRecord(String, Boolean) as well.
@@ -1984,7 +1984,7 @@ Namespace Business
 		return GetRecord(where, orderBy)
 	End Function
 
-	Public Shared Function GetRecord(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As MaterialSafetyDataSheetRecord
+	Public Shared Shadows Function GetRecord(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As MaterialSafetyDataSheetRecord
 		Dim whereFilter As SqlFilter = Nothing
 		If where IsNot Nothing AndAlso where.Trim() <> "" Then
 			whereFilter = New SqlFilter(where)
