@@ -1,0 +1,123 @@
+' Stands in for the original BaseClasses framework, which no package registry serves: the plain
+' web controls the markup uses, as the standard ASP.NET ones with the framework's few additions.
+Imports System.Web.UI
+Imports System.Globalization
+
+Namespace Web.UI.WebControls
+
+    Public Class Label
+        Inherits System.Web.UI.WebControls.Label
+    End Class
+
+    Public Class Literal
+        Inherits System.Web.UI.WebControls.Literal
+    End Class
+
+    Public Class Image
+        Inherits System.Web.UI.WebControls.Image
+    End Class
+
+    Public Class HyperLink
+        Inherits System.Web.UI.WebControls.HyperLink
+    End Class
+
+    Public Class TextBox
+        Inherits System.Web.UI.WebControls.TextBox
+    End Class
+
+    Public Class DropDownList
+        Inherits System.Web.UI.WebControls.DropDownList
+    End Class
+
+    ''' <summary>A link button; its command is also raised as an ApplicationEvent named by CommandName.</summary>
+    Public Class LinkButton
+        Inherits System.Web.UI.WebControls.LinkButton
+
+        Public Event ApplicationEvent(ByVal args As ApplicationEventArgs)
+
+        Protected Overrides Sub OnCommand(ByVal e As System.Web.UI.WebControls.CommandEventArgs)
+            RaiseEvent ApplicationEvent(New ApplicationEventArgs(CommandName, Me))
+            MyBase.OnCommand(e)
+        End Sub
+    End Class
+
+    Public Class ImageButton
+        Inherits System.Web.UI.WebControls.ImageButton
+    End Class
+
+    ''' <summary>Keeps no scroll position here; it only has to be in the markup.</summary>
+    Public Class ScrollCoordinates
+        Inherits Control
+    End Class
+
+    ''' <summary>Holds no settings here; it only has to be in the markup.</summary>
+    Public Class BasePageSettings
+        Inherits Control
+    End Class
+
+    Public Class ValidationSummary
+        Inherits System.Web.UI.WebControls.ValidationSummary
+    End Class
+
+    ''' <summary>Refuses an empty field, on the server.</summary>
+    Public Class RequiredFieldValidator
+        Inherits System.Web.UI.WebControls.RequiredFieldValidator
+
+        Public Sub New()
+            EnableClientScript = False
+            Display = System.Web.UI.WebControls.ValidatorDisplay.Dynamic
+        End Sub
+    End Class
+
+    ''' <summary>Refuses text that is not a number, on the server; empty text passes.</summary>
+    Public Class NumberValidator
+        Inherits System.Web.UI.WebControls.BaseValidator
+
+        Public Sub New()
+            EnableClientScript = False
+            Display = System.Web.UI.WebControls.ValidatorDisplay.Dynamic
+        End Sub
+
+        Protected Overrides Function EvaluateIsValid() As Boolean
+            Dim text As String = GetControlValidationValue(ControlToValidate)
+            Dim d As Decimal
+            Return String.IsNullOrWhiteSpace(text) OrElse Decimal.TryParse(text, NumberStyles.Number, CultureInfo.CurrentCulture, d)
+        End Function
+    End Class
+
+    ''' <summary>The selection button of a table's row. All rows of a table share one group, so one row at a time is selected.</summary>
+    Public Class TableControlRadioButton
+        Inherits Control
+
+        Private ReadOnly Property GroupName As String
+            Get
+                Dim table As Control = Parent
+                While table IsNot Nothing AndAlso Not TypeOf table Is TableControl
+                    table = table.Parent
+                End While
+                Return If(table Is Nothing, UniqueID, table.UniqueID) & "$Selection"
+            End Get
+        End Property
+
+        ''' <summary>Whether this row was the one selected when the form was posted.</summary>
+        Public ReadOnly Property Checked As Boolean
+            Get
+                Return Page IsNot Nothing AndAlso Page.IsPostBack AndAlso Page.Request.Form(GroupName) = UniqueID
+            End Get
+        End Property
+
+        Protected Overrides Sub Render(ByVal writer As HtmlTextWriter)
+            writer.AddAttribute(HtmlTextWriterAttribute.Type, "radio")
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, GroupName)
+            writer.AddAttribute(HtmlTextWriterAttribute.Value, UniqueID)
+            If Checked Then writer.AddAttribute(HtmlTextWriterAttribute.Checked, "checked")
+            writer.RenderBeginTag(HtmlTextWriterTag.Input)
+            writer.RenderEndTag()
+        End Sub
+    End Class
+
+    Public Class RecordRepeater
+        Inherits System.Web.UI.WebControls.Repeater
+    End Class
+
+End Namespace

@@ -1,0 +1,229 @@
+' Stands in for the original BaseClasses framework, which no package registry serves: the table
+' control, which lists a page of its table's records in its RecordRepeater, with the sort
+' headers, filters, search boxes and paging controls inside it.
+Imports System.Globalization
+Imports System.Web
+Imports System.Web.UI
+Imports System.Web.UI.WebControls
+Imports BaseClasses.Data
+
+Namespace Web.UI.WebControls
+
+    ''' <summary>
+    ''' Lists the records of the table its markup names (TableName), narrowed by the filters and
+    ''' search boxes inside it or registered with it and, inside a record control, by the foreign
+    ''' key that relates its table to that record's. The commands its buttons raise: Page
+    ''' (First, Previous, Next, Last), PageSize, Sort (from a FieldSortControl), Search, Export.
+    ''' </summary>
+    Public Class TableControl
+        Inherits Control
+        Implements IRecordComponent, IEventConsumer, INamingContainer
+
+        Private ReadOnly _producers As New List(Of IEventProducer)
+        Private _bound As Boolean
+
+        Public Property TableName As String Implements IRecordComponent.TableName
+
+        Public Property PageSize As Integer
+            Get
+                Return If(ViewState("PageSize") Is Nothing, 10, CInt(ViewState("PageSize")))
+            End Get
+            Set(ByVal value As Integer)
+                ViewState("PageSize") = Math.Max(1, value)
+            End Set
+        End Property
+
+        Public Property PageIndex As Integer
+            Get
+                Return If(ViewState("PageIndex") Is Nothing, 0, CInt(ViewState("PageIndex")))
+            End Get
+            Set(ByVal value As Integer)
+                ViewState("PageIndex") = Math.Max(0, value)
+            End Set
+        End Property
+
+        Public Property SortColumn As String
+            Get
+                Return CStr(ViewState("SortColumn"))
+            End Get
+            Set(ByVal value As String)
+                ViewState("SortColumn") = value
+            End Set
+        End Property
+
+        Public Property SortAscending As Boolean
+            Get
+                Return ViewState("SortAscending") Is Nothing OrElse CBool(ViewState("SortAscending"))
+            End Get
+            Set(ByVal value As Boolean)
+                ViewState("SortAscending") = value
+            End Set
+        End Property
+
+        Public Property TotalItems As Long
+            Get
+                Return If(ViewState("TotalItems") Is Nothing, 0L, CLng(ViewState("TotalItems")))
+            End Get
+            Set(ByVal value As Long)
+                ViewState("TotalItems") = value
+            End Set
+        End Property
+
+        Public ReadOnly Property TotalPages As Integer
+            Get
+                Return CInt(Math.Max(1L, (TotalItems + PageSize - 1) \ PageSize))
+            End Get
+        End Property
+
+        Public Function GetTable() As BaseTable
+            Return DirectCast(Page, BasePage).GetTable(Me)
+        End Function
+
+        Public Sub AddProducer(ByVal producer As IEventProducer) Implements IEventConsumer.AddProducer
+            If Not _producers.Contains(producer) Then _producers.Add(producer)
+        End Sub
+
+        Private Function Inside(Of T As Class)() As List(Of T)
+            Return Utils.MiscUtils.FindControls(Of T)(Me, Function(c) TypeOf c Is IRecordComponent)
+        End Function
+
+        ''' <summary>The filter of the records listed: the parent record's foreign key and the producers' values.</summary>
+        Public Overridable Function GetFilter() As SqlFilter
+            Dim table As BaseTable = GetTable()
+            Dim filter As SqlFilter = ParentFilter(table)
+            For Each p As IEventProducer In Inside(Of IEventProducer)().Concat(_producers)
+                filter = SqlFilter.And(filter, p.GetFilter(table))
+            Next
+            Return filter
+        End Function
+
+        ''' <summary>Inside a record control: only the records whose foreign key names that record (none while it is new).</summary>
+        Private Function ParentFilter(ByVal table As BaseTable) As SqlFilter
+            Dim c As Control = Parent
+            While c IsNot Nothing AndAlso Not TypeOf c Is RecordControl
+                c = c.Parent
+            End While
+            If c Is Nothing Then Return Nothing
+            Dim parentRecord As RecordControl = DirectCast(c, RecordControl)
+            Dim parentType As Type = BaseTable.ResolveType(parentRecord.GetTable().TableDefinition.TableClassName)
+            For Each col As BaseColumn In table.TableDefinition.ColumnList
+                If col.ForeignKey IsNot Nothing AndAlso BaseTable.ResolveType(col.ForeignKey.TableClassName) Is parentType Then
+                    Dim f As New SqlFilter("")
+                    If parentRecord.RecordKey Is Nothing Then
+                        f.Text = "1 = 0"
+                    Else
+                        f.Text = """" & col.Name & """ = " & f.AddParameter(KeyValue.Parse(parentRecord.GetTable().TableDefinition, parentRecord.RecordKey).Values(0))
+                    End If
+                    Return f
+                End If
+            Next
+            Return Nothing
+        End Function
+
+        Public Function GetSortOrder() As SqlBuilderSortOrder
+            If String.IsNullOrEmpty(SortColumn) Then Return Nothing
+            Dim order As New SqlBuilderSortOrder()
+            order.Add(GetTable().TableDefinition.ColumnList.GetByAnyName(SortColumn), SortAscending)
+            Return order
+        End Function
+
+        ''' <summary>Reads the current page of records into the repeater, and fills the filters' lists where they are empty.</summary>
+        Public Overridable Sub LoadData()
+            Dim table As BaseTable = GetTable()
+            Dim filter As SqlFilter = GetFilter()
+            Dim signature As String = If(filter Is Nothing, "", filter.Text)
+            If filter IsNot Nothing Then
+                For Each p In filter.Parameters.OrderByDescending(Function(x) x.Key.Length)
+                    signature = signature.Replace(p.Key, "[" & Convert.ToString(p.Value, CultureInfo.InvariantCulture) & "]")
+                Next
+            End If
+            If CStr(ViewState("FilterSignature")) <> signature Then PageIndex = 0
+            ViewState("FilterSignature") = signature
+            TotalItems = table.GetRecordListCount(filter, Nothing)
+            If PageIndex >= TotalPages Then PageIndex = TotalPages - 1
+            Dim records As ArrayList = table.GetRecordList(filter, GetSortOrder(), PageIndex, PageSize)
+            For Each r As RecordRepeater In Inside(Of RecordRepeater)()
+                r.DataSource = records
+                r.DataBind()
+            Next
+            For Each f As FieldValueFilterControl In Inside(Of FieldValueFilterControl)()
+                f.Fill(table)
+            Next
+            For Each box As System.Web.UI.WebControls.TextBox In PageSizeBoxes()
+                If Valid() Then box.Text = PageSize.ToString(CultureInfo.InvariantCulture)
+            Next
+            _bound = True
+        End Sub
+
+        Private Function PageSizeBoxes() As IEnumerable(Of System.Web.UI.WebControls.TextBox)
+            Return Inside(Of PagingControl)().Where(Function(p) p.ID IsNot Nothing AndAlso p.ID.EndsWith("PageSize", StringComparison.OrdinalIgnoreCase)) _
+                .SelectMany(Function(p) Utils.MiscUtils.FindControls(Of System.Web.UI.WebControls.TextBox)(p, Function(c) False))
+        End Function
+
+        ''' <summary>Whether no validator of the page has refused its field.</summary>
+        Private Function Valid() As Boolean
+            Return Page.Validators.Cast(Of IValidator)().All(Function(v) v.IsValid)
+        End Function
+
+        Public Overrides Sub DataBind()
+            MyBase.DataBind()
+            LoadData()
+        End Sub
+
+        Protected Overrides Sub OnPreRender(ByVal e As EventArgs)
+            If Page.IsPostBack OrElse Not _bound Then LoadData()
+            MyBase.OnPreRender(e)
+        End Sub
+
+        ''' <summary>The row whose selection button was selected when the form was posted, or Nothing.</summary>
+        Public Function GetSelectedRecordComponent() As IRecordComponent
+            For Each row As IRecordComponent In Utils.MiscUtils.GetChildRecordComponents(Me)
+                Dim radios As List(Of TableControlRadioButton) = Utils.MiscUtils.FindControls(Of TableControlRadioButton)(DirectCast(row, Control), Function(c) TypeOf c Is IRecordComponent)
+                If radios.Any(Function(r) r.Checked) Then Return row
+            Next
+            Return Nothing
+        End Function
+
+        Protected Overrides Function OnBubbleEvent(ByVal source As Object, ByVal args As EventArgs) As Boolean
+            Dim ce As CommandEventArgs = TryCast(args, CommandEventArgs)
+            If ce Is Nothing Then Return False
+            Select Case ce.CommandName
+                Case "Page"
+                    Select Case CStr(ce.CommandArgument)
+                        Case "First" : PageIndex = 0
+                        Case "Previous" : PageIndex -= 1
+                        Case "Next" : PageIndex += 1
+                        Case "Last" : PageIndex = Integer.MaxValue
+                    End Select
+                Case "PageSize"
+                    If Not Valid() Then Return True
+                    For Each box As System.Web.UI.WebControls.TextBox In PageSizeBoxes()
+                        Dim size As Decimal
+                        If Decimal.TryParse(box.Text, NumberStyles.Number, CultureInfo.CurrentCulture, size) AndAlso size >= 1 Then
+                            PageSize = CInt(Math.Min(size, 1000))
+                            PageIndex = 0
+                        End If
+                    Next
+                Case "Sort"
+                    Dim column As String = CStr(ce.CommandArgument)
+                    SortAscending = Not (String.Equals(SortColumn, column, StringComparison.OrdinalIgnoreCase) AndAlso SortAscending)
+                    SortColumn = column
+                Case "Search", "Filter"
+                Case "Export"
+                    Dim table As BaseTable = GetTable()
+                    Dim response As HttpResponse = Page.Response
+                    response.Clear()
+                    response.ContentType = "text/csv"
+                    response.AddHeader("Content-Disposition", "attachment; filename=" & table.TableDefinition.TableName & ".csv")
+                    response.Write(table.ExportRecordData(GetFilter()))
+                    response.Flush()
+                    response.SuppressContent = True
+                    Context.ApplicationInstance.CompleteRequest()
+                Case Else
+                    Return False
+            End Select
+            Return True
+        End Function
+    End Class
+
+End Namespace
