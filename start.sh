@@ -52,8 +52,9 @@ CONF
 MONO_IOMAP=all nohup fastcgi-mono-server4 /applications=/:"$root/src" /socket=tcp:127.0.0.1:$FASTCGI_PORT > "$run/fastcgi.log" 2>&1 &
 echo $! > "$run/fastcgi.pid"
 nginx -c "$run/nginx.conf"
-for _ in $(seq 1 60); do
-  curl -s -o /dev/null "http://127.0.0.1:$PORT/UI/Styles.css" && break
-  sleep 0.5
+# The first request compiles the page: wait until the list page answers.
+for _ in $(seq 1 120); do
+  [ "$(curl -s -o /dev/null -w '%{http_code}' "http://127.0.0.1:$PORT/UI/ShowMaterialSafetyDataSheetTablePage.aspx")" = 200 ] && break
+  sleep 1
 done
 echo "MSDS is at http://127.0.0.1:$PORT/"

@@ -6,6 +6,11 @@ Public Class BusinessTests
         TestDatabase.EnsureCreated()
     End Sub
 
+    ''' <summary>A key of this run's own.</summary>
+    Private Shared Function K(ByVal name As String) As String
+        Return Run & "-" & name
+    End Function
+
     ''' <summary>A sheet through the 70-argument NewRecord, with the named values and the rest empty.</summary>
     Private Shared Function NewSheet(ByVal values As Dictionary(Of String, String)) As BaseClasses.Data.KeyValue
         Dim m = GetType(MaterialSafetyDataSheetTable).GetMethod("NewRecord")
@@ -19,9 +24,9 @@ Public Class BusinessTests
 
     <Fact> Public Sub NewRecordThenGetRecordByKey()
         Dim key = NewSheet(New Dictionary(Of String, String) From {
-            {"ProductNumber", "NR-1"}, {"ProductName", "Acetone"}, {"CategoryID", "1"}, {"DateofMSDS", "2024-03-05"},
+            {"ProductNumber", K("NR-1")}, {"ProductName", "Acetone"}, {"CategoryID", "1"}, {"DateofMSDS", "2024-03-05"},
             {"Health", "2"}, {"VentilationMechanical", "true"}, {"FirstAidMeasures", "Rinse with water."}})
-        Assert.Equal("NR-1", key.ToString())
+        Assert.Equal(K("NR-1"), key.ToString())
 
         Dim rec As MaterialSafetyDataSheetRecord = MaterialSafetyDataSheetTable.Instance.GetRecord(key.ToString(), False)
         Assert.Equal("Acetone", rec.ProductName)
@@ -32,45 +37,45 @@ Public Class BusinessTests
         Assert.False(rec.VentilationLocalExhaust)
         Assert.True(rec.GetVentilationLocalExhaustValue().IsNull)
         Assert.Equal("Rinse with water.", rec.FirstAidMeasures)
-        Assert.Null(MaterialSafetyDataSheetTable.Instance.GetRecord("NR-none", False))
+        Assert.Null(MaterialSafetyDataSheetTable.Instance.GetRecord(K("NR-none"), False))
     End Sub
 
     <Fact> Public Sub ChangedRecordIsSavedAndReadOnlyRecordIsNot()
-        Sheet("SV-1", "Before")
-        Dim rec = MaterialSafetyDataSheetTable.Instance.GetRecord("SV-1", True)
+        Sheet(K("SV-1"), "Before")
+        Dim rec = MaterialSafetyDataSheetTable.Instance.GetRecord(K("SV-1"), True)
         rec.ProductName = "After"
         rec.Save()
-        Assert.Equal("After", MaterialSafetyDataSheetTable.GetRecord("ProductNumber = 'SV-1'").ProductName)
+        Assert.Equal("After", MaterialSafetyDataSheetTable.GetRecord("ProductNumber = '" & K("SV-1") & "'").ProductName)
 
-        Dim readOnlyRec = MaterialSafetyDataSheetTable.Instance.GetRecord("SV-1", False)
+        Dim readOnlyRec = MaterialSafetyDataSheetTable.Instance.GetRecord(K("SV-1"), False)
         Assert.Throws(Of InvalidOperationException)(Sub() readOnlyRec.Save())
     End Sub
 
     <Fact> Public Sub GetRecordsWithWhereOrderAndPage()
         For Each n In {"C", "A", "B", "D"}
-            Sheet("GR-" & n, "Paged " & n)
+            Sheet(K("GR-") & n, "Paged " & n)
         Next
-        Sheet("GX-1", "Other")
+        Sheet(K("GX-1"), "Other")
         Dim order As New BaseClasses.Data.SqlBuilderSortOrder()
         order.Add(MaterialSafetyDataSheetTable.Instance.ProductNameColumn, False)
 
-        Dim all = MaterialSafetyDataSheetTable.GetRecords("ProductNumber LIKE 'GR-%'", order)
+        Dim all = MaterialSafetyDataSheetTable.GetRecords("ProductNumber LIKE '" & K("GR-%") & "'", order)
         Assert.Equal({"Paged D", "Paged C", "Paged B", "Paged A"}, all.Select(Function(r) r.ProductName).ToArray())
-        Dim page1 = MaterialSafetyDataSheetTable.GetRecords("ProductNumber LIKE 'GR-%'", order, 1, 3)
+        Dim page1 = MaterialSafetyDataSheetTable.GetRecords("ProductNumber LIKE '" & K("GR-%") & "'", order, 1, 3)
         Assert.Equal({"Paged A"}, page1.Select(Function(r) r.ProductName).ToArray())
-        Assert.Equal(4L, MaterialSafetyDataSheetTable.GetRecordCount("ProductNumber LIKE 'GR-%'"))
+        Assert.Equal(4L, MaterialSafetyDataSheetTable.GetRecordCount("ProductNumber LIKE '" & K("GR-%") & "'"))
         Assert.True(MaterialSafetyDataSheetTable.GetRecordCount("") >= 5)
     End Sub
 
     <Fact> Public Sub GetRecordByWhereGivesFirstOrNothing()
-        Sheet("GW-1", "Where one")
-        Assert.Equal("GW-1", MaterialSafetyDataSheetTable.GetRecord("ProductName = 'Where one'").ProductNumber)
+        Sheet(K("GW-1"), K("Where one"))
+        Assert.Equal(K("GW-1"), MaterialSafetyDataSheetTable.GetRecord("ProductName = '" & K("Where one") & "'").ProductNumber)
         Assert.Null(MaterialSafetyDataSheetTable.GetRecord("ProductName = 'nobody'"))
     End Sub
 
     <Fact> Public Sub GetDataTableHoldsTheColumnsAndRows()
-        Sheet("DT-1", "Table one", "3")
-        Dim dt = MaterialSafetyDataSheetTable.GetDataTable("ProductNumber = 'DT-1'")
+        Sheet(K("DT-1"), "Table one", "3")
+        Dim dt = MaterialSafetyDataSheetTable.GetDataTable("ProductNumber = '" & K("DT-1") & "'")
         Assert.Equal(70, dt.Columns.Count)
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal("Table one", dt.Rows(0)("ProductName"))
@@ -78,40 +83,40 @@ Public Class BusinessTests
     End Sub
 
     <Fact> Public Sub ExportGivesCsvWithHeaderRow()
-        Sheet("EX-1", "Comma, ""quoted""")
-        Dim lines = MaterialSafetyDataSheetTable.Export("ProductNumber = 'EX-1'").Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+        Sheet(K("EX-1"), "Comma, ""quoted""")
+        Dim lines = MaterialSafetyDataSheetTable.Export("ProductNumber = '" & K("EX-1") & "'").Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
         Assert.Equal(2, lines.Length)
         Assert.StartsWith("ProductNumber,ProductName,CategoryID,DateofMSDS", lines(0))
-        Assert.StartsWith("EX-1,""Comma, """"quoted"""""",2,", lines(1))
+        Assert.StartsWith(K("EX-1") & ",""Comma, """"quoted"""""",2,", lines(1))
     End Sub
 
     <Fact> Public Sub DeleteRecordsDeletesWhatTheWhereSelectsAndNothingForBlank()
-        Sheet("DL-1", "Delete me")
-        Sheet("DL-2", "Keep me")
+        Sheet(K("DL-1"), "Delete me")
+        Sheet(K("DL-2"), "Keep me")
         Dim before = MaterialSafetyDataSheetTable.GetRecordCount(Nothing)
         MaterialSafetyDataSheetTable.DeleteRecords("  ")
         Assert.Equal(before, MaterialSafetyDataSheetTable.GetRecordCount(Nothing))
-        MaterialSafetyDataSheetTable.DeleteRecords("ProductNumber = 'DL-1'")
-        Assert.Null(MaterialSafetyDataSheetTable.GetRecord("ProductNumber = 'DL-1'"))
-        Assert.NotNull(MaterialSafetyDataSheetTable.GetRecord("ProductNumber = 'DL-2'"))
+        MaterialSafetyDataSheetTable.DeleteRecords("ProductNumber = '" & K("DL-1") & "'")
+        Assert.Null(MaterialSafetyDataSheetTable.GetRecord("ProductNumber = '" & K("DL-1") & "'"))
+        Assert.NotNull(MaterialSafetyDataSheetTable.GetRecord("ProductNumber = '" & K("DL-2") & "'"))
     End Sub
 
     <Fact> Public Sub IngredientIsFoundByItsTwoColumnKey()
-        Sheet("IN-1", "Mixture")
+        Sheet(K("IN-1"), "Mixture")
         Dim t = MaterialSafetyDataSheetIngredientTable.Instance
-        Dim k1 = t.NewRecord("IN-1", "64-17-5", "Ethanol", "40", Nothing, Nothing, Nothing, "true", Nothing, "false")
-        t.NewRecord("IN-1", "67-64-1", "Acetone", "60", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Dim k1 = t.NewRecord(K("IN-1"), "64-17-5", "Ethanol", "40", Nothing, Nothing, Nothing, "true", Nothing, "false")
+        t.NewRecord(K("IN-1"), "67-64-1", "Acetone", "60", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
 
         Dim rec = t.GetRecord(k1, False)
         Assert.Equal("Ethanol", rec.IngredientName)
         Assert.True(rec.Sara313)
         Assert.False(rec.OzoneDepletingChemical)
         Dim k2 As New BaseClasses.Data.KeyValue()
-        k2.AddElement("ProductNumber", "IN-1")
+        k2.AddElement("ProductNumber", K("IN-1"))
         k2.AddElement("IngredientCASNo", "67-64-1")
         Assert.Equal("Acetone", t.GetRecord(k2.ToString(), False).IngredientName)
-        Assert.Throws(Of ArgumentException)(Sub() t.GetRecord("IN-1", False))
-        Assert.Equal(2L, MaterialSafetyDataSheetIngredientTable.GetRecordCount("ProductNumber = 'IN-1'"))
+        Assert.Throws(Of ArgumentException)(Sub() t.GetRecord(K("IN-1"), False))
+        Assert.Equal(2L, MaterialSafetyDataSheetIngredientTable.GetRecordCount("ProductNumber = '" & K("IN-1") & "'"))
     End Sub
 
     <Fact> Public Sub CategoriesAreInTheTree()
@@ -127,9 +132,9 @@ Public Class BusinessTests
         Assert.Throws(Of FormatException)(Sub() rec.SetString("2.5", MaterialSafetyDataSheetTable.Instance.HealthColumn))
         Assert.Throws(Of FormatException)(Sub() rec.SetString("not a date", MaterialSafetyDataSheetTable.Instance.DateofMSDSColumn))
 
-        Sheet("DK-1", "First")
-        Dim ex = Assert.Throws(Of System.Reflection.TargetInvocationException)(Sub() Sheet("DK-1", "Second"))
+        Sheet(K("DK-1"), "First")
+        Dim ex = Assert.Throws(Of System.Reflection.TargetInvocationException)(Sub() Sheet(K("DK-1"), "Second"))
         Assert.IsType(Of InvalidOperationException)(ex.InnerException)
-        Assert.Equal("First", MaterialSafetyDataSheetTable.GetRecord("ProductNumber = 'DK-1'").ProductName)
+        Assert.Equal("First", MaterialSafetyDataSheetTable.GetRecord("ProductNumber = '" & K("DK-1") & "'").ProductName)
     End Sub
 End Class

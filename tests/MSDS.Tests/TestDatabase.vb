@@ -1,13 +1,22 @@
 Imports System.IO
 Imports Mono.Data.Sqlite
 
-''' <summary>A fresh database from the shipped schema, in a folder of the test run's own, for the business classes to use.</summary>
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The database the tests use: the site's own (src/App_Data/MSDS.db), so that rows a test adds
+''' through the business classes are the ones the started site shows. It is created from the
+''' shipped schema where it is missing. Each run's rows carry a key prefix of their own.
+''' </summary>
 Public Module TestDatabase
     Private _ready As Boolean
 
+    ''' <summary>A prefix for the keys of this run's rows, so that runs never collide.</summary>
+    Public ReadOnly Run As String = (DateTime.UtcNow.Ticks Mod 1000000000L).ToString("x")
+
     Public Function RepoFile(ByVal relative As String) As String
         Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        While Not File.Exists(Path.Combine(dir.FullName, relative))
+        While Not Directory.Exists(Path.Combine(dir.FullName, "src", "App_Data"))
             dir = dir.Parent
         End While
         Return Path.Combine(dir.FullName, relative)
@@ -16,14 +25,15 @@ Public Module TestDatabase
     Public Sub EnsureCreated()
         SyncLock GetType(TestDatabase)
             If _ready Then Return
-            Dim folder As String = Path.Combine(Path.GetTempPath(), "msds-tests-" & Guid.NewGuid().ToString("N"))
-            Directory.CreateDirectory(folder)
+            Dim folder As String = RepoFile("src/App_Data")
             AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-            Using conn As New SqliteConnection("Data Source=" & Path.Combine(folder, "tests.db")), cmd As SqliteCommand = conn.CreateCommand()
-                conn.Open()
-                cmd.CommandText = File.ReadAllText(RepoFile("src/App_Data/schema.sql"))
-                cmd.ExecuteNonQuery()
-            End Using
+            If Not File.Exists(Path.Combine(folder, "MSDS.db")) Then
+                Using conn As New SqliteConnection("Data Source=" & Path.Combine(folder, "MSDS.db")), cmd As SqliteCommand = conn.CreateCommand()
+                    conn.Open()
+                    cmd.CommandText = File.ReadAllText(Path.Combine(folder, "schema.sql"))
+                    cmd.ExecuteNonQuery()
+                End Using
+            End If
             _ready = True
         End SyncLock
     End Sub

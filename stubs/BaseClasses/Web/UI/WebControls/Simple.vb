@@ -116,8 +116,17 @@ Namespace Web.UI.WebControls
         End Sub
     End Class
 
+    ''' <summary>The repeater of a table's rows. The commands of the rows' buttons go on up to the table and the page.</summary>
     Public Class RecordRepeater
         Inherits System.Web.UI.WebControls.Repeater
+
+        Protected Overrides Function OnBubbleEvent(ByVal source As Object, ByVal args As EventArgs) As Boolean
+            Dim e As System.Web.UI.WebControls.RepeaterCommandEventArgs = TryCast(args, System.Web.UI.WebControls.RepeaterCommandEventArgs)
+            If e Is Nothing Then Return MyBase.OnBubbleEvent(source, args)
+            MyBase.OnBubbleEvent(source, args)
+            RaiseBubbleEvent(e.CommandSource, e)
+            Return True
+        End Function
     End Class
 
 End Namespace
