@@ -325,15 +325,15 @@ Namespace UI.Controls.AddMaterialSafetyDataSheetPage
         ''' Typed as the IThemeButton interface rather than a concrete button. Any control with this
         ''' ID that implements it will fit, and one that does not makes the cast throw.
         ''' </summary>
-        Public ReadOnly Property MaterialSafetyDataSheetIngredientAddButton() As MSDS.UI.Controls.IThemeButton
+        Public ReadOnly Property MaterialSafetyDataSheetIngredientAddButton() As MSDS.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "MaterialSafetyDataSheetIngredientAddButton"),MSDS.UI.Controls.IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "MaterialSafetyDataSheetIngredientAddButton"),MSDS.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property MaterialSafetyDataSheetIngredientDeleteButton() As MSDS.UI.Controls.IThemeButton
+        Public ReadOnly Property MaterialSafetyDataSheetIngredientDeleteButton() As MSDS.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "MaterialSafetyDataSheetIngredientDeleteButton"),MSDS.UI.Controls.IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "MaterialSafetyDataSheetIngredientDeleteButton"),MSDS.UI.IThemeButton)
             End Get
         End Property
 

@@ -27,6 +27,44 @@ Namespace Data.SqlProvider
             End Get
         End Property
 
+        <ThreadStatic()> Private Shared _transactionDepth As Integer
+        <ThreadStatic()> Private Shared _transaction As SqliteTransaction
+
+        ''' <summary>Starts a transaction on this thread: the adapters' SQL runs in it until it is committed or rolled back.</summary>
+        Public Shared Sub BeginTransaction()
+            _transactionDepth = 1
+        End Sub
+
+        Public Shared Sub CommitTransaction()
+            If _transaction IsNot Nothing Then _transaction.Commit()
+            EndTransaction()
+        End Sub
+
+        Public Shared Sub RollbackTransaction()
+            If _transaction IsNot Nothing Then _transaction.Rollback()
+            EndTransaction()
+        End Sub
+
+        Private Shared Sub EndTransaction()
+            If _transaction IsNot Nothing Then _transaction.Connection.Dispose()
+            _transaction = Nothing
+            _transactionDepth = 0
+        End Sub
+
+        ''' <summary>A command on an open connection: the transaction's, where one is running on this thread.</summary>
+        Private Function NewCommand() As SqliteCommand
+            If _transactionDepth > 0 Then
+                If _transaction Is Nothing Then _transaction = OpenConnection().BeginTransaction()
+                Dim cmd As SqliteCommand = _transaction.Connection.CreateCommand()
+                cmd.Transaction = _transaction
+                Return cmd
+            End If
+            Dim conn As SqliteConnection = OpenConnection()
+            Dim c As SqliteCommand = conn.CreateCommand()
+            AddHandler c.Disposed, Sub() conn.Dispose()
+            Return c
+        End Function
+
         Public Function OpenConnection() As SqliteConnection
             Dim setting As ConnectionStringSettings = ConfigurationManager.ConnectionStrings(ConnectionName)
             If setting Is Nothing Then Throw New ConfigurationErrorsException(String.Format("No connection string named '{0}' is configured.", ConnectionName))
@@ -42,8 +80,8 @@ Namespace Data.SqlProvider
             Return """" & name.Replace("""", """""") & """"
         End Function
 
-        Private Function Command(ByVal conn As SqliteConnection, ByVal sql As String, ByVal filter As SqlFilter) As SqliteCommand
-            Dim cmd As SqliteCommand = conn.CreateCommand()
+        Private Function Command(ByVal sql As String, ByVal filter As SqlFilter) As SqliteCommand
+            Dim cmd As SqliteCommand = NewCommand()
             Dim where As String = If(filter Is Nothing OrElse String.IsNullOrWhiteSpace(filter.Text), "", " WHERE " & filter.Text)
             cmd.CommandText = sql.Replace("{where}", where)
             If filter IsNot Nothing Then
@@ -77,7 +115,7 @@ Namespace Data.SqlProvider
             Dim sql As String = "SELECT " & String.Join(", ", def.ColumnList.Select(Function(c) Quote(c.Name))) & " FROM " & Quote(def.TableName) &
                 "{where} ORDER BY " & String.Join(", ", order) & " LIMIT @limit OFFSET @offset"
             Dim rows As New List(Of Object())
-            Using conn As SqliteConnection = OpenConnection(), cmd As SqliteCommand = Command(conn, sql, filter)
+            Using cmd As SqliteCommand = Command(sql, filter)
                 cmd.Parameters.Add(New SqliteParameter("@limit", CLng(pageSize)))
                 cmd.Parameters.Add(New SqliteParameter("@offset", CLng(pageIndex) * pageSize))
                 Using reader As SqliteDataReader = cmd.ExecuteReader()
@@ -92,13 +130,13 @@ Namespace Data.SqlProvider
         End Function
 
         Public Function CountRows(ByVal def As TableDefinition, ByVal filter As SqlFilter) As Long
-            Using conn As SqliteConnection = OpenConnection(), cmd As SqliteCommand = Command(conn, "SELECT COUNT(*) FROM " & Quote(def.TableName) & "{where}", filter)
+            Using cmd As SqliteCommand = Command("SELECT COUNT(*) FROM " & Quote(def.TableName) & "{where}", filter)
                 Return Convert.ToInt64(cmd.ExecuteScalar(), CultureInfo.InvariantCulture)
             End Using
         End Function
 
         Public Function DeleteRows(ByVal def As TableDefinition, ByVal filter As SqlFilter) As Integer
-            Using conn As SqliteConnection = OpenConnection(), cmd As SqliteCommand = Command(conn, "DELETE FROM " & Quote(def.TableName) & "{where}", filter)
+            Using cmd As SqliteCommand = Command("DELETE FROM " & Quote(def.TableName) & "{where}", filter)
                 Return cmd.ExecuteNonQuery()
             End Using
         End Function
@@ -107,7 +145,7 @@ Namespace Data.SqlProvider
             Dim f As New SqlFilter("")
             Dim names As String = String.Join(", ", def.ColumnList.Select(Function(c) Quote(c.Name)))
             Dim params As String = String.Join(", ", values.Select(Function(v) f.AddParameter(If(v, DBNull.Value))))
-            Using conn As SqliteConnection = OpenConnection(), cmd As SqliteCommand = Command(conn, "INSERT INTO " & Quote(def.TableName) & " (" & names & ") VALUES (" & params & ")", f)
+            Using cmd As SqliteCommand = Command("INSERT INTO " & Quote(def.TableName) & " (" & names & ") VALUES (" & params & ")", f)
                 cmd.ExecuteNonQuery()
             End Using
         End Sub
@@ -115,7 +153,7 @@ Namespace Data.SqlProvider
         Public Sub UpdateRow(ByVal def As TableDefinition, ByVal values As Object(), ByVal key As SqlFilter)
             Dim f As New SqlFilter("")
             Dim sets As String = String.Join(", ", def.ColumnList.Select(Function(c) Quote(c.Name) & " = " & f.AddParameter(If(values(c.ColumnIndex), DBNull.Value))))
-            Using conn As SqliteConnection = OpenConnection(), cmd As SqliteCommand = Command(conn, "UPDATE " & Quote(def.TableName) & " SET " & sets & "{where}", key)
+            Using cmd As SqliteCommand = Command("UPDATE " & Quote(def.TableName) & " SET " & sets & "{where}", key)
                 For Each p In f.Parameters
                     cmd.Parameters.Add(New SqliteParameter(p.Key, p.Value))
                 Next

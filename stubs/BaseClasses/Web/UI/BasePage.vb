@@ -53,6 +53,20 @@ Namespace Web.UI
             Context.ApplicationInstance.CompleteRequest()
         End Sub
 
+        ''' <summary>Runs the saving in one transaction: where it fails, nothing is saved and the page shows why. Returns whether it succeeded.</summary>
+        Public Function SaveInTransaction(ByVal save As Action) As Boolean
+            Data.SqlProvider.MicrosoftDynamicSQLAdapter.BeginTransaction()
+            Try
+                save()
+                Data.SqlProvider.MicrosoftDynamicSQLAdapter.CommitTransaction()
+                Return True
+            Catch ex As Exception When TypeOf ex Is InvalidOperationException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is System.Data.Common.DbException
+                Data.SqlProvider.MicrosoftDynamicSQLAdapter.RollbackTransaction()
+                AddErrorMessage(ex.Message)
+                Return False
+            End Try
+        End Function
+
         ''' <summary>Shows a message in the page's validation summary.</summary>
         Public Sub AddErrorMessage(ByVal message As String)
             Validators.Add(New MessageValidator(message))
@@ -74,6 +88,11 @@ Namespace Web.UI
                     Return True
                 Case "Back"
                     GoBack(CStr(ce.CommandArgument))
+                    Return True
+                Case "Save"
+                    If Not IsValid Then Return True
+                    Dim records As List(Of WebControls.RecordControl) = Utils.MiscUtils.GetChildRecordComponents(Me).OfType(Of WebControls.RecordControl)().ToList()
+                    If SaveInTransaction(Sub() records.ForEach(Sub(r) r.SaveData())) Then GoBack(CStr(ce.CommandArgument))
                     Return True
             End Select
             Return False

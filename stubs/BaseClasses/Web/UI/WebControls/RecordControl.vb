@@ -44,7 +44,7 @@ Namespace Web.UI.WebControls
         Public Overridable Function GetRecordData(ByVal readWrite As Boolean) As IRecord Implements IRecordSource.GetRecordData
             Dim key As String = RecordKey
             If key Is Nothing AndAlso Not IsInTable() Then key = Page.Request.QueryString(KeyParameter)
-            If key Is Nothing Then Return If(AddRecord, GetTable().CreateRecord(), Nothing)
+            If key Is Nothing Then Return If(AddRecord OrElse IsInTable(), GetTable().CreateRecord(), Nothing)
             Try
                 Return CType(GetTable(), PrimaryKeyTable).GetRecordData(key, readWrite)
             Catch ex As ArgumentException
@@ -71,6 +71,17 @@ Namespace Web.UI.WebControls
         Public Overrides Sub DataBind()
             Dim record As IRecord = Nothing
             Dim item As System.Web.UI.WebControls.RepeaterItem = TryCast(NamingContainer, System.Web.UI.WebControls.RepeaterItem)
+            Dim state As RowState = If(item Is Nothing, Nothing, TryCast(item.DataItem, RowState))
+            If state IsNot Nothing Then
+                RecordKey = state.Key
+                For Each f As IFieldValueEditor In GetFieldControls().OfType(Of IFieldValueEditor)()
+                    Dim text As String = Nothing
+                    state.Texts.TryGetValue(f.DataField, text)
+                    f.SetText(If(text, ""))
+                Next
+                MyBase.DataBind()
+                Return
+            End If
             If item IsNot Nothing AndAlso TypeOf item.DataItem Is IRecord Then
                 record = DirectCast(item.DataItem, IRecord)
             Else
@@ -82,11 +93,64 @@ Namespace Web.UI.WebControls
                 If pk IsNot Nothing AndAlso Not pk.IsNewRecord Then RecordKey = pk.GetID().ToString()
                 Dim cols As ColumnList = record.TableAccess.TableDefinition.ColumnList
                 For Each f As IFieldValueControl In GetFieldControls()
-                    f.Bind(record, cols.GetByAnyName(f.DataField))
+                    f.Bind(record, cols.GetByAnyName(ResolveField(Page, f.DataField)))
                 Next
             End If
             MyBase.DataBind()
         End Sub
+
+        ''' <summary>The editors' texts and the key of this row, to build it anew (see RowState).</summary>
+        Public Function GetState() As RowState
+            Dim state As New RowState() With {.Key = RecordKey}
+            For Each f As IFieldValueEditor In GetFieldControls().OfType(Of IFieldValueEditor)()
+                state.Texts(f.DataField) = f.GetText()
+            Next
+            Return state
+        End Function
+
+        ''' <summary>Whether any text editor of this record control holds text.</summary>
+        Public Function IsFilled() As Boolean
+            Return GetFieldControls().OfType(Of IFieldValueEditor)().Any(Function(f) TypeOf f Is FieldValueTextBox AndAlso Not String.IsNullOrWhiteSpace(f.GetText()))
+        End Function
+
+        ''' <summary>
+        ''' Saves the record: a new one (AddRecord, or a new row) is stored, one from the database
+        ''' is changed, each with its editors' texts; then the rows of the tables inside it, whose
+        ''' foreign key takes this record's key. The values given set columns before the editors do.
+        ''' </summary>
+        Public Overridable Sub SaveData(Optional ByVal values As IDictionary(Of BaseColumn, String) = Nothing)
+            Dim record As PrimaryKeyRecord = TryCast(GetRecordData(True), PrimaryKeyRecord)
+            If record Is Nothing Then Throw New InvalidOperationException("The record to save was not found.")
+            If values IsNot Nothing Then
+                For Each v In values
+                    record.SetString(v.Value, v.Key)
+                Next
+            End If
+            For Each f As IFieldValueEditor In GetFieldControls().OfType(Of IFieldValueEditor)()
+                record.SetString(f.GetText(), ColumnOf(DirectCast(f, Control)))
+            Next
+            record.Save()
+            RecordKey = record.GetID().ToString()
+            For Each t As TableControl In Utils.MiscUtils.FindControls(Of TableControl)(Me, Function(c) TypeOf c Is IRecordComponent)
+                t.SaveData()
+            Next
+        End Sub
+
+        ''' <summary>The column a field control of a record control edits or shows.</summary>
+        Public Shared Function ColumnOf(ByVal field As Control) As BaseColumn
+            Dim c As Control = field.Parent
+            While c IsNot Nothing AndAlso Not TypeOf c Is RecordControl
+                c = c.Parent
+            End While
+            If c Is Nothing Then Return Nothing
+            Return DirectCast(c, RecordControl).GetTable().TableDefinition.ColumnList.GetByAnyName(ResolveField(field.Page, DirectCast(field, IFieldValueControl).DataField))
+        End Function
+
+        ''' <summary>A field name as the markup gives it; {Name} stands for the URL parameter Name.</summary>
+        Public Shared Function ResolveField(ByVal page As Page, ByVal name As String) As String
+            If name IsNot Nothing AndAlso name.StartsWith("{") AndAlso name.EndsWith("}") Then Return page.Request.QueryString(name.Substring(1, name.Length - 2))
+            Return name
+        End Function
 
         Protected Overrides Sub Render(ByVal writer As HtmlTextWriter)
             If _notFound Then
@@ -113,6 +177,12 @@ Namespace Web.UI.WebControls
             End While
             Return Nothing
         End Function
+    End Class
+
+    ''' <summary>A table row as its editors hold it, to build the rows anew with one added or taken away.</summary>
+    Public Class RowState
+        Public Property Key As String
+        Public ReadOnly Property Texts As New Dictionary(Of String, String)
     End Class
 
     ''' <summary>Shows a column's value as text: the display column's value for a foreign key, yes/no for a flag, a date as a date.</summary>

@@ -59,29 +59,15 @@ Namespace Web.UI.WebControls
         Inherits System.Web.UI.WebControls.ValidationSummary
     End Class
 
-    ''' <summary>Refuses an empty field, on the server.</summary>
-    Public Class RequiredFieldValidator
-        Inherits System.Web.UI.WebControls.RequiredFieldValidator
-
-        Public Sub New()
-            EnableClientScript = False
-            Display = System.Web.UI.WebControls.ValidatorDisplay.Dynamic
-        End Sub
-    End Class
-
-    ''' <summary>Refuses text that is not a number, on the server; empty text passes.</summary>
+    ''' <summary>Refuses text that is not a number; empty text passes.</summary>
     Public Class NumberValidator
-        Inherits System.Web.UI.WebControls.BaseValidator
-
-        Public Sub New()
-            EnableClientScript = False
-            Display = System.Web.UI.WebControls.ValidatorDisplay.Dynamic
-        End Sub
+        Inherits FieldValidatorBase
 
         Protected Overrides Function EvaluateIsValid() As Boolean
             Dim text As String = GetControlValidationValue(ControlToValidate)
             Dim d As Decimal
-            Return String.IsNullOrWhiteSpace(text) OrElse Decimal.TryParse(text, NumberStyles.Number, CultureInfo.CurrentCulture, d)
+            If String.IsNullOrWhiteSpace(text) OrElse Decimal.TryParse(text, NumberStyles.Number, CultureInfo.CurrentCulture, d) Then Return True
+            Return Refuse(UIName(Column()) & ": '" & text & "' is not a number.")
         End Function
     End Class
 

@@ -21,6 +21,7 @@ Namespace Web.UI.WebControls
 
         Private ReadOnly _producers As New List(Of IEventProducer)
         Private _bound As Boolean
+        Private _rebind As Boolean
 
         Public Property TableName As String Implements IRecordComponent.TableName
 
@@ -97,27 +98,62 @@ Namespace Web.UI.WebControls
             Return filter
         End Function
 
-        ''' <summary>Inside a record control: only the records whose foreign key names that record (none while it is new).</summary>
-        Private Function ParentFilter(ByVal table As BaseTable) As SqlFilter
+        ''' <summary>The record control this table is inside, and the column of this table whose foreign key names that record's table; Nothing where there is none.</summary>
+        Private Function ParentLink(ByVal table As BaseTable, ByRef parentRecord As RecordControl) As BaseColumn
             Dim c As Control = Parent
             While c IsNot Nothing AndAlso Not TypeOf c Is RecordControl
                 c = c.Parent
             End While
-            If c Is Nothing Then Return Nothing
-            Dim parentRecord As RecordControl = DirectCast(c, RecordControl)
+            parentRecord = TryCast(c, RecordControl)
+            If parentRecord Is Nothing Then Return Nothing
             Dim parentType As Type = BaseTable.ResolveType(parentRecord.GetTable().TableDefinition.TableClassName)
-            For Each col As BaseColumn In table.TableDefinition.ColumnList
-                If col.ForeignKey IsNot Nothing AndAlso BaseTable.ResolveType(col.ForeignKey.TableClassName) Is parentType Then
-                    Dim f As New SqlFilter("")
-                    If parentRecord.RecordKey Is Nothing Then
-                        f.Text = "1 = 0"
-                    Else
-                        f.Text = """" & col.Name & """ = " & f.AddParameter(KeyValue.Parse(parentRecord.GetTable().TableDefinition, parentRecord.RecordKey).Values(0))
-                    End If
-                    Return f
-                End If
+            Return table.TableDefinition.ColumnList.FirstOrDefault(Function(col) col.ForeignKey IsNot Nothing AndAlso BaseTable.ResolveType(col.ForeignKey.TableClassName) Is parentType)
+        End Function
+
+        Private Shared Function ParentKeyValue(ByVal parentRecord As RecordControl) As String
+            If parentRecord.RecordKey Is Nothing Then Return Nothing
+            Return KeyValue.Parse(parentRecord.GetTable().TableDefinition, parentRecord.RecordKey).Values(0)
+        End Function
+
+        ''' <summary>Inside a record control: only the records whose foreign key names that record (none while it is new).</summary>
+        Private Function ParentFilter(ByVal table As BaseTable) As SqlFilter
+            Dim parentRecord As RecordControl = Nothing
+            Dim col As BaseColumn = ParentLink(table, parentRecord)
+            If col Is Nothing Then Return Nothing
+            Dim f As New SqlFilter("1 = 0")
+            Dim key As String = ParentKeyValue(parentRecord)
+            If key IsNot Nothing Then f.Text = """" & col.Name & """ = " & f.AddParameter(col.Parse(key))
+            Return f
+        End Function
+
+        ''' <summary>Saves the rows that hold an editor's text or a record, their foreign key taking the record this table is inside.</summary>
+        Public Overridable Sub SaveData()
+            Dim parentRecord As RecordControl = Nothing
+            Dim col As BaseColumn = ParentLink(GetTable(), parentRecord)
+            Dim values As New Dictionary(Of BaseColumn, String)
+            If col IsNot Nothing Then values(col) = ParentKeyValue(parentRecord)
+            For Each row As RecordControl In Utils.MiscUtils.GetChildRecordComponents(Me).OfType(Of RecordControl)()
+                If row.RecordKey IsNot Nothing OrElse row.IsFilled() Then row.SaveData(values)
             Next
-            Return Nothing
+        End Sub
+
+        ''' <summary>Whether the rows edit their records (their values then stay through a post back).</summary>
+        Private Function HasEditors() As Boolean
+            Return Utils.MiscUtils.GetChildRecordComponents(Me).OfType(Of RecordControl)().Any(Function(r) r.GetFieldControls().OfType(Of IFieldValueEditor)().Any())
+        End Function
+
+        ''' <summary>Builds the rows anew from their states.</summary>
+        Private Sub BindStates(ByVal states As List(Of RowState))
+            For Each r As RecordRepeater In Inside(Of RecordRepeater)()
+                r.DataSource = states
+                r.DataBind()
+            Next
+            TotalItems = states.Count
+            _bound = True
+        End Sub
+
+        Private Function RowStates() As List(Of RowState)
+            Return Utils.MiscUtils.GetChildRecordComponents(Me).OfType(Of RecordControl)().Select(Function(r) r.GetState()).ToList()
         End Function
 
         Public Function GetSortOrder() As SqlBuilderSortOrder
@@ -171,7 +207,7 @@ Namespace Web.UI.WebControls
         End Sub
 
         Protected Overrides Sub OnPreRender(ByVal e As EventArgs)
-            If Page.IsPostBack OrElse Not _bound Then LoadData()
+            If Not _bound AndAlso (Not Page.IsPostBack OrElse _rebind OrElse Not HasEditors()) Then LoadData()
             MyBase.OnPreRender(e)
         End Sub
 
@@ -209,6 +245,27 @@ Namespace Web.UI.WebControls
                     SortAscending = Not (String.Equals(SortColumn, column, StringComparison.OrdinalIgnoreCase) AndAlso SortAscending)
                     SortColumn = column
                 Case "Search", "Filter"
+                Case "Add"
+                    Dim states As List(Of RowState) = RowStates()
+                    states.Add(New RowState())
+                    BindStates(states)
+                    Return True
+                Case "Edit"
+                    If HasEditors() Then Return True
+                    Return False
+                Case "Delete"
+                    Dim row As RecordControl = TryCast(GetSelectedRecordComponent(), RecordControl)
+                    If row Is Nothing Then Return True
+                    If row.RecordKey IsNot Nothing Then DirectCast(row.GetRecordData(True), PrimaryKeyRecord).Delete()
+                    If HasEditors() Then
+                        Dim states As List(Of RowState) = RowStates()
+                        states.RemoveAt(Utils.MiscUtils.GetChildRecordComponents(Me).ToList().IndexOf(row))
+                        BindStates(states)
+                        Return True
+                    End If
+                Case "Save"
+                    If Not Valid() Then Return True
+                    DirectCast(Page, BasePage).SaveInTransaction(AddressOf SaveData)
                 Case "Export"
                     Dim table As BaseTable = GetTable()
                     Dim response As HttpResponse = Page.Response
@@ -222,6 +279,7 @@ Namespace Web.UI.WebControls
                 Case Else
                     Return False
             End Select
+            _rebind = True
             Return True
         End Function
     End Class
