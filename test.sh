@@ -7,7 +7,7 @@ export MONO_IOMAP=all
 export PORT=${PORT:-8080}
 export MSDS_URL="http://127.0.0.1:$PORT/"
 dotnet build tests/MSDS.Tests/MSDS.Tests.vbproj -nologo -v q
-trap './start.sh stop' EXIT
+trap "$PWD/start.sh stop" EXIT
 ./start.sh
 cd tests/MSDS.Tests/bin/Debug/net48
 mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" MSDS.Tests.dll | tee xunit.log
