@@ -62,8 +62,9 @@ Namespace Web.UI.WebControls
 
     ''' <summary>
     ''' A search box (the text box inside it): it keeps the records that hold every word typed in
-    ''' one of its columns (SearchFields, by default the table's text columns), or, where
-    ''' SearchMode="StartsWith", whose first column starts with the text.
+    ''' one of its columns (SearchFields, by default the table's text columns; {Name} stands for
+    ''' the URL parameter Name), or, where SearchMode="StartsWith", whose first column starts with
+    ''' the text.
     ''' </summary>
     Public Class SearchTextControl
         Inherits Control
@@ -79,7 +80,7 @@ Namespace Web.UI.WebControls
             If String.IsNullOrEmpty(SearchFields) Then
                 cols = table.TableDefinition.ColumnList.Where(Function(c) TypeOf c Is StringColumn OrElse TypeOf c Is ClobColumn)
             Else
-                cols = SearchFields.Split(","c).Select(Function(n) table.TableDefinition.ColumnList.GetByAnyName(n.Trim())).Where(Function(c) c IsNot Nothing)
+                cols = SearchFields.Split(","c).Select(Function(n) table.TableDefinition.ColumnList.GetByAnyName(RecordControl.ResolveField(Page, n.Trim()))).Where(Function(c) c IsNot Nothing)
             End If
             Dim f As New SqlFilter("")
             If String.Equals(SearchMode, "StartsWith", StringComparison.OrdinalIgnoreCase) Then
