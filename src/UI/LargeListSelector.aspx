@@ -39,7 +39,7 @@ function updateTarget(value, text) {
   Starts with <BaseClasses:SearchTextControl ID="StartsWithCtl" runat="server" SearchMode="StartsWith" SearchFields="{DisplayField}"><BaseClasses:TextBox ID="StartsWithTextBoxCtl" runat="server" /></BaseClasses:SearchTextControl>
   Search <BaseClasses:SearchTextControl ID="SearchTextBoxCtl" runat="server" SearchFields="{DisplayField}"><BaseClasses:TextBox ID="SearchTextBoxTextBoxCtl" runat="server" /></BaseClasses:SearchTextControl>
 </p>
-<Selector:ItemsTable ID="ItemsTable" runat="server">
+<Selector:ItemsTable ID="ItemsTable" runat="server" SortColumn="{DisplayField}">
   <p class="buttons"><MSDS:ThemeButton ID="SearchButtonCtl" runat="server" Text="Search" CommandName="Search" CausesValidation="false" /></p>
   <MSDS:Pagination ID="Pagination" runat="server" />
   <table class="list">

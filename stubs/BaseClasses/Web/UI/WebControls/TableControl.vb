@@ -159,7 +159,7 @@ Namespace Web.UI.WebControls
         Public Function GetSortOrder() As SqlBuilderSortOrder
             If String.IsNullOrEmpty(SortColumn) Then Return Nothing
             Dim order As New SqlBuilderSortOrder()
-            order.Add(GetTable().TableDefinition.ColumnList.GetByAnyName(SortColumn), SortAscending)
+            order.Add(GetTable().TableDefinition.ColumnList.GetByAnyName(RecordControl.ResolveField(Page, SortColumn)), SortAscending)
             Return order
         End Function
 
