@@ -85,7 +85,7 @@ Namespace Data
         Public Sub Create() Implements IPrimaryKeyRecord.Create
             Dim key As KeyValue = GetID()
             If _table.DataAdapter.CountRows(_table.TableDefinition, _table.DataAdapter.KeyFilter(_table.TableDefinition, key)) > 0 Then
-                Throw New InvalidOperationException(String.Format("A record with the key '{0}' already exists in {1}.", key, _table.TableDefinition.TableName))
+                Throw New InvalidOperationException(KeyTakenMessage(key))
             End If
             _table.DataAdapter.InsertRow(_table.TableDefinition, _values)
             _storedKey = key
@@ -100,11 +100,17 @@ Namespace Data
             If IsReadOnly Then Throw New InvalidOperationException("The record was read for display and cannot be saved.")
             Dim key As KeyValue = GetID()
             If key.ToString() <> _storedKey.ToString() AndAlso _table.DataAdapter.CountRows(_table.TableDefinition, _table.DataAdapter.KeyFilter(_table.TableDefinition, key)) > 0 Then
-                Throw New InvalidOperationException(String.Format("A record with the key '{0}' already exists in {1}.", key, _table.TableDefinition.TableName))
+                Throw New InvalidOperationException(KeyTakenMessage(key))
             End If
             _table.DataAdapter.UpdateRow(_table.TableDefinition, _values, _table.DataAdapter.KeyFilter(_table.TableDefinition, _storedKey))
             _storedKey = key
         End Sub
+
+        ''' <summary>Says that a stored record has the key already, naming its columns as the user knows them.</summary>
+        Private Function KeyTakenMessage(ByVal key As KeyValue) As String
+            Dim parts = key.ColumnNames.Select(Function(n, i) String.Format("{0} '{1}'", _table.TableDefinition.ColumnList.GetByAnyName(n).UIName, key.Values(i)))
+            Return String.Format("A record with {0} already exists in {1}.", String.Join(" and ", parts), _table.TableDefinition.TableName)
+        End Function
 
         Public Sub Delete() Implements IPrimaryKeyRecord.Delete
             If IsNewRecord Then Return

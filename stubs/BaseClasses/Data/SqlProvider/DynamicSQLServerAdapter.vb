@@ -29,6 +29,8 @@ Namespace Data.SqlProvider
 
         <ThreadStatic()> Private Shared _transactionDepth As Integer
         <ThreadStatic()> Private Shared _transaction As SqliteTransaction
+        ' The transaction's connection: a transaction that is committed or rolled back forgets it.
+        <ThreadStatic()> Private Shared _connection As SqliteConnection
 
         ''' <summary>Starts a transaction on this thread: the adapters' SQL runs in it until it is committed or rolled back.</summary>
         Public Shared Sub BeginTransaction()
@@ -46,7 +48,8 @@ Namespace Data.SqlProvider
         End Sub
 
         Private Shared Sub EndTransaction()
-            If _transaction IsNot Nothing Then _transaction.Connection.Dispose()
+            If _connection IsNot Nothing Then _connection.Dispose()
+            _connection = Nothing
             _transaction = Nothing
             _transactionDepth = 0
         End Sub
@@ -54,7 +57,10 @@ Namespace Data.SqlProvider
         ''' <summary>A command on an open connection: the transaction's, where one is running on this thread.</summary>
         Private Function NewCommand() As SqliteCommand
             If _transactionDepth > 0 Then
-                If _transaction Is Nothing Then _transaction = OpenConnection().BeginTransaction()
+                If _transaction Is Nothing Then
+                    _connection = OpenConnection()
+                    _transaction = _connection.BeginTransaction()
+                End If
                 Dim cmd As SqliteCommand = _transaction.Connection.CreateCommand()
                 cmd.Transaction = _transaction
                 Return cmd

@@ -56,8 +56,9 @@ Namespace Web.UI.WebControls
 
     ''' <summary>
     ''' Edits a foreign key column: it lists the rows of the key's table by their display column,
-    ''' with an empty choice where the column is optional. A posted value the list does not hold
-    ''' (one a popup list selector put in) is added to it.
+    ''' with an empty choice where the column is optional (where it is required, a new record starts
+    ''' at the first row). A posted value the list does not hold (one a popup list selector put in)
+    ''' is added to it.
     ''' </summary>
     Public Class FieldValueDropDown
         Inherits System.Web.UI.WebControls.DropDownList
@@ -80,6 +81,7 @@ Namespace Web.UI.WebControls
                 Next
             End If
             Dim value As String = record.GetValue(column).ToString()
+            If value = "" AndAlso column.IsRequired Then Return
             If Items.FindByValue(value) Is Nothing Then Items.Add(New ListItem(value, value))
             SelectedValue = value
         End Sub

@@ -1,0 +1,8 @@
+Namespace UI
+
+Public Class AddMaterialSafetyDataSheetIngredientPage
+    Inherits BaseApplicationPage
+
+End Class
+
+End Namespace

@@ -1,0 +1,8 @@
+Namespace UI
+
+Public Class EditMaterialSafetyDataSheetIngredientPage
+    Inherits BaseApplicationPage
+
+End Class
+
+End Namespace
