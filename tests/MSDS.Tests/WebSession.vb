@@ -28,7 +28,7 @@ Public Class WebSession
 
         ''' <summary>The name of the form field whose name ends with the given ID.</summary>
         Public Function Field(ByVal id As String) As String
-            Dim m As Match = Regex.Match(Html, "name=""([^""]*\$" & Regex.Escape(id) & ")""")
+            Dim m As Match = Regex.Match(Html, "name=""((?:[^""]*\$)?" & Regex.Escape(id) & ")""")
             If Not m.Success Then Throw New InvalidOperationException("No field " & id & " on " & Url.ToString())
             Return m.Groups(1).Value
         End Function
@@ -91,12 +91,12 @@ Public Class WebSession
             Next
         End If
         If target IsNot Nothing Then
-            Dim image As Match = Regex.Match(page.Html, "<input type=""image"" name=""([^""]*\$" & Regex.Escape(target) & ")""")
+            Dim image As Match = Regex.Match(page.Html, "<input type=""image"" name=""((?:[^""]*\$)?" & Regex.Escape(target) & ")""")
             If image.Success Then
                 fields(image.Groups(1).Value & ".x") = "1"
                 fields(image.Groups(1).Value & ".y") = "1"
             Else
-                Dim link As Match = Regex.Match(page.Html, "__doPostBack\(&#39;([^&]*\$" & Regex.Escape(target) & ")&#39;")
+                Dim link As Match = Regex.Match(page.Html, "__doPostBack\(&#39;((?:[^&]*\$)?" & Regex.Escape(target) & ")&#39;")
                 fields("__EVENTTARGET") = If(link.Success, link.Groups(1).Value, page.Field(target))
                 fields("__EVENTARGUMENT") = ""
             End If

@@ -69,7 +69,7 @@ Namespace Web.UI
 
         ''' <summary>Shows a message in the page's validation summary.</summary>
         Public Sub AddErrorMessage(ByVal message As String)
-            Validators.Add(New MessageValidator(message))
+            Validators.Add(New MessageValidator(HttpUtility.HtmlEncode(message)))
         End Sub
 
         Protected Overrides Function OnBubbleEvent(ByVal source As Object, ByVal args As EventArgs) As Boolean

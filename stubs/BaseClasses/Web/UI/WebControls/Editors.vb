@@ -131,7 +131,7 @@ Namespace Web.UI.WebControls
         End Function
 
         Protected Function Refuse(ByVal message As String) As Boolean
-            If String.IsNullOrEmpty(ErrorMessage) Then ErrorMessage = message
+            If String.IsNullOrEmpty(ErrorMessage) Then ErrorMessage = System.Web.HttpUtility.HtmlEncode(message)
             Return False
         End Function
 
