@@ -1,0 +1,8 @@
+Namespace UI
+
+Partial Public Class ShowMaterialSafetyDataSheetIngredientPage
+    Inherits BaseApplicationPage
+
+End Class
+
+End Namespace

@@ -1,0 +1,8 @@
+Namespace UI
+
+Partial Public Class ShowMaterialSafetyDataSheetIngredientTablePage
+    Inherits BaseApplicationPage
+
+End Class
+
+End Namespace
