@@ -36,19 +36,25 @@ Namespace Data.SqlProvider
         End Sub
 
         Public Shared Sub CommitTransaction()
-            If _transaction IsNot Nothing Then _transaction.Commit()
-            EndTransaction()
+            EndTransaction(Sub(t) t.Commit())
         End Sub
 
         Public Shared Sub RollbackTransaction()
-            If _transaction IsNot Nothing Then _transaction.Rollback()
-            EndTransaction()
+            EndTransaction(Sub(t) t.Rollback())
         End Sub
 
-        Private Shared Sub EndTransaction()
-            If _transaction IsNot Nothing Then _transaction.Connection.Dispose()
+        ''' <summary>Ends this thread's transaction (its connection, which Commit and Rollback let go of, is closed after).</summary>
+        Private Shared Sub EndTransaction(ByVal finish As Action(Of SqliteTransaction))
+            Dim t As SqliteTransaction = _transaction
             _transaction = Nothing
             _transactionDepth = 0
+            If t Is Nothing Then Return
+            Dim conn As SqliteConnection = t.Connection
+            Try
+                finish(t)
+            Finally
+                conn.Dispose()
+            End Try
         End Sub
 
         ''' <summary>A command on an open connection: the transaction's, where one is running on this thread.</summary>

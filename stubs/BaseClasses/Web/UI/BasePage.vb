@@ -53,8 +53,9 @@ Namespace Web.UI
             Context.ApplicationInstance.CompleteRequest()
         End Sub
 
-        ''' <summary>Runs the saving in one transaction: where it fails, nothing is saved and the page shows why. Returns whether it succeeded.</summary>
+        ''' <summary>Runs the saving in one transaction: where it fails, nothing is saved, the records keep the keys they had, and the page shows why. Returns whether it succeeded.</summary>
         Public Function SaveInTransaction(ByVal save As Action) As Boolean
+            Dim keys As Dictionary(Of WebControls.RecordControl, String) = Utils.MiscUtils.FindControls(Of WebControls.RecordControl)(Me, Function(c) False).ToDictionary(Function(r) r, Function(r) r.RecordKey)
             Data.SqlProvider.MicrosoftDynamicSQLAdapter.BeginTransaction()
             Try
                 save()
@@ -62,8 +63,14 @@ Namespace Web.UI
                 Return True
             Catch ex As Exception When TypeOf ex Is InvalidOperationException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is System.Data.Common.DbException
                 Data.SqlProvider.MicrosoftDynamicSQLAdapter.RollbackTransaction()
+                For Each k In keys
+                    k.Key.RecordKey = k.Value
+                Next
                 AddErrorMessage(ex.Message)
                 Return False
+            Catch
+                Data.SqlProvider.MicrosoftDynamicSQLAdapter.RollbackTransaction()
+                Throw
             End Try
         End Function
 
