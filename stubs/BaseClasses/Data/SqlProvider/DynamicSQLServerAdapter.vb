@@ -29,8 +29,6 @@ Namespace Data.SqlProvider
 
         <ThreadStatic()> Private Shared _transactionDepth As Integer
         <ThreadStatic()> Private Shared _transaction As SqliteTransaction
-        ' The transaction's connection: a transaction that is committed or rolled back forgets it.
-        <ThreadStatic()> Private Shared _connection As SqliteConnection
 
         ''' <summary>Starts a transaction on this thread: the adapters' SQL runs in it until it is committed or rolled back.</summary>
         Public Shared Sub BeginTransaction()
@@ -38,29 +36,31 @@ Namespace Data.SqlProvider
         End Sub
 
         Public Shared Sub CommitTransaction()
-            If _transaction IsNot Nothing Then _transaction.Commit()
-            EndTransaction()
+            EndTransaction(Sub(t) t.Commit())
         End Sub
 
         Public Shared Sub RollbackTransaction()
-            If _transaction IsNot Nothing Then _transaction.Rollback()
-            EndTransaction()
+            EndTransaction(Sub(t) t.Rollback())
         End Sub
 
-        Private Shared Sub EndTransaction()
-            If _connection IsNot Nothing Then _connection.Dispose()
-            _connection = Nothing
+        ''' <summary>Ends this thread's transaction (its connection, which Commit and Rollback let go of, is closed after).</summary>
+        Private Shared Sub EndTransaction(ByVal finish As Action(Of SqliteTransaction))
+            Dim t As SqliteTransaction = _transaction
             _transaction = Nothing
             _transactionDepth = 0
+            If t Is Nothing Then Return
+            Dim conn As SqliteConnection = t.Connection
+            Try
+                finish(t)
+            Finally
+                conn.Dispose()
+            End Try
         End Sub
 
         ''' <summary>A command on an open connection: the transaction's, where one is running on this thread.</summary>
         Private Function NewCommand() As SqliteCommand
             If _transactionDepth > 0 Then
-                If _transaction Is Nothing Then
-                    _connection = OpenConnection()
-                    _transaction = _connection.BeginTransaction()
-                End If
+                If _transaction Is Nothing Then _transaction = OpenConnection().BeginTransaction()
                 Dim cmd As SqliteCommand = _transaction.Connection.CreateCommand()
                 cmd.Transaction = _transaction
                 Return cmd
