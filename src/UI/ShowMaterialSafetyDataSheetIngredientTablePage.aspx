@@ -51,8 +51,8 @@
       <ItemTemplate>
         <Ingredients:MaterialSafetyDataSheetIngredientTableControlRecordControl ID="MaterialSafetyDataSheetIngredientTableControlRow" runat="server" TableName="MSDS.Business.MaterialSafetyDataSheetIngredientTable">
           <tr>
-            <td><BaseClasses:ImageButton ID="MaterialSafetyDataSheetIngredientRecordRowViewButton" runat="server" AlternateText="View" CommandName="Redirect" CommandArgument="ShowMaterialSafetyDataSheetIngredientPage.aspx?Key={Key}" CausesValidation="false" /></td>
-            <td><BaseClasses:ImageButton ID="MaterialSafetyDataSheetIngredientRecordRowEditButton" runat="server" AlternateText="Edit" CommandName="Redirect" CommandArgument="EditMaterialSafetyDataSheetIngredientPage.aspx?Key={Key}" CausesValidation="false" /></td>
+            <td><BaseClasses:ImageButton ID="MaterialSafetyDataSheetIngredientRecordRowViewButton" runat="server" ImageUrl="~/UI/Images/view.svg" AlternateText="View" CommandName="Redirect" CommandArgument="ShowMaterialSafetyDataSheetIngredientPage.aspx?Key={Key}" CausesValidation="false" /></td>
+            <td><BaseClasses:ImageButton ID="MaterialSafetyDataSheetIngredientRecordRowEditButton" runat="server" ImageUrl="~/UI/Images/edit.svg" AlternateText="Edit" CommandName="Redirect" CommandArgument="EditMaterialSafetyDataSheetIngredientPage.aspx?Key={Key}" CausesValidation="false" /></td>
             <td><BaseClasses:TableControlRadioButton ID="MaterialSafetyDataSheetIngredientRecordRowSelection" runat="server" /></td>
             <td><BaseClasses:FieldValueLiteral ID="ProductNumber" runat="server" DataField="ProductNumber" /></td>
             <td><BaseClasses:FieldValueLiteral ID="IngredientCASNo" runat="server" DataField="IngredientCASNo" /></td>

@@ -54,7 +54,7 @@
       <ItemTemplate>
         <Sheets:MaterialSafetyDataSheetTableControlRecordControl ID="MaterialSafetyDataSheetTableControlRow" runat="server" TableName="MSDS.Business.MaterialSafetyDataSheetTable">
           <tr>
-            <td><BaseClasses:ImageButton ID="MaterialSafetyDataSheetRecordRowViewButton" runat="server" AlternateText="View" CommandName="Redirect" CommandArgument="ShowMaterialSafetyDataSheetPage.aspx?Key={Key}" CausesValidation="false" /></td>
+            <td><BaseClasses:ImageButton ID="MaterialSafetyDataSheetRecordRowViewButton" runat="server" ImageUrl="~/UI/Images/view.svg" AlternateText="View" CommandName="Redirect" CommandArgument="ShowMaterialSafetyDataSheetPage.aspx?Key={Key}" CausesValidation="false" /></td>
             <td><BaseClasses:TableControlRadioButton ID="MaterialSafetyDataSheetRecordRowSelection" runat="server" /></td>
             <td><BaseClasses:FieldValueLiteral ID="ProductNumber" runat="server" DataField="ProductNumber" /></td>
             <td><BaseClasses:FieldValueLiteral ID="ProductName" runat="server" DataField="ProductName" /></td>
