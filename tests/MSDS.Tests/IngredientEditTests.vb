@@ -10,13 +10,6 @@ Public Class IngredientEditTests
         TestDatabase.EnsureCreated()
     End Sub
 
-    Private Shared Sub Sheet(ByVal number As String, ByVal name As String)
-        Dim r As MaterialSafetyDataSheetRecord = CType(MaterialSafetyDataSheetTable.Instance.CreateRecord(), MaterialSafetyDataSheetRecord)
-        r.ProductNumber = number
-        r.ProductName = name
-        r.Save()
-    End Sub
-
     ''' <summary>The key of an ingredient in its text form, as the pages carry it.</summary>
     Private Shared Function Key(ByVal product As String, ByVal cas As String) As String
         Dim k As New BaseClasses.Data.KeyValue()
@@ -44,7 +37,7 @@ Public Class IngredientEditTests
     End Function
 
     <Fact> Public Sub AddsAnIngredientToTheChosenProduct()
-        Sheet(Run & "-IA-1", Run & " battery acid")
+        AddSheet(Run & "-IA-1", Run & " battery acid")
         Dim page = _web.Get(AddPage)
         Assert.Matches("<option[^>]*value=""" & Run & "-IA-1"">" & Run & " battery acid</option>", page.Html)
         page = _web.PostBack(page, "SaveButton$_Button", New Dictionary(Of String, String) From {
@@ -61,28 +54,28 @@ Public Class IngredientEditTests
     End Sub
 
     <Fact> Public Sub RefusesAnEmptyProduct()
-        Sheet(Run & "-IP-1", Run & " no product")
+        AddSheet(Run & "-IP-1", Run & " no product")
         Dim page = Add("", Run & "-IP")
         Assert.Contains("Product Number: a value is required.", page.Text)
         Assert.Equal(0L, MaterialSafetyDataSheetIngredientTable.GetRecordCount("IngredientCASNo = '" & Run & "-IP'"))
     End Sub
 
     <Fact> Public Sub RefusesAnEmptyCASNumber()
-        Sheet(Run & "-IC-1", Run & " no CAS number")
+        AddSheet(Run & "-IC-1", Run & " no CAS number")
         Dim page = Add(Run & "-IC-1", "")
         Assert.Contains("Ingredient CAS Number: a value is required.", page.Text)
         Assert.Equal(0L, Count(Run & "-IC-1"))
     End Sub
 
     <Fact> Public Sub RefusesACASNumberLongerThanItsColumn()
-        Sheet(Run & "-IL-1", Run & " long CAS number")
+        AddSheet(Run & "-IL-1", Run & " long CAS number")
         Dim page = Add(Run & "-IL-1", New String("1"c, 21))
         Assert.Contains("Ingredient CAS Number: at most 20 characters.", page.Text)
         Assert.Equal(0L, Count(Run & "-IL-1"))
     End Sub
 
     <Fact> Public Sub RefusesTheSameProductAndCASNumberTwice()
-        Sheet(Run & "-ID-1", Run & " duplicate")
+        AddSheet(Run & "-ID-1", Run & " duplicate")
         MaterialSafetyDataSheetIngredientTable.Instance.NewRecord(Run & "-ID-1", "64-17-5", "Ethanol", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         Dim page = Add(Run & "-ID-1", "64-17-5", "Other")
         Assert.Equal(200, CInt(page.Status))
@@ -92,7 +85,7 @@ Public Class IngredientEditTests
     End Sub
 
     <Fact> Public Sub EditsAnIngredientByItsTwoColumnKey()
-        Sheet(Run & "-IE-1", Run & " edited")
+        AddSheet(Run & "-IE-1", Run & " edited")
         MaterialSafetyDataSheetIngredientTable.Instance.NewRecord(Run & "-IE-1", "67-64-1", "Acetone", "60", Nothing, Nothing, Nothing, "true", Nothing, "false")
         Dim page = EditPage(Run & "-IE-1", "67-64-1")
         Dim fields = page.FormFields()
@@ -113,7 +106,7 @@ Public Class IngredientEditTests
     End Sub
 
     <Fact> Public Sub CancelDiscardsOnBothPages()
-        Sheet(Run & "-IX-1", Run & " cancelled")
+        AddSheet(Run & "-IX-1", Run & " cancelled")
         MaterialSafetyDataSheetIngredientTable.Instance.NewRecord(Run & "-IX-1", "7647-01-0", "Hydrochloric acid", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         Dim page = _web.PostBack(EditPage(Run & "-IX-1", "7647-01-0"), "CancelButton$_Button", New Dictionary(Of String, String) From {{"IngredientName", "Changed"}})
         Assert.EndsWith(ListPage, page.Location)

@@ -10,15 +10,6 @@ Public Class ListPageTests
         TestDatabase.EnsureCreated()
     End Sub
 
-    Private Shared Sub Sheet(ByVal number As String, ByVal name As String, Optional ByVal category As Integer = 1, Optional ByVal formula As String = Nothing)
-        Dim r As MaterialSafetyDataSheetRecord = CType(MaterialSafetyDataSheetTable.Instance.CreateRecord(), MaterialSafetyDataSheetRecord)
-        r.ProductNumber = number
-        r.ProductName = name
-        r.CategoryID = category
-        r.Formula = formula
-        r.Save()
-    End Sub
-
     ''' <summary>The list page searched for the given words.</summary>
     Private Function Search(ByVal words As String) As WebSession.Page
         Dim page = _web.Get(ListPage)
@@ -31,7 +22,7 @@ Public Class ListPageTests
     End Function
 
     <Fact> Public Sub ListsSheetsWithTheCategoryByName()
-        Sheet(Run & "-LS-1", Run & "listed", 2, "H2SO4")
+        AddSheet(Run & "-LS-1", Run & "listed", 2, "H2SO4")
         Dim page = Search(Run & "listed")
         Assert.Equal({Run & "-LS-1"}, Shown(page))
         Assert.Contains("Acids", page.Text)
@@ -40,7 +31,7 @@ Public Class ListPageTests
 
     <Fact> Public Sub PagesThroughTheListWithATypedPageSize()
         For i As Integer = 1 To 5
-            Sheet(Run & "-PG-" & i, Run & "paged")
+            AddSheet(Run & "-PG-" & i, Run & "paged")
         Next
         Dim page = _web.PostBack(Search(Run & "paged"), "_PageSizeButton$_Button", New Dictionary(Of String, String) From {{"_PageSizeTextBox", "2"}})
         Assert.Equal({Run & "-PG-1", Run & "-PG-2"}, Shown(page))
@@ -58,7 +49,7 @@ Public Class ListPageTests
 
     <Fact> Public Sub RefusesAPageSizeThatIsEmptyOrNotANumber()
         For i As Integer = 1 To 3
-            Sheet(Run & "-RP-" & i, Run & "refused")
+            AddSheet(Run & "-RP-" & i, Run & "refused")
         Next
         Dim page = Search(Run & "refused")
         Dim refused = _web.PostBack(page, "_PageSizeButton$_Button", New Dictionary(Of String, String) From {{"_PageSizeTextBox", ""}})
@@ -70,9 +61,9 @@ Public Class ListPageTests
     End Sub
 
     <Fact> Public Sub SortsByAHeaderAndReversesOnTheSecondClick()
-        Sheet(Run & "-SO-1", Run & "sort B")
-        Sheet(Run & "-SO-2", Run & "sort A")
-        Sheet(Run & "-SO-3", Run & "sort C")
+        AddSheet(Run & "-SO-1", Run & "sort B")
+        AddSheet(Run & "-SO-2", Run & "sort A")
+        AddSheet(Run & "-SO-3", Run & "sort C")
         Dim page = _web.PostBack(Search(Run & "sort"), "ProductNameLabel1Button")
         Assert.Equal({Run & "-SO-2", Run & "-SO-1", Run & "-SO-3"}, Shown(page))
         page = _web.PostBack(page, "ProductNameLabel1Button")
@@ -80,8 +71,8 @@ Public Class ListPageTests
     End Sub
 
     <Fact> Public Sub FiltersByProductNameAndByCategory()
-        Sheet(Run & "-FI-1", Run & "filter one", 4)
-        Sheet(Run & "-FI-2", Run & "filter two", 5)
+        AddSheet(Run & "-FI-1", Run & "filter one", 4)
+        AddSheet(Run & "-FI-2", Run & "filter two", 5)
         Dim page = _web.Get(ListPage)
         Assert.Contains("Oxidizers", page.Text)
         Dim byName = _web.PostBack(page, "ProductNameFilterDropDownList", New Dictionary(Of String, String) From {{"ProductNameFilterDropDownList", Run & "filter two"}})
@@ -91,15 +82,15 @@ Public Class ListPageTests
     End Sub
 
     <Fact> Public Sub SearchFindsSheetsHoldingEveryWordInTheirTextColumns()
-        Sheet(Run & "-SE-1", Run & "alpha", 1, "C3H6O")
-        Sheet(Run & "-SE-2", Run & "beta", 1, "C3H6O")
+        AddSheet(Run & "-SE-1", Run & "alpha", 1, "C3H6O")
+        AddSheet(Run & "-SE-2", Run & "beta", 1, "C3H6O")
         Assert.Equal({Run & "-SE-1"}, Shown(Search("c3h6o " & Run & "alpha")))
         Assert.Empty(Shown(Search(Run & "alpha zzz")))
     End Sub
 
     <Fact> Public Sub ExportSendsTheSearchedRowsAsCsv()
-        Sheet(Run & "-XP-1", Run & "exported")
-        Sheet(Run & "-XP-2", Run & "exported")
+        AddSheet(Run & "-XP-1", Run & "exported")
+        AddSheet(Run & "-XP-2", Run & "exported")
         Dim csv = _web.PostBack(Search(Run & "exported"), "MaterialSafetyDataSheetExportButton$_Button")
         Assert.Equal("text/csv", csv.ContentType)
         Dim lines = csv.Html.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
@@ -108,15 +99,15 @@ Public Class ListPageTests
     End Sub
 
     <Fact> Public Sub NewGoesToTheAddPageAndViewToTheRowsSheet()
-        Sheet(Run & "-NV-1", Run & "viewed")
+        AddSheet(Run & "-NV-1", Run & "viewed")
         Dim page = Search(Run & "viewed")
         Assert.EndsWith("AddMaterialSafetyDataSheetPage.aspx", _web.PostBack(page, "MaterialSafetyDataSheetNewButton$_Button").Location)
         Assert.EndsWith("ShowMaterialSafetyDataSheetPage.aspx?Key=" & Run & "-NV-1", _web.PostBack(page, "MaterialSafetyDataSheetRecordRowViewButton").Location)
     End Sub
 
     <Fact> Public Sub ARowsRadioButtonSelectsIt()
-        Sheet(Run & "-RB-1", Run & "radio")
-        Sheet(Run & "-RB-2", Run & "radio")
+        AddSheet(Run & "-RB-1", Run & "radio")
+        AddSheet(Run & "-RB-2", Run & "radio")
         Dim page = Search(Run & "radio")
         Dim radios = Regex.Matches(page.Html, "<input type=""radio"" name=""([^""]*)"" value=""([^""]*)""").Cast(Of Match)().ToList()
         Assert.Equal(2, radios.Count)

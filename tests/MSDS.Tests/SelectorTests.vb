@@ -1,5 +1,4 @@
 Imports System.Net
-Imports System.Net.Http
 Imports System.Text.RegularExpressions
 Imports MSDS.Business
 
@@ -12,24 +11,9 @@ Public Class SelectorTests
         TestDatabase.EnsureCreated()
     End Sub
 
-    Private Shared Sub Sheet(ByVal number As String, ByVal name As String)
-        Dim r As MaterialSafetyDataSheetRecord = CType(MaterialSafetyDataSheetTable.Instance.CreateRecord(), MaterialSafetyDataSheetRecord)
-        r.ProductNumber = number
-        r.ProductName = name
-        r.Save()
-    End Sub
-
-    ''' <summary>The selector searched with the given text in a box of the page (outside the table, its field name is the box's bare ID, which WebSession.PostBack does not take).</summary>
+    ''' <summary>The selector searched with the given text in one of its boxes.</summary>
     Private Function Narrow(ByVal box As String, ByVal text As String) As WebSession.Page
-        Dim page = _web.Get(Selector)
-        Dim fields = page.FormFields()
-        fields(box) = text
-        fields("__EVENTTARGET") = "ItemsTable$SearchButtonCtl$_Button"
-        fields("__EVENTARGUMENT") = ""
-        Using client As New HttpClient()
-            Dim response = client.PostAsync(page.Url, New FormUrlEncodedContent(fields)).Result
-            Return New WebSession.Page() With {.Status = response.StatusCode, .Html = response.Content.ReadAsStringAsync().Result, .Url = page.Url}
-        End Using
+        Return _web.PostBack(_web.Get(Selector), "SearchButtonCtl$_Button", New Dictionary(Of String, String) From {{box, text}})
     End Function
 
     ''' <summary>The item texts listed, in order.</summary>
@@ -46,9 +30,9 @@ Public Class SelectorTests
 
     <Fact> Public Sub NarrowsByStartsWithAndPages()
         For i As Integer = 1 To 12
-            Sheet(Run & "-LLS-SW-" & i.ToString("00"), Run & "lls-sw " & i.ToString("00"))
+            AddSheet(Run & "-LLS-SW-" & i.ToString("00"), Run & "lls-sw " & i.ToString("00"))
         Next
-        Sheet(Run & "-LLS-SW-X", "x " & Run & "lls-sw")
+        AddSheet(Run & "-LLS-SW-X", "x " & Run & "lls-sw")
         Dim page = Narrow("StartsWithTextBoxCtl", Run & "lls-sw")
         Assert.Equal(Enumerable.Range(1, 10).Select(Function(i) Run & "lls-sw " & i.ToString("00")), Shown(page))
         Assert.Matches("Page\s+1\s+of\s+2", page.Text)
@@ -57,14 +41,14 @@ Public Class SelectorTests
     End Sub
 
     <Fact> Public Sub NarrowsBySearch()
-        Sheet(Run & "-LLS-SR-1", Run & "lls-srch apple")
-        Sheet(Run & "-LLS-SR-2", "pear " & Run & "lls-srch")
-        Sheet(Run & "-LLS-SR-3", Run & "lls-other")
+        AddSheet(Run & "-LLS-SR-1", Run & "lls-srch apple")
+        AddSheet(Run & "-LLS-SR-2", "pear " & Run & "lls-srch")
+        AddSheet(Run & "-LLS-SR-3", Run & "lls-other")
         Assert.Equal({Run & "lls-srch apple", "pear " & Run & "lls-srch"}, Shown(Narrow("SearchTextBoxTextBoxCtl", Run & "lls-srch")))
     End Sub
 
     <Fact> Public Sub AnswersSelectWithTheRowsKeyAndText()
-        Sheet(Run & "-LLS-PK-1", Run & "lls-pick O'Brien")
+        AddSheet(Run & "-LLS-PK-1", Run & "lls-pick O'Brien")
         Dim page = _web.PostBack(Narrow("StartsWithTextBoxCtl", Run & "lls-pick"), "SelectButtonCtl")
         Assert.Contains("updateTarget(""" & Run & "-LLS-PK-1"", """ & Run & "lls-pick O\u0027Brien"");", page.Html)
     End Sub

@@ -14,6 +14,16 @@ Public Module TestDatabase
     ''' <summary>A prefix for the keys of this run's rows, so that runs never collide.</summary>
     Public ReadOnly Run As String = (DateTime.UtcNow.Ticks Mod 1000000000L).ToString("x")
 
+    ''' <summary>Stores a sheet with the given key, name, category and formula.</summary>
+    Public Sub AddSheet(ByVal number As String, ByVal name As String, Optional ByVal category As Integer = 1, Optional ByVal formula As String = Nothing)
+        Dim r As MSDS.Business.MaterialSafetyDataSheetRecord = CType(MSDS.Business.MaterialSafetyDataSheetTable.Instance.CreateRecord(), MSDS.Business.MaterialSafetyDataSheetRecord)
+        r.ProductNumber = number
+        r.ProductName = name
+        r.CategoryID = category
+        r.Formula = formula
+        r.Save()
+    End Sub
+
     Public Function RepoFile(ByVal relative As String) As String
         Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         While Not Directory.Exists(Path.Combine(dir.FullName, "src", "App_Data"))
