@@ -12,14 +12,6 @@ Public Class ShowPagesTests
         TestDatabase.EnsureCreated()
     End Sub
 
-    Private Shared Function Sheet(ByVal number As String, ByVal name As String) As MaterialSafetyDataSheetRecord
-        Dim r As MaterialSafetyDataSheetRecord = CType(MaterialSafetyDataSheetTable.Instance.CreateRecord(), MaterialSafetyDataSheetRecord)
-        r.ProductNumber = number
-        r.ProductName = name
-        r.CategoryID = 2
-        Return r
-    End Function
-
     ''' <summary>An ingredient of the sheet; its CAS number is the key given, which starts with the run's prefix.</summary>
     Private Shared Sub Ingredient(ByVal sheet As String, ByVal cas As String, ByVal name As String)
         MaterialSafetyDataSheetIngredientTable.Instance.NewRecord(sheet, cas, name, "10", Nothing, Nothing, Nothing, "true", Nothing, Nothing)
@@ -40,13 +32,14 @@ Public Class ShowPagesTests
     End Function
 
     <Fact> Public Sub SheetPageShowsItsFieldsAndOnlyItsIngredientsAndOkGoesBack()
-        Dim r = Sheet(Run & "-SPS-1", Run & "spshown")
+        AddSheet(Run & "-SPS-1", Run & "spshown", 2)
+        Dim r = MaterialSafetyDataSheetTable.Instance.GetRecord(Run & "-SPS-1", True)
         r.DateofMSDS = New DateTime(2024, 3, 5)
         r.VentilationMechanical = True
         r.VentilationLocalExhaust = False
         r.HazardsIdentification = "Highly flammable."
         r.Save()
-        Sheet(Run & "-SPS-2", Run & "spother").Save()
+        AddSheet(Run & "-SPS-2", Run & "spother", 2)
         Ingredient(Run & "-SPS-1", Run & "-SPS-A", "Acetone")
         Ingredient(Run & "-SPS-2", Run & "-SPS-B", "Water")
         _web.Get(ListPage)
@@ -70,8 +63,8 @@ Public Class ShowPagesTests
     End Sub
 
     <Fact> Public Sub ListFiltersByProductAndByIngredientName()
-        Sheet(Run & "-SPF-1", Run & "spfilter one").Save()
-        Sheet(Run & "-SPF-2", Run & "spfilter two").Save()
+        AddSheet(Run & "-SPF-1", Run & "spfilter one", 2)
+        AddSheet(Run & "-SPF-2", Run & "spfilter two", 2)
         Ingredient(Run & "-SPF-1", Run & "-SPF-A", Run & "spfiltered a")
         Ingredient(Run & "-SPF-2", Run & "-SPF-B", Run & "spfiltered b")
         Dim page = _web.Get(ListPage)
@@ -84,7 +77,7 @@ Public Class ShowPagesTests
     End Sub
 
     <Fact> Public Sub ListSortsByAHeaderAndPages()
-        Sheet(Run & "-SPO-1", Run & "spsorted").Save()
+        AddSheet(Run & "-SPO-1", Run & "spsorted", 2)
         Ingredient(Run & "-SPO-1", Run & "-SPO-1", Run & "spsort B")
         Ingredient(Run & "-SPO-1", Run & "-SPO-2", Run & "spsort A")
         Ingredient(Run & "-SPO-1", Run & "-SPO-3", Run & "spsort C")
@@ -98,7 +91,7 @@ Public Class ShowPagesTests
     End Sub
 
     <Fact> Public Sub ListExportsTheSearchedRowsAsCsv()
-        Sheet(Run & "-SPX-1", Run & "spexported").Save()
+        AddSheet(Run & "-SPX-1", Run & "spexported", 2)
         Ingredient(Run & "-SPX-1", Run & "-SPX-A", Run & "spexported a")
         Ingredient(Run & "-SPX-1", Run & "-SPX-B", Run & "spexported b")
         Dim csv = _web.PostBack(Search(Run & "spexported"), "MaterialSafetyDataSheetIngredientExportButton$_Button")
@@ -109,7 +102,7 @@ Public Class ShowPagesTests
     End Sub
 
     <Fact> Public Sub ListDeletesTheSelectedRowOnly()
-        Sheet(Run & "-SPD-1", Run & "spdeleted").Save()
+        AddSheet(Run & "-SPD-1", Run & "spdeleted", 2)
         Ingredient(Run & "-SPD-1", Run & "-SPD-A", Run & "spdeleted a")
         Ingredient(Run & "-SPD-1", Run & "-SPD-B", Run & "spdeleted b")
         Dim page = Search(Run & "spdeleted")
@@ -122,7 +115,7 @@ Public Class ShowPagesTests
     End Sub
 
     <Fact> Public Sub ListButtonsGoToTheAddEditAndShowPages()
-        Sheet(Run & "-SPN-1", Run & "spnavigated").Save()
+        AddSheet(Run & "-SPN-1", Run & "spnavigated", 2)
         Ingredient(Run & "-SPN-1", Run & "-SPN-A", Run & "spnavigated")
         Dim page = Search(Run & "spnavigated")
         Dim edit = "EditMaterialSafetyDataSheetIngredientPage.aspx?Key=" & Key(Run & "-SPN-1", Run & "-SPN-A")
@@ -136,7 +129,7 @@ Public Class ShowPagesTests
     End Sub
 
     <Fact> Public Sub IngredientPageShowsTheIngredientOfATwoColumnKey()
-        Sheet(Run & "-SPI-1", Run & "spingredient sheet").Save()
+        AddSheet(Run & "-SPI-1", Run & "spingredient sheet", 2)
         Ingredient(Run & "-SPI-1", Run & "-SPI-A", "Ethanol")
         Ingredient(Run & "-SPI-1", Run & "-SPI-B", "Methanol")
         Dim page = _web.Get("UI/ShowMaterialSafetyDataSheetIngredientPage.aspx?Key=" & Key(Run & "-SPI-1", Run & "-SPI-B"))

@@ -163,12 +163,7 @@ Namespace Web.UI.WebControls
         ''' <summary>The key of the record a control belongs to: its record control's, else the selected row's of its table.</summary>
         Public Shared Function KeyOf(ByVal c As Control) As String
             While c IsNot Nothing
-                If TypeOf c Is RecordControl Then
-                    Dim rc As RecordControl = DirectCast(c, RecordControl)
-                    If rc.RecordKey IsNot Nothing Then Return rc.RecordKey
-                    Dim pk As PrimaryKeyRecord = TryCast(rc.GetRecordData(False), PrimaryKeyRecord)
-                    Return If(pk Is Nothing OrElse pk.IsNewRecord, Nothing, pk.GetID().ToString())
-                End If
+                If TypeOf c Is RecordControl Then Return DirectCast(c, RecordControl).RecordKey
                 If TypeOf c Is TableControl Then
                     Dim row As RecordControl = TryCast(DirectCast(c, TableControl).GetSelectedRecordComponent(), RecordControl)
                     Return If(row Is Nothing, Nothing, row.RecordKey)
