@@ -512,7 +512,7 @@
     <p><BaseClasses:PagingControl ID="MaterialSafetyDataSheetIngredientTotalItems" runat="server" /> <BaseClasses:Label ID="MaterialSafetyDataSheetIngredientTotalItemsLabel" runat="server" Text="items" /></p>
     <p class="buttons">
       <MSDS:ThemeButton ID="MaterialSafetyDataSheetIngredientAddButton" runat="server" Text="Add" CommandName="Add" CausesValidation="false" />
-      <MSDS:ThemeButton ID="MaterialSafetyDataSheetIngredientEditButton" runat="server" Text="Edit" CommandName="Edit" CausesValidation="false" />
+      <MSDS:ThemeButton ID="MaterialSafetyDataSheetIngredientEditButton" runat="server" Text="Edit" CommandName="Redirect" CommandArgument="EditMaterialSafetyDataSheetIngredientPage.aspx?Key={Key}" CausesValidation="false" />
       <MSDS:ThemeButton ID="MaterialSafetyDataSheetIngredientDeleteButton" runat="server" Text="Delete" CommandName="Delete" CausesValidation="false" />
       <MSDS:ThemeButton ID="MaterialSafetyDataSheetIngredientSaveButton" runat="server" Text="Save" CommandName="Save" />
     </p>

@@ -33,7 +33,7 @@
   <MSDS:Pagination ID="MaterialSafetyDataSheetPagination" runat="server" />
   <table class="list">
     <tr>
-        <th></th><th></th>
+        <th></th><th></th><th></th>
         <th><BaseClasses:FieldSortControl ID="ProductNumberLabel" runat="server" DataField="ProductNumber"><BaseClasses:LinkButton ID="ProductNumberLabelButton" runat="server" Text="Product Number" CausesValidation="false" /></BaseClasses:FieldSortControl></th>
         <th><BaseClasses:FieldSortControl ID="ProductNameLabel1" runat="server" DataField="ProductName"><BaseClasses:LinkButton ID="ProductNameLabel1Button" runat="server" Text="Product Name" CausesValidation="false" /></BaseClasses:FieldSortControl></th>
         <th><BaseClasses:FieldSortControl ID="CategoryIDLabel1" runat="server" DataField="CategoryID"><BaseClasses:LinkButton ID="CategoryIDLabel1Button" runat="server" Text="Category" CausesValidation="false" /></BaseClasses:FieldSortControl></th>
@@ -55,6 +55,7 @@
         <Sheets:MaterialSafetyDataSheetTableControlRecordControl ID="MaterialSafetyDataSheetTableControlRow" runat="server" TableName="MSDS.Business.MaterialSafetyDataSheetTable">
           <tr>
             <td><BaseClasses:ImageButton ID="MaterialSafetyDataSheetRecordRowViewButton" runat="server" ImageUrl="~/UI/Images/view.svg" AlternateText="View" CommandName="Redirect" CommandArgument="ShowMaterialSafetyDataSheetPage.aspx?Key={Key}" CausesValidation="false" /></td>
+            <td><BaseClasses:ImageButton ID="MaterialSafetyDataSheetRecordRowEditButton" runat="server" ImageUrl="~/UI/Images/edit.svg" AlternateText="Edit" CommandName="Redirect" CommandArgument="EditMaterialSafetyDataSheetPage.aspx?Key={Key}" CausesValidation="false" /></td>
             <td><BaseClasses:TableControlRadioButton ID="MaterialSafetyDataSheetRecordRowSelection" runat="server" /></td>
             <td><BaseClasses:FieldValueLiteral ID="ProductNumber" runat="server" DataField="ProductNumber" /></td>
             <td><BaseClasses:FieldValueLiteral ID="ProductName" runat="server" DataField="ProductName" /></td>

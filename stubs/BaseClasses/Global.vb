@@ -2,9 +2,18 @@
 ' application class that the site's MSDS.Global inherits, and the interfaces that the
 ' business and page classes share.
 
-''' <summary>The HttpApplication that the site's Global class inherits.</summary>
+''' <summary>
+''' The HttpApplication that the site's Global class inherits. Every response names its charset,
+''' the responseEncoding of the configuration's globalization (Mono's ASP.NET leaves it out of the
+''' Content-Type header unless the charset is set).
+''' </summary>
 Public Class [Global]
     Inherits System.Web.HttpApplication
+
+    Public Overrides Sub Init()
+        MyBase.Init()
+        AddHandler BeginRequest, Sub() Response.Charset = Response.ContentEncoding.WebName
+    End Sub
 End Class
 
 ''' <summary>Marks a table class that lives as one shared Instance.</summary>

@@ -119,6 +119,24 @@ Public Class BusinessTests
         Assert.Equal(2L, MaterialSafetyDataSheetIngredientTable.GetRecordCount("ProductNumber = '" & K("IN-1") & "'"))
     End Sub
 
+    <Fact> Public Sub SaveStoresAFractionAsTheWholeNumberReadBackAndRefusesANumberOutsideTheIntRange()
+        Dim rec = CType(MaterialSafetyDataSheetTable.Instance.CreateRecord(), MaterialSafetyDataSheetRecord)
+        rec.ProductNumber = K("OV-1")
+        rec.SetHealthFieldValue(10000000000L)
+        Assert.Throws(Of OverflowException)(Sub() rec.Save())
+        Assert.Null(MaterialSafetyDataSheetTable.Instance.GetRecord(K("OV-1"), False))
+
+        rec.SetHealthFieldValue(2.5)
+        rec.Save()
+        Dim where As String = "ProductNumber = '" & K("OV-1") & "' AND Health = 2"
+        Assert.Equal(1L, MaterialSafetyDataSheetTable.GetRecordCount(where))
+        Dim stored = MaterialSafetyDataSheetTable.Instance.GetRecord(K("OV-1"), True)
+        Assert.Equal(CShort(2), stored.Health)
+        stored.SetCategoryIDFieldValue(10000000000L)
+        Assert.Throws(Of OverflowException)(Sub() stored.Save())
+        Assert.Equal(1L, MaterialSafetyDataSheetTable.GetRecordCount(where & " AND CategoryID IS NULL"))
+    End Sub
+
     <Fact> Public Sub CategoriesAreInTheTree()
         Dim cats = MSDSTreeTable.GetRecords(Nothing)
         Assert.True(cats.Length >= 3)

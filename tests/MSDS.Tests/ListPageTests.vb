@@ -98,11 +98,12 @@ Public Class ListPageTests
         Assert.Equal({Run & "-XP-1", Run & "-XP-2"}, lines.Skip(1).Select(Function(l) l.Split(","c)(0)).ToArray())
     End Sub
 
-    <Fact> Public Sub NewGoesToTheAddPageAndViewToTheRowsSheet()
+    <Fact> Public Sub NewGoesToTheAddPageAndViewAndEditToTheRowsSheet()
         AddSheet(Run & "-NV-1", Run & "viewed")
         Dim page = Search(Run & "viewed")
         Assert.EndsWith("AddMaterialSafetyDataSheetPage.aspx", _web.PostBack(page, "MaterialSafetyDataSheetNewButton$_Button").Location)
         Assert.EndsWith("ShowMaterialSafetyDataSheetPage.aspx?Key=" & Run & "-NV-1", _web.PostBack(page, "MaterialSafetyDataSheetRecordRowViewButton").Location)
+        Assert.EndsWith("EditMaterialSafetyDataSheetPage.aspx?Key=" & Run & "-NV-1", _web.PostBack(page, "MaterialSafetyDataSheetRecordRowEditButton").Location)
     End Sub
 
     <Fact> Public Sub ARowsRadioButtonSelectsIt()

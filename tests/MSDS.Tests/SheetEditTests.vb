@@ -80,6 +80,7 @@ Public Class SheetEditTests
     <InlineData("ProductNumber", "", "Product Number: a value is required.")>
     <InlineData("ProductNumber", "0123456789012345678901234567890", "Product Number: at most 30 characters.")>
     <InlineData("Health", "abc", "Health: 'abc' is not a number.")>
+    <InlineData("Health", "10000000000", "Health: '10000000000' is not a whole number from -2147483648 to 2147483647.")>
     <InlineData("DateofMSDS", "2024-13-45", "Date of MSDS: '2024-13-45' is not a date.")>
     Public Sub RefusesAFieldWithItsMessageAndKeepsWhatWasTyped(ByVal field As String, ByVal value As String, ByVal message As String)
         Dim name As String = Run & "refused " & field & value.Length
@@ -91,6 +92,7 @@ Public Class SheetEditTests
         Assert.Equal(name, refused.FormFields()(refused.Field("ProductName")))
         Assert.Equal(value, refused.FormFields()(refused.Field(field)))
         Assert.Empty(MaterialSafetyDataSheetTable.GetRecords("ProductName = '" & name & "'"))
+        Assert.Equal(HttpStatusCode.OK, _web.Get("UI/ShowMaterialSafetyDataSheetTablePage.aspx").Status)
     End Sub
 
     <Fact> Public Sub RefusesTheProductNumberOfAnExistingSheetWithoutOverwritingIt()
@@ -104,12 +106,15 @@ Public Class SheetEditTests
     <Fact> Public Sub EditsASheetAndKeepsTheRest()
         Sheet(Run & "-SHEET-E", "before")
         Dim page = Edit(Run & "-SHEET-E")
+        Assert.Equal("utf-8", page.CharSet)
         Assert.Equal("before", page.FormFields()(page.Field("ProductName")))
         Assert.Equal("2", page.FormFields()(page.Field("CategoryID")))
-        Dim saved = _web.PostBack(page, Save, New Dictionary(Of String, String) From {{"ProductName", "after"}, {"Health", "2"}})
+        Dim saved = _web.PostBack(page, Save, New Dictionary(Of String, String) From {{"ProductName", "Café 20°C"}, {"Health", "2"}})
         Assert.Equal(HttpStatusCode.Found, saved.Status)
+        page = Edit(Run & "-SHEET-E")
+        Assert.Equal("Café 20°C", page.FormFields()(page.Field("ProductName")))
         Dim r = Stored(Run & "-SHEET-E")
-        Assert.Equal("after", r.ProductName)
+        Assert.Equal("Café 20°C", r.ProductName)
         Assert.Equal(CShort(2), r.Health)
         Assert.Equal(2, r.CategoryID)
         Assert.Equal(New DateTime(2024, 3, 5), r.DateofMSDS)
@@ -167,8 +172,26 @@ Public Class SheetEditTests
         Assert.Equal(HttpStatusCode.OK, page.Status)
         Assert.Equal("Ethanol 96%", Ingredients(Run & "-SHEET-R")("64-17-5"))
         Dim radio = Regex.Match(page.Html, "<input type=""radio"" name=""([^""]*)"" value=""(" & Regex.Escape(RowOf(page, "67-64-1")) & "\$[^""]*)""")
+        Assert.Null(_web.PostBack(page, "MaterialSafetyDataSheetIngredientEditButton$_Button").Location)
+        Dim ingredient = _web.Follow(_web.PostBack(page, "MaterialSafetyDataSheetIngredientEditButton$_Button", New Dictionary(Of String, String) From {{radio.Groups(1).Value, radio.Groups(2).Value}}))
+        Assert.Contains("EditMaterialSafetyDataSheetIngredientPage.aspx", ingredient.Url.ToString())
+        Assert.Equal("Acetone", ingredient.FormFields()(ingredient.Field("IngredientName")))
         page = _web.PostBack(page, "MaterialSafetyDataSheetIngredientDeleteButton$_Button", New Dictionary(Of String, String) From {{radio.Groups(1).Value, radio.Groups(2).Value}})
         Assert.Equal(New Dictionary(Of String, String) From {{"64-17-5", "Ethanol 96%"}}, Ingredients(Run & "-SHEET-R"))
         Assert.DoesNotContain("67-64-1", page.Html)
+    End Sub
+
+    <Fact> Public Sub ShowsAllTwelveIngredientsAndANewProductNumberTakesThemAlong()
+        Sheet(Run & "-SHEET-12", "twelve")
+        For i As Integer = 1 To 12
+            MaterialSafetyDataSheetIngredientTable.Instance.NewRecord(Run & "-SHEET-12", "CAS-" & i.ToString("00"), "Part " & i, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Next
+        Dim shown = _web.Get("UI/ShowMaterialSafetyDataSheetPage.aspx?Key=" & Run & "-SHEET-12")
+        Assert.Equal(12, Regex.Matches(shown.Html, "<td>CAS-\d\d</td>").Count)
+        Dim page = Edit(Run & "-SHEET-12")
+        Assert.Equal(12, Regex.Matches(page.Html, "value=""CAS-\d\d""").Count)
+        Assert.Equal(HttpStatusCode.Found, _web.PostBack(page, Save, New Dictionary(Of String, String) From {{"ProductNumber", Run & "-SHEET-13"}}).Status)
+        Assert.Equal(12, Ingredients(Run & "-SHEET-13").Count)
+        Assert.Empty(Ingredients(Run & "-SHEET-12"))
     End Sub
 End Class

@@ -18,6 +18,7 @@ Public Class WebSession
         Public Property Html As String
         Public Property Url As Uri
         Public Property ContentType As String
+        Public Property CharSet As String
 
         ''' <summary>The text of the page without its tags.</summary>
         Public ReadOnly Property Text As String
@@ -70,7 +71,8 @@ Public Class WebSession
             .Location = If(response.Headers.Location Is Nothing, Nothing, response.Headers.Location.ToString()),
             .Html = response.Content.ReadAsStringAsync().Result,
             .Url = response.RequestMessage.RequestUri,
-            .ContentType = If(response.Content.Headers.ContentType Is Nothing, "", response.Content.Headers.ContentType.MediaType)}
+            .ContentType = If(response.Content.Headers.ContentType Is Nothing, "", response.Content.Headers.ContentType.MediaType),
+            .CharSet = If(response.Content.Headers.ContentType Is Nothing, Nothing, response.Content.Headers.ContentType.CharSet)}
     End Function
 
     Public Function [Get](ByVal path As String) As Page

@@ -43,6 +43,11 @@ Namespace Data
             Return Convert.ToString(value, CultureInfo.InvariantCulture)
         End Function
 
+        ''' <summary>Turns the column's value into what the database stores.</summary>
+        Public Overridable Function ToDatabase(ByVal value As Object) As Object
+            Return value
+        End Function
+
         Public Overridable Function ToDisplayString(ByVal value As ColumnValue) As String
             If value Is Nothing Then Return ""
             Return value.ToString()
@@ -79,6 +84,7 @@ Namespace Data
             End If
             If IsWhole Then
                 If d <> Decimal.Truncate(d) Then Throw Refuse(text, "a whole number")
+                If d < Integer.MinValue OrElse d > Integer.MaxValue Then Throw Refuse(text, String.Format(CultureInfo.CurrentCulture, "a whole number from {0} to {1}", Integer.MinValue, Integer.MaxValue))
                 Return CLng(d)
             End If
             Return d
@@ -88,6 +94,12 @@ Namespace Data
             If value Is Nothing OrElse TypeOf value Is DBNull Then Return Nothing
             If IsWhole Then Return Convert.ToInt64(value, CultureInfo.InvariantCulture)
             Return Convert.ToDecimal(value, CultureInfo.InvariantCulture)
+        End Function
+
+        ''' <summary>A whole number is stored as the int its column holds: a fraction as the whole number it is read back as; one outside the int range throws OverflowException.</summary>
+        Public Overrides Function ToDatabase(ByVal value As Object) As Object
+            If value Is Nothing OrElse Not IsWhole Then Return value
+            Return Convert.ToInt32(value, CultureInfo.InvariantCulture)
         End Function
     End Class
 

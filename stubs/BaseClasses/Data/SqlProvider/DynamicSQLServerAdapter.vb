@@ -150,7 +150,7 @@ Namespace Data.SqlProvider
         Public Sub InsertRow(ByVal def As TableDefinition, ByVal values As Object())
             Dim f As New SqlFilter("")
             Dim names As String = String.Join(", ", def.ColumnList.Select(Function(c) Quote(c.Name)))
-            Dim params As String = String.Join(", ", values.Select(Function(v) f.AddParameter(If(v, DBNull.Value))))
+            Dim params As String = String.Join(", ", values.Select(Function(v, i) f.AddParameter(If(def.ColumnList(i).ToDatabase(v), DBNull.Value))))
             Using cmd As SqliteCommand = Command("INSERT INTO " & Quote(def.TableName) & " (" & names & ") VALUES (" & params & ")", f)
                 cmd.ExecuteNonQuery()
             End Using
@@ -158,7 +158,7 @@ Namespace Data.SqlProvider
 
         Public Sub UpdateRow(ByVal def As TableDefinition, ByVal values As Object(), ByVal key As SqlFilter)
             Dim f As New SqlFilter("")
-            Dim sets As String = String.Join(", ", def.ColumnList.Select(Function(c) Quote(c.Name) & " = " & f.AddParameter(If(values(c.ColumnIndex), DBNull.Value))))
+            Dim sets As String = String.Join(", ", def.ColumnList.Select(Function(c) Quote(c.Name) & " = " & f.AddParameter(If(c.ToDatabase(values(c.ColumnIndex)), DBNull.Value))))
             Using cmd As SqliteCommand = Command("UPDATE " & Quote(def.TableName) & " SET " & sets & "{where}", key)
                 For Each p In f.Parameters
                     cmd.Parameters.Add(New SqliteParameter(p.Key, p.Value))

@@ -177,7 +177,9 @@ Namespace Web.UI.WebControls
             ViewState("FilterSignature") = signature
             TotalItems = table.GetRecordListCount(filter, Nothing)
             If PageIndex >= TotalPages Then PageIndex = TotalPages - 1
-            Dim records As ArrayList = table.GetRecordList(filter, GetSortOrder(), PageIndex, PageSize)
+            ' A table that offers no paging (no button inside it gives the Page command) shows all of its rows.
+            Dim pages As Boolean = Inside(Of IButtonControl)().Any(Function(b) b.CommandName = "Page")
+            Dim records As ArrayList = table.GetRecordList(filter, GetSortOrder(), PageIndex, If(pages, PageSize, BaseTable.MAX_BATCH_SIZE))
             For Each r As RecordRepeater In Inside(Of RecordRepeater)()
                 r.DataSource = records
                 r.DataBind()
@@ -250,9 +252,6 @@ Namespace Web.UI.WebControls
                     states.Add(New RowState())
                     BindStates(states)
                     Return True
-                Case "Edit"
-                    If HasEditors() Then Return True
-                    Return False
                 Case "Delete"
                     Dim row As RecordControl = TryCast(GetSelectedRecordComponent(), RecordControl)
                     If row Is Nothing Then Return True
