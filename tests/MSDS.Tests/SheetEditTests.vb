@@ -95,6 +95,14 @@ Public Class SheetEditTests
         Assert.Equal(HttpStatusCode.OK, _web.Get("UI/ShowMaterialSafetyDataSheetTablePage.aspx").Status)
     End Sub
 
+    <Fact> Public Sub ASecondRefusalNamesTheSecondValue()
+        Dim first = _web.PostBack(_web.Get(AddPage), Save, New Dictionary(Of String, String) From {{"ProductNumber", Run & "-SHEET-R2"}, {"Health", "high"}})
+        Assert.Contains("Health: 'high' is not a number.", first.Text)
+        Dim second = _web.PostBack(first, Save, New Dictionary(Of String, String) From {{"Health", "10000000000"}})
+        Assert.Contains("Health: '10000000000' is not a whole number", second.Text)
+        Assert.DoesNotContain("'high'", second.Text)
+    End Sub
+
     <Fact> Public Sub RefusesTheProductNumberOfAnExistingSheetWithoutOverwritingIt()
         Sheet(Run & "-SHEET-D", "original")
         Dim refused = _web.PostBack(_web.Get(AddPage), Save, New Dictionary(Of String, String) From {{"ProductNumber", Run & "-SHEET-D"}, {"ProductName", "other"}})

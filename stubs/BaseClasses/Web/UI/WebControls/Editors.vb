@@ -130,8 +130,16 @@ Namespace Web.UI.WebControls
             Return NamingContainer.FindControl(ControlToValidate) IsNot Nothing
         End Function
 
+        ''' <summary>The message given in markup, kept on every refusal; without one each refusal names its own value.</summary>
+        Private _givenMessage As String
+
+        Protected Overrides Sub OnInit(ByVal e As EventArgs)
+            _givenMessage = ErrorMessage
+            MyBase.OnInit(e)
+        End Sub
+
         Protected Function Refuse(ByVal message As String) As Boolean
-            If String.IsNullOrEmpty(ErrorMessage) Then ErrorMessage = System.Web.HttpUtility.HtmlEncode(message)
+            If String.IsNullOrEmpty(_givenMessage) Then ErrorMessage = System.Web.HttpUtility.HtmlEncode(message)
             Return False
         End Function
 
