@@ -105,13 +105,18 @@ Public Class ShowPagesTests
         AddSheet(Run & "-SPD-1", Run & "spdeleted", 2)
         Ingredient(Run & "-SPD-1", Run & "-SPD-A", Run & "spdeleted a")
         Ingredient(Run & "-SPD-1", Run & "-SPD-B", Run & "spdeleted b")
+        Ingredient(Run & "-SPD-1", Run & "-SPD-C", Run & "spdeleted c")
         Dim page = Search(Run & "spdeleted")
         page = _web.PostBack(page, "MaterialSafetyDataSheetIngredientDeleteButton$_Button")
-        Assert.Equal({Run & "-SPD-A", Run & "-SPD-B"}, Shown(page))
-        Dim radio = Regex.Matches(page.Html, "<input type=""radio"" name=""([^""]*)"" value=""([^""]*)""").Cast(Of Match)().Last()
-        page = _web.PostBack(page, "MaterialSafetyDataSheetIngredientDeleteButton$_Button", New Dictionary(Of String, String) From {{radio.Groups(1).Value, radio.Groups(2).Value}})
-        Assert.Equal({Run & "-SPD-A"}, Shown(page))
-        Assert.Equal(1L, MaterialSafetyDataSheetIngredientTable.GetRecordCount("ProductNumber = '" & Run & "-SPD-1'"))
+        Assert.Equal({Run & "-SPD-A", Run & "-SPD-B", Run & "-SPD-C"}, Shown(page))
+        Dim radio = Regex.Matches(page.Html, "<input type=""radio"" name=""([^""]*)"" value=""([^""]*)""").Cast(Of Match)().First()
+        Dim chosen As New Dictionary(Of String, String) From {{radio.Groups(1).Value, Net.WebUtility.HtmlDecode(radio.Groups(2).Value)}}
+        Dim deleted = _web.PostBack(page, "MaterialSafetyDataSheetIngredientDeleteButton$_Button", chosen)
+        Assert.Equal({Run & "-SPD-B", Run & "-SPD-C"}, Shown(deleted))
+        ' The same form posted again finds its row gone; the row now in its place is not selected.
+        Assert.Equal(Net.HttpStatusCode.OK, _web.PostBack(page, "MaterialSafetyDataSheetIngredientDeleteButton$_Button", chosen).Status)
+        Assert.Equal({Run & "-SPD-B", Run & "-SPD-C"}, Shown(_web.PostBack(deleted, "MaterialSafetyDataSheetIngredientDeleteButton$_Button")))
+        Assert.Equal(2L, MaterialSafetyDataSheetIngredientTable.GetRecordCount("ProductNumber = '" & Run & "-SPD-1'"))
     End Sub
 
     <Fact> Public Sub ListButtonsGoToTheAddEditAndShowPages()
@@ -124,7 +129,7 @@ Public Class ShowPagesTests
         Assert.EndsWith("ShowMaterialSafetyDataSheetIngredientPage.aspx?Key=" & Key(Run & "-SPN-1", Run & "-SPN-A"), _web.PostBack(page, "MaterialSafetyDataSheetIngredientRecordRowViewButton").Location, StringComparison.OrdinalIgnoreCase)
         Assert.Null(_web.PostBack(page, "MaterialSafetyDataSheetIngredientEditButton$_Button").Location)
         Dim radio = Regex.Match(page.Html, "<input type=""radio"" name=""([^""]*)"" value=""([^""]*)""")
-        Assert.EndsWith(edit, _web.PostBack(page, "MaterialSafetyDataSheetIngredientEditButton$_Button", New Dictionary(Of String, String) From {{radio.Groups(1).Value, radio.Groups(2).Value}}).Location, StringComparison.OrdinalIgnoreCase)
+        Assert.EndsWith(edit, _web.PostBack(page, "MaterialSafetyDataSheetIngredientEditButton$_Button", New Dictionary(Of String, String) From {{radio.Groups(1).Value, Net.WebUtility.HtmlDecode(radio.Groups(2).Value)}}).Location, StringComparison.OrdinalIgnoreCase)
         Assert.EndsWith("ShowMaterialSafetyDataSheetIngredientTablePage.aspx", _web.PostBack(_web.Get(SheetPage), "_Menu2MenuItem$_Button").Location)
     End Sub
 

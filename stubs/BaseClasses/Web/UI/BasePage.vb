@@ -38,12 +38,15 @@ Namespace Web.UI
             Session(HistoryKey) = history
         End Sub
 
-        ''' <summary>The last page visited that is not this page, or Nothing.</summary>
+        ''' <summary>The last page visited that is not this page, or Nothing. The pages visited after it are forgotten, as going back leaves them.</summary>
         Public Function GetPreviousUrl() As String
             Dim history As List(Of String) = If(Session Is Nothing, Nothing, TryCast(Session(HistoryKey), List(Of String)))
             If history Is Nothing Then Return Nothing
             For i As Integer = history.Count - 1 To 0 Step -1
-                If Not history(i).Split("?"c)(0).Equals(Request.Path, StringComparison.OrdinalIgnoreCase) Then Return history(i)
+                If Not history(i).Split("?"c)(0).Equals(Request.Path, StringComparison.OrdinalIgnoreCase) Then
+                    history.RemoveRange(i + 1, history.Count - i - 1)
+                    Return history(i)
+                End If
             Next
             Return Nothing
         End Function

@@ -85,17 +85,24 @@ Namespace Web.UI.WebControls
             End Get
         End Property
 
-        ''' <summary>Whether this row was the one selected when the form was posted.</summary>
+        ''' <summary>What the button posts: its row, and the key of the record the row shows.</summary>
+        Private ReadOnly Property Value As String
+            Get
+                Return UniqueID & "|" & RecordControl.KeyOf(Me)
+            End Get
+        End Property
+
+        ''' <summary>Whether this row was the one selected when the form was posted, and still shows the record that was selected.</summary>
         Public ReadOnly Property Checked As Boolean
             Get
-                Return Page IsNot Nothing AndAlso Page.IsPostBack AndAlso Page.Request.Form(GroupName) = UniqueID
+                Return Page IsNot Nothing AndAlso Page.IsPostBack AndAlso Page.Request.Form(GroupName) = Value
             End Get
         End Property
 
         Protected Overrides Sub Render(ByVal writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Type, "radio")
             writer.AddAttribute(HtmlTextWriterAttribute.Name, GroupName)
-            writer.AddAttribute(HtmlTextWriterAttribute.Value, UniqueID)
+            writer.AddAttribute(HtmlTextWriterAttribute.Value, Value)
             If Checked Then writer.AddAttribute(HtmlTextWriterAttribute.Checked, "checked")
             writer.RenderBeginTag(HtmlTextWriterTag.Input)
             writer.RenderEndTag()

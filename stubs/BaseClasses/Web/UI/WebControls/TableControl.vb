@@ -255,7 +255,8 @@ Namespace Web.UI.WebControls
                 Case "Delete"
                     Dim row As RecordControl = TryCast(GetSelectedRecordComponent(), RecordControl)
                     If row Is Nothing Then Return True
-                    If row.RecordKey IsNot Nothing Then DirectCast(row.GetRecordData(True), PrimaryKeyRecord).Delete()
+                    Dim record As PrimaryKeyRecord = If(row.RecordKey Is Nothing, Nothing, TryCast(row.GetRecordData(True), PrimaryKeyRecord))
+                    If record IsNot Nothing Then record.Delete()
                     If HasEditors() Then
                         Dim states As List(Of RowState) = RowStates()
                         states.RemoveAt(Utils.MiscUtils.GetChildRecordComponents(Me).ToList().IndexOf(row))
@@ -264,7 +265,7 @@ Namespace Web.UI.WebControls
                     End If
                 Case "Save"
                     If Not Valid() Then Return True
-                    DirectCast(Page, BasePage).SaveInTransaction(AddressOf SaveData)
+                    If Not DirectCast(Page, BasePage).SaveInTransaction(AddressOf SaveData) Then Return True
                 Case "Export"
                     Dim table As BaseTable = GetTable()
                     Dim response As HttpResponse = Page.Response
