@@ -80,25 +80,25 @@ Public Class LargeListSelector
 
 		Protected ReadOnly Property TableName() As String
 			Get
-				Return CType(Me.Request.Params("Table"), String)
+				Return Me.Request.Params("Table")
 			End Get
 		End Property
 		
 		Protected ReadOnly Property FieldName() As String
 			Get
-				Return CType(Me.Request.Params("Field"), String)
+				Return Me.Request.Params("Field")
 			End Get
 		End Property
 		
 		Protected ReadOnly Property DisplayFieldName() As String
 			Get
-				Return CType(Me.Request.Params("DisplayField"), String)
+				Return Me.Request.Params("DisplayField")
 			End Get
 		End Property
 		
 		Protected ReadOnly Property TargetName() As String
 			Get
-				Return CType(Me.Request.Params("Target"), String)
+				Return Me.Request.Params("Target")
 			End Get
 		End Property
 		
