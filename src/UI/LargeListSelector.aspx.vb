@@ -116,11 +116,7 @@ Public Class LargeListSelector
         End Function
 		
 		Protected Function GetSearchFields() As String
-			Dim searchFields As String
-
-			searchFields = Me.DisplayFieldName			
-
-			Return searchFields
+			Return Me.DisplayFieldName
 		End Function
 		
 		Public Sub SelectRecord(r As BaseClasses.IRecord)
