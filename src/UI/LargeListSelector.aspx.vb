@@ -109,7 +109,7 @@ Public Class LargeListSelector
 			Try
 				Return BaseClasses.Data.BaseTable.CreateInstance(t)
 			Catch
-				t = Global.System.String.Format("{0}.{1}Access,{2}", "MyApp9", t.Replace(" ", "_"), "MyApp9")
+				t = String.Format("{0}.{1}Access,{2}", "MyApp9", t.Replace(" ", "_"), "MyApp9")
 				Return BaseClasses.Data.BaseTable.CreateInstance(t)
 			End Try
 			
