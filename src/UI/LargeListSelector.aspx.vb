@@ -36,12 +36,12 @@ Public Class LargeListSelector
 		End Sub
 		
 		Public Sub AddSpecialEventHookUps()
-			AddHandler Me.Init, AddressOf MyBaseEventHookups_Safe
+			AddHandler Me.Init, AddressOf Page_Init_RegisterSearchControls
 			AddHandler Me.Init, AddressOf Page_Init_ValidateUrlParams
 			AddHandler Me.Load, AddressOf Page_Load_RegisterAutoCloseScript
 		End Sub
         
-        Protected Overridable Sub MyBaseEventHookups_Safe(sender As Object, e As System.EventArgs)
+        Protected Overridable Sub Page_Init_RegisterSearchControls(sender As Object, e As System.EventArgs)
             
 				BaseClasses.ApplicationEventArgs.RegisterEventConsumer(
 					DirectCast(Me.ItemsTable,BaseClasses.IEventConsumer), 
@@ -104,13 +104,13 @@ Public Class LargeListSelector
 		
         Protected Overloads Function GetTable() As BaseClasses.Data.BaseTable
 		
-			Dim t As String = Me.TableName
+			Dim typeName As String = Me.TableName
 
 			Try
-				Return BaseClasses.Data.BaseTable.CreateInstance(t)
+				Return BaseClasses.Data.BaseTable.CreateInstance(typeName)
 			Catch
-				t = String.Format("{0}.{1}Access,{2}", "MyApp9", t.Replace(" ", "_"), "MyApp9")
-				Return BaseClasses.Data.BaseTable.CreateInstance(t)
+				typeName = String.Format("{0}.{1}Access,{2}", "MyApp9", typeName.Replace(" ", "_"), "MyApp9")
+				Return BaseClasses.Data.BaseTable.CreateInstance(typeName)
 			End Try
 			
         End Function
@@ -120,9 +120,9 @@ Public Class LargeListSelector
 		End Function
 		
 		Public Sub SelectRecord(r As BaseClasses.IRecord)
-			Dim ta As TableDefinition = r.TableAccess.TableDefinition
-			Dim bcFieldName As BaseColumn = ta.ColumnList.GetByAnyName(Me.FieldName)
-			Dim bcDisplayFieldName As BaseColumn = ta.ColumnList.GetByAnyName(Me.DisplayFieldName)
+			Dim definition As TableDefinition = r.TableAccess.TableDefinition
+			Dim bcFieldName As BaseColumn = definition.ColumnList.GetByAnyName(Me.FieldName)
+			Dim bcDisplayFieldName As BaseColumn = definition.ColumnList.GetByAnyName(Me.DisplayFieldName)
 
 			Dim value As String = r.GetString(bcFieldName)
 			Dim text As String = bcDisplayFieldName.ToDisplayString(r.GetValue(bcDisplayFieldName))
