@@ -233,8 +233,7 @@ Public Class MaterialSafetyDataSheetTableControl
         End If
         ' readWrite is passed through, and the record comes from the row's own GetRecord, not the
         ' base version.
-        Dim rec As MSDS.Business.MaterialSafetyDataSheetRecord = recCtl.GetRecord(readWrite)
-        Return rec
+        Return recCtl.GetRecord(readWrite)
     End Function
     
     Public Function GetSelectedRecordControl() As MaterialSafetyDataSheetTableControlRecordControl
