@@ -568,7 +568,7 @@ Namespace UI.Controls.EditMaterialSafetyDataSheetIngredientPage
     ''' reach this method and gets no typed record. CType throws InvalidCastException if the record
     ''' data is of another record type; Nothing comes back as Nothing.
     ''' </summary>
-    Public Shadows Function GetRecord(readWrite as Boolean) As MaterialSafetyDataSheetIngredientRecord
+    Public Shadows Function GetRecord(readWrite As Boolean) As MaterialSafetyDataSheetIngredientRecord
       ' readWrite is passed on unchanged.
       Return CType(GetRecordData(readWrite),MaterialSafetyDataSheetIngredientRecord)
     End Function

@@ -1,4 +1,4 @@
-#region "Imports statements"
+#Region "Imports statements"
 
 Option Strict On
 Imports Microsoft.VisualBasic

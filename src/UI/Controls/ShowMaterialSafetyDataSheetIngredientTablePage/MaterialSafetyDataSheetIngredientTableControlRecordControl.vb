@@ -144,7 +144,7 @@ Public Class MaterialSafetyDataSheetIngredientTableControlRecordControl
         ' Nothing is passed through when the base control holds no record, so callers must check
         ' for it.
         If record Is Nothing Then
-            return Nothing
+            Return Nothing
         End If
         ' Throws InvalidCastException if the bound record is not a
         ' MaterialSafetyDataSheetIngredientRecord.

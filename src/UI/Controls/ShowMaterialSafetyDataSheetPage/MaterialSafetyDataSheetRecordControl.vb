@@ -27,7 +27,7 @@ Namespace UI.Controls.ShowMaterialSafetyDataSheetPage
     ''' PersistChildren(true) makes the designer keep child controls as nested elements.
     ''' </summary>
     <System.Web.UI.ToolboxData("<{0}:MaterialSafetyDataSheetRecordControl runat=server></{0}:MaterialSafetyDataSheetRecordControl>"), _
-     System.Web.UI.PersistChildren(true), _
+     System.Web.UI.PersistChildren(True), _
      System.ComponentModel.Designer("System.Web.UI.Design.ReadWriteControlDesigner, System.Design")> _
     Public Class MaterialSafetyDataSheetRecordControl
         Inherits BaseApplicationRecordControl
