@@ -180,7 +180,7 @@ Public Class MaterialSafetyDataSheetIngredientTableControl
   ''' <summary>
   ''' Shadows Page with the BasePage type. CType throws when the hosting page is not a BasePage.
   ''' </summary>
-  Public ReadOnly Property Page() As BaseClasses.Web.UI.BasePage
+  Public Shadows ReadOnly Property Page() As BaseClasses.Web.UI.BasePage
     Get
       Return CType(MyBase.Page, BaseClasses.Web.UI.BasePage)
   End Get

@@ -134,7 +134,7 @@ Public Class MaterialSafetyDataSheetIngredientTableControlRecordControl
   ''' Shadows Page with the BasePage type. CType throws if the hosting page does not derive from
   ''' BasePage.
   ''' </summary>
-  Public ReadOnly Property Page() As BaseClasses.Web.UI.BasePage
+  Public Shadows ReadOnly Property Page() As BaseClasses.Web.UI.BasePage
     Get
       Return CType(MyBase.Page, BaseClasses.Web.UI.BasePage)
     End Get
