@@ -249,11 +249,11 @@ Namespace UI.Controls.AddMaterialSafetyDataSheetPage
         ''' bound. readWrite is passed to GetRecordData unchanged.
         ''' </summary>
         Public Overloads Function GetRecord(ByVal readWrite As Boolean) As MSDS.Business.MaterialSafetyDataSheetIngredientRecord
-            Dim t As BaseClasses.IRecord = Me.GetRecordData(readWrite)
-            If t Is Nothing Then
+            Dim record As BaseClasses.IRecord = Me.GetRecordData(readWrite)
+            If record Is Nothing Then
                 Return Nothing
             Else
-                Return CType(t, MSDS.Business.MaterialSafetyDataSheetIngredientRecord)
+                Return CType(record, MSDS.Business.MaterialSafetyDataSheetIngredientRecord)
             End If
         End Function
 

@@ -385,12 +385,12 @@ Public Class MaterialSafetyDataSheetIngredientTableControl
         ''' base-typed reference still reaches the base version and its untyped result.
         ''' </summary>
         Public Shadows Function GetSelectedRecord(ByVal readWrite As Boolean) As MaterialSafetyDataSheetIngredientRecord
-            Dim container As MaterialSafetyDataSheetIngredientTableControlRecordControl = Me.GetSelectedRecordControl()
+            Dim recControl As MaterialSafetyDataSheetIngredientTableControlRecordControl = Me.GetSelectedRecordControl()
             ' With no selected row this returns Nothing instead of throwing, so callers must test
             ' the result before reading any field of the record.
-            If container Is Nothing Then Return Nothing
+            If recControl Is Nothing Then Return Nothing
             ' The readWrite flag is passed through unchanged to the row's GetRecord.
-            Return container.GetRecord(readWrite)
+            Return recControl.GetRecord(readWrite)
         End Function
 
         ''' <summary>
