@@ -66,9 +66,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
         Me.ApplicationName = "App_Code"
     
         Me.DataAdapter = New MSDS.Data.MaterialSafetyDataSheetIngredientSqlTable()
-        ' The cast throws InvalidCastException if the adapter does not derive from
-        ' MicrosoftDynamicSQLAdapter.
-        CType(Me.DataAdapter, SqlProvider.MicrosoftDynamicSQLAdapter).ConnectionName = Me.ConnectionName
+        Me.DataAdapter.ConnectionName = Me.ConnectionName
         ' Copied last so the definition carries the metadata of the adapter just configured.
         Me.TableDefinition.AdapterMetaData = Me.DataAdapter.AdapterMetaData
     
@@ -96,7 +94,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
         Get
             ' The shared name accessors read from the singleton Instance rather than Me, so they
             ' work without an instance but create Instance on first use.
-            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(0).UniqueName
         End Get
     End Property
 
@@ -113,7 +111,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property IngredientCASNoName() As String
         Get
-            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(1).UniqueName
         End Get
     End Property
 
@@ -130,7 +128,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property IngredientNameName() As String
         Get
-            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(2).UniqueName
         End Get
     End Property
 
@@ -147,7 +145,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property IngredientPercentName() As String
         Get
-            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(3).UniqueName
         End Get
     End Property
 
@@ -164,7 +162,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property OSHAPELName() As String
         Get
-            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(4).UniqueName
         End Get
     End Property
 
@@ -181,7 +179,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property ACGIHTLVName() As String
         Get
-            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(5).UniqueName
         End Get
     End Property
 
@@ -198,7 +196,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property IngredientDimName() As String
         Get
-            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
+            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(6).UniqueName
         End Get
     End Property
 
@@ -218,7 +216,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property Sara313Name() As String
         Get
-            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(7), BaseColumn).UniqueName
+            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(7).UniqueName
         End Get
     End Property
 
@@ -235,7 +233,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property ExposureLimitsName() As String
         Get
-            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(8), BaseColumn).UniqueName
+            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(8).UniqueName
         End Get
     End Property
 
@@ -252,7 +250,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property OzoneDepletingChemicalName() As String
         Get
-            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(9), BaseColumn).UniqueName
+            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(9).UniqueName
         End Get
     End Property
 

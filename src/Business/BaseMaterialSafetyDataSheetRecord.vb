@@ -75,7 +75,7 @@ Return MyBase.GetValue(TableUtils.ProductNumberColumn).ToString()
 	''' check here.
 	''' </summary>
 	Public Sub SetProductNumberFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ProductNumberColumn)
 	End Sub
 
@@ -93,7 +93,7 @@ Return MyBase.GetValue(TableUtils.ProductNameColumn).ToString()
 	End Sub
 
 	Public Sub SetProductNameFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ProductNameColumn)
 	End Sub
 
@@ -130,17 +130,17 @@ Return MyBase.GetValue(TableUtils.CategoryIDColumn).ToInt32()
 	''' version.
 	''' </summary>
 	Public Sub SetCategoryIDFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Double))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.CategoryIDColumn)
 	End Sub
 
 	Public Sub SetCategoryIDFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Decimal))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.CategoryIDColumn)
 	End Sub
 
 	Public Sub SetCategoryIDFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Long))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.CategoryIDColumn)
 	End Sub
 
@@ -169,7 +169,7 @@ Return MyBase.GetValue(TableUtils.DateofMSDSColumn).ToDateTime()
 	End Sub
 
 	Public Sub SetDateofMSDSFieldValue(ByVal val As System.DateTime)
-		Dim c As ColumnValue = New ColumnValue(CType(val, System.DateTime))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.DateofMSDSColumn)
 	End Sub
 
@@ -191,7 +191,7 @@ Return MyBase.GetValue(TableUtils.TechnicalReviewDateColumn).ToDateTime()
 	End Sub
 
 	Public Sub SetTechnicalReviewDateFieldValue(ByVal val As System.DateTime)
-		Dim c As ColumnValue = New ColumnValue(CType(val, System.DateTime))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.TechnicalReviewDateColumn)
 	End Sub
 
@@ -209,7 +209,7 @@ Return MyBase.GetValue(TableUtils.SubmitterColumn).ToString()
 	End Sub
 
 	Public Sub SetSubmitterFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.SubmitterColumn)
 	End Sub
 
@@ -227,7 +227,7 @@ Return MyBase.GetValue(TableUtils.TradeChemicalSynonymsColumn).ToString()
 	End Sub
 
 	Public Sub SetTradeChemicalSynonymsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.TradeChemicalSynonymsColumn)
 	End Sub
 
@@ -245,7 +245,7 @@ Return MyBase.GetValue(TableUtils.FormulaColumn).ToString()
 	End Sub
 
 	Public Sub SetFormulaFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.FormulaColumn)
 	End Sub
 
@@ -263,7 +263,7 @@ Return MyBase.GetValue(TableUtils.RTECSColumn).ToString()
 	End Sub
 
 	Public Sub SetRTECSFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.RTECSColumn)
 	End Sub
 
@@ -281,7 +281,7 @@ Return MyBase.GetValue(TableUtils.CASNumberColumn).ToString()
 	End Sub
 
 	Public Sub SetCASNumberFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.CASNumberColumn)
 	End Sub
 
@@ -308,17 +308,17 @@ Return MyBase.GetValue(TableUtils.HealthColumn).ToInt16()
 	End Sub
 
 	Public Sub SetHealthFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Double))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.HealthColumn)
 	End Sub
 
 	Public Sub SetHealthFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Decimal))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.HealthColumn)
 	End Sub
 
 	Public Sub SetHealthFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Long))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.HealthColumn)
 	End Sub
 
@@ -340,17 +340,17 @@ Return MyBase.GetValue(TableUtils.FlammabilityColumn).ToInt16()
 	End Sub
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Double))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.FlammabilityColumn)
 	End Sub
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Decimal))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.FlammabilityColumn)
 	End Sub
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Long))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.FlammabilityColumn)
 	End Sub
 
@@ -372,17 +372,17 @@ Return MyBase.GetValue(TableUtils.ReactivityColumn).ToInt16()
 	End Sub
 
 	Public Sub SetReactivityFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Double))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ReactivityColumn)
 	End Sub
 
 	Public Sub SetReactivityFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Decimal))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ReactivityColumn)
 	End Sub
 
 	Public Sub SetReactivityFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Long))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ReactivityColumn)
 	End Sub
 
@@ -400,7 +400,7 @@ Return MyBase.GetValue(TableUtils.ManufacturerNameColumn).ToString()
 	End Sub
 
 	Public Sub SetManufacturerNameFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ManufacturerNameColumn)
 	End Sub
 
@@ -418,7 +418,7 @@ Return MyBase.GetValue(TableUtils.ManufacturerAddressColumn).ToString()
 	End Sub
 
 	Public Sub SetManufacturerAddressFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ManufacturerAddressColumn)
 	End Sub
 
@@ -436,7 +436,7 @@ Return MyBase.GetValue(TableUtils.ManufacturerCountryColumn).ToString()
 	End Sub
 
 	Public Sub SetManufacturerCountryFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ManufacturerCountryColumn)
 	End Sub
 
@@ -454,7 +454,7 @@ Return MyBase.GetValue(TableUtils.GeneralInfoTelephoneColumn).ToString()
 	End Sub
 
 	Public Sub SetGeneralInfoTelephoneFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.GeneralInfoTelephoneColumn)
 	End Sub
 
@@ -472,7 +472,7 @@ Return MyBase.GetValue(TableUtils.EmergencyTelephoneColumn).ToString()
 	End Sub
 
 	Public Sub SetEmergencyTelephoneFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.EmergencyTelephoneColumn)
 	End Sub
 
@@ -490,7 +490,7 @@ Return MyBase.GetValue(TableUtils.CAGEColumn).ToString()
 	End Sub
 
 	Public Sub SetCAGEFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.CAGEColumn)
 	End Sub
 
@@ -508,7 +508,7 @@ Return MyBase.GetValue(TableUtils.PreparerNameColumn).ToString()
 	End Sub
 
 	Public Sub SetPreparerNameFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.PreparerNameColumn)
 	End Sub
 
@@ -526,7 +526,7 @@ Return MyBase.GetValue(TableUtils.PreparerAddressColumn).ToString()
 	End Sub
 
 	Public Sub SetPreparerAddressFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.PreparerAddressColumn)
 	End Sub
 
@@ -544,7 +544,7 @@ Return MyBase.GetValue(TableUtils.PreparerTelephoneColumn).ToString()
 	End Sub
 
 	Public Sub SetPreparerTelephoneFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.PreparerTelephoneColumn)
 	End Sub
 
@@ -562,7 +562,7 @@ Return MyBase.GetValue(TableUtils.ContractorNameColumn).ToString()
 	End Sub
 
 	Public Sub SetContractorNameFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ContractorNameColumn)
 	End Sub
 
@@ -580,7 +580,7 @@ Return MyBase.GetValue(TableUtils.ContractorAddressColumn).ToString()
 	End Sub
 
 	Public Sub SetContractorAddressFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ContractorAddressColumn)
 	End Sub
 
@@ -598,7 +598,7 @@ Return MyBase.GetValue(TableUtils.ContractorTelephoneColumn).ToString()
 	End Sub
 
 	Public Sub SetContractorTelephoneFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ContractorTelephoneColumn)
 	End Sub
 
@@ -616,7 +616,7 @@ Return MyBase.GetValue(TableUtils.CompositonInfoOnIngredientsColumn).ToString()
 	End Sub
 
 	Public Sub SetCompositonInfoOnIngredientsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.CompositonInfoOnIngredientsColumn)
 	End Sub
 
@@ -634,7 +634,7 @@ Return MyBase.GetValue(TableUtils.HazardsIdentificationColumn).ToString()
 	End Sub
 
 	Public Sub SetHazardsIdentificationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.HazardsIdentificationColumn)
 	End Sub
 
@@ -652,7 +652,7 @@ Return MyBase.GetValue(TableUtils.FirstAidMeasuresColumn).ToString()
 	End Sub
 
 	Public Sub SetFirstAidMeasuresFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.FirstAidMeasuresColumn)
 	End Sub
 
@@ -670,7 +670,7 @@ Return MyBase.GetValue(TableUtils.FireFightingMeasureColumn).ToString()
 	End Sub
 
 	Public Sub SetFireFightingMeasureFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.FireFightingMeasureColumn)
 	End Sub
 
@@ -688,7 +688,7 @@ Return MyBase.GetValue(TableUtils.FireFightingProcedureColumn).ToString()
 	End Sub
 
 	Public Sub SetFireFightingProcedureFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.FireFightingProcedureColumn)
 	End Sub
 
@@ -706,7 +706,7 @@ Return MyBase.GetValue(TableUtils.FireExtinguisherTypeColumn).ToString()
 	End Sub
 
 	Public Sub SetFireExtinguisherTypeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.FireExtinguisherTypeColumn)
 	End Sub
 
@@ -724,7 +724,7 @@ Return MyBase.GetValue(TableUtils.FireExplosionHazardsColumn).ToString()
 	End Sub
 
 	Public Sub SetFireExplosionHazardsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.FireExplosionHazardsColumn)
 	End Sub
 
@@ -742,7 +742,7 @@ Return MyBase.GetValue(TableUtils.AccidentalReleaseMeasureColumn).ToString()
 	End Sub
 
 	Public Sub SetAccidentalReleaseMeasureFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.AccidentalReleaseMeasureColumn)
 	End Sub
 
@@ -760,7 +760,7 @@ Return MyBase.GetValue(TableUtils.HandlingandStorageColumn).ToString()
 	End Sub
 
 	Public Sub SetHandlingandStorageFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.HandlingandStorageColumn)
 	End Sub
 
@@ -778,7 +778,7 @@ Return MyBase.GetValue(TableUtils.ExposureControlsProtectionColumn).ToString()
 	End Sub
 
 	Public Sub SetExposureControlsProtectionFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ExposureControlsProtectionColumn)
 	End Sub
 
@@ -796,7 +796,7 @@ Return MyBase.GetValue(TableUtils.RespiratoryProtectionColumn).ToString()
 	End Sub
 
 	Public Sub SetRespiratoryProtectionFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.RespiratoryProtectionColumn)
 	End Sub
 
@@ -814,7 +814,7 @@ Return MyBase.GetValue(TableUtils.VentilationColumn).ToString()
 	End Sub
 
 	Public Sub SetVentilationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.VentilationColumn)
 	End Sub
 
@@ -840,7 +840,7 @@ Return MyBase.GetValue(TableUtils.VentilationMechanicalColumn).ToBoolean()
 	End Sub
 
 	Public Sub SetVentilationMechanicalFieldValue(ByVal val As Boolean)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Boolean))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.VentilationMechanicalColumn)
 	End Sub
 
@@ -862,7 +862,7 @@ Return MyBase.GetValue(TableUtils.VentilationLocalExhaustColumn).ToBoolean()
 	End Sub
 
 	Public Sub SetVentilationLocalExhaustFieldValue(ByVal val As Boolean)
-		Dim c As ColumnValue = New ColumnValue(CType(val, Boolean))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.VentilationLocalExhaustColumn)
 	End Sub
 
@@ -880,7 +880,7 @@ Return MyBase.GetValue(TableUtils.HandProtectionColumn).ToString()
 	End Sub
 
 	Public Sub SetHandProtectionFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.HandProtectionColumn)
 	End Sub
 
@@ -898,7 +898,7 @@ Return MyBase.GetValue(TableUtils.EyeProtectionColumn).ToString()
 	End Sub
 
 	Public Sub SetEyeProtectionFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.EyeProtectionColumn)
 	End Sub
 
@@ -916,7 +916,7 @@ Return MyBase.GetValue(TableUtils.OtherProtectiveEquipmentColumn).ToString()
 	End Sub
 
 	Public Sub SetOtherProtectiveEquipmentFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.OtherProtectiveEquipmentColumn)
 	End Sub
 
@@ -934,7 +934,7 @@ Return MyBase.GetValue(TableUtils.PhysicalChemicalPropertiesColumn).ToString()
 	End Sub
 
 	Public Sub SetPhysicalChemicalPropertiesFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.PhysicalChemicalPropertiesColumn)
 	End Sub
 
@@ -952,7 +952,7 @@ Return MyBase.GetValue(TableUtils.MeltingPointColumn).ToString()
 	End Sub
 
 	Public Sub SetMeltingPointFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.MeltingPointColumn)
 	End Sub
 
@@ -970,7 +970,7 @@ Return MyBase.GetValue(TableUtils.BoilingPointColumn).ToString()
 	End Sub
 
 	Public Sub SetBoilingPointFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.BoilingPointColumn)
 	End Sub
 
@@ -988,7 +988,7 @@ Return MyBase.GetValue(TableUtils.VaporPressureColumn).ToString()
 	End Sub
 
 	Public Sub SetVaporPressureFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.VaporPressureColumn)
 	End Sub
 
@@ -1006,7 +1006,7 @@ Return MyBase.GetValue(TableUtils.VaporDensityColumn).ToString()
 	End Sub
 
 	Public Sub SetVaporDensityFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.VaporDensityColumn)
 	End Sub
 
@@ -1024,7 +1024,7 @@ Return MyBase.GetValue(TableUtils.SolubilityInWaterColumn).ToString()
 	End Sub
 
 	Public Sub SetSolubilityInWaterFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.SolubilityInWaterColumn)
 	End Sub
 
@@ -1042,7 +1042,7 @@ Return MyBase.GetValue(TableUtils.AppearanceAndOdorColumn).ToString()
 	End Sub
 
 	Public Sub SetAppearanceAndOdorFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.AppearanceAndOdorColumn)
 	End Sub
 
@@ -1060,7 +1060,7 @@ Return MyBase.GetValue(TableUtils.FlashPointColumn).ToString()
 	End Sub
 
 	Public Sub SetFlashPointFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.FlashPointColumn)
 	End Sub
 
@@ -1078,7 +1078,7 @@ Return MyBase.GetValue(TableUtils.SpecificGravityColumn).ToString()
 	End Sub
 
 	Public Sub SetSpecificGravityFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.SpecificGravityColumn)
 	End Sub
 
@@ -1096,7 +1096,7 @@ Return MyBase.GetValue(TableUtils.PercentVolatileByVolumeColumn).ToString()
 	End Sub
 
 	Public Sub SetPercentVolatileByVolumeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.PercentVolatileByVolumeColumn)
 	End Sub
 
@@ -1114,7 +1114,7 @@ Return MyBase.GetValue(TableUtils.EvaporationRateColumn).ToString()
 	End Sub
 
 	Public Sub SetEvaporationRateFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.EvaporationRateColumn)
 	End Sub
 
@@ -1132,7 +1132,7 @@ Return MyBase.GetValue(TableUtils.EvaporationStandardColumn).ToString()
 	End Sub
 
 	Public Sub SetEvaporationStandardFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.EvaporationStandardColumn)
 	End Sub
 
@@ -1150,7 +1150,7 @@ Return MyBase.GetValue(TableUtils.AutoIgnitionTemperatureColumn).ToString()
 	End Sub
 
 	Public Sub SetAutoIgnitionTemperatureFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.AutoIgnitionTemperatureColumn)
 	End Sub
 
@@ -1168,7 +1168,7 @@ Return MyBase.GetValue(TableUtils.LowerFlammLimitIinAirColumn).ToString()
 	End Sub
 
 	Public Sub SetLowerFlammLimitIinAirFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.LowerFlammLimitIinAirColumn)
 	End Sub
 
@@ -1186,7 +1186,7 @@ Return MyBase.GetValue(TableUtils.UpperFlammLimitIinAirColumn).ToString()
 	End Sub
 
 	Public Sub SetUpperFlammLimitIinAirFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.UpperFlammLimitIinAirColumn)
 	End Sub
 
@@ -1204,7 +1204,7 @@ Return MyBase.GetValue(TableUtils.StabilityReactivityDataColumn).ToString()
 	End Sub
 
 	Public Sub SetStabilityReactivityDataFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.StabilityReactivityDataColumn)
 	End Sub
 
@@ -1222,7 +1222,7 @@ Return MyBase.GetValue(TableUtils.StabilityColumn).ToString()
 	End Sub
 
 	Public Sub SetStabilityFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.StabilityColumn)
 	End Sub
 
@@ -1240,7 +1240,7 @@ Return MyBase.GetValue(TableUtils.MaterialsToAvoidColumn).ToString()
 	End Sub
 
 	Public Sub SetMaterialsToAvoidFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.MaterialsToAvoidColumn)
 	End Sub
 
@@ -1258,7 +1258,7 @@ Return MyBase.GetValue(TableUtils.HazardousDecompositionProductsColumn).ToString
 	End Sub
 
 	Public Sub SetHazardousDecompositionProductsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.HazardousDecompositionProductsColumn)
 	End Sub
 
@@ -1276,7 +1276,7 @@ Return MyBase.GetValue(TableUtils.HazardousPolymerizationColumn).ToString()
 	End Sub
 
 	Public Sub SetHazardousPolymerizationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.HazardousPolymerizationColumn)
 	End Sub
 
@@ -1294,7 +1294,7 @@ Return MyBase.GetValue(TableUtils.ToxicologicalInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetToxicologicalInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ToxicologicalInformationColumn)
 	End Sub
 
@@ -1312,7 +1312,7 @@ Return MyBase.GetValue(TableUtils.ConditionToAvoidColumn).ToString()
 	End Sub
 
 	Public Sub SetConditionToAvoidFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.ConditionToAvoidColumn)
 	End Sub
 
@@ -1330,7 +1330,7 @@ Return MyBase.GetValue(TableUtils.EcologicalInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetEcologicalInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.EcologicalInformationColumn)
 	End Sub
 
@@ -1348,7 +1348,7 @@ Return MyBase.GetValue(TableUtils.DisposalConsiderationsColumn).ToString()
 	End Sub
 
 	Public Sub SetDisposalConsiderationsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.DisposalConsiderationsColumn)
 	End Sub
 
@@ -1366,7 +1366,7 @@ Return MyBase.GetValue(TableUtils.TransportInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetTransportInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.TransportInformationColumn)
 	End Sub
 
@@ -1384,7 +1384,7 @@ Return MyBase.GetValue(TableUtils.RegulatoryInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetRegulatoryInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.RegulatoryInformationColumn)
 	End Sub
 
@@ -1402,7 +1402,7 @@ Return MyBase.GetValue(TableUtils.OtherInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetOtherInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.OtherInformationColumn)
 	End Sub
 
@@ -1420,7 +1420,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetHAZCOMLabelInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(CType(val, String))
+		Dim c As ColumnValue = New ColumnValue(val)
 		MyBase.setValue(c, TableUtils.HAZCOMLabelInformationColumn)
 	End Sub
 
@@ -1439,7 +1439,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ProductNumberColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ProductNumberColumn)
 		End Set
 	End Property
@@ -1449,7 +1449,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ProductNameColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ProductNameColumn)
 		End Set
 	End Property
@@ -1463,7 +1463,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.CategoryIDColumn).ToInt32()
 		End Get
 		Set(ByVal Value As Integer)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, Integer))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.CategoryIDColumn)
 		End Set
 	End Property
@@ -1477,7 +1477,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.DateofMSDSColumn).ToDateTime()
 		End Get
 		Set(ByVal Value As System.DateTime)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, System.DateTime))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.DateofMSDSColumn)
 		End Set
 	End Property
@@ -1487,7 +1487,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.TechnicalReviewDateColumn).ToDateTime()
 		End Get
 		Set(ByVal Value As System.DateTime)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, System.DateTime))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.TechnicalReviewDateColumn)
 		End Set
 	End Property
@@ -1497,7 +1497,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.SubmitterColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.SubmitterColumn)
 		End Set
 	End Property
@@ -1507,7 +1507,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.TradeChemicalSynonymsColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.TradeChemicalSynonymsColumn)
 		End Set
 	End Property
@@ -1517,7 +1517,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FormulaColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.FormulaColumn)
 		End Set
 	End Property
@@ -1527,7 +1527,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.RTECSColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.RTECSColumn)
 		End Set
 	End Property
@@ -1537,7 +1537,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.CASNumberColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.CASNumberColumn)
 		End Set
 	End Property
@@ -1551,7 +1551,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HealthColumn).ToInt16()
 		End Get
 		Set(ByVal Value As Short)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, Short))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.HealthColumn)
 		End Set
 	End Property
@@ -1561,7 +1561,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FlammabilityColumn).ToInt16()
 		End Get
 		Set(ByVal Value As Short)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, Short))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.FlammabilityColumn)
 		End Set
 	End Property
@@ -1571,7 +1571,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ReactivityColumn).ToInt16()
 		End Get
 		Set(ByVal Value As Short)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, Short))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ReactivityColumn)
 		End Set
 	End Property
@@ -1581,7 +1581,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ManufacturerNameColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ManufacturerNameColumn)
 		End Set
 	End Property
@@ -1591,7 +1591,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ManufacturerAddressColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ManufacturerAddressColumn)
 		End Set
 	End Property
@@ -1601,7 +1601,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ManufacturerCountryColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ManufacturerCountryColumn)
 		End Set
 	End Property
@@ -1611,7 +1611,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.GeneralInfoTelephoneColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.GeneralInfoTelephoneColumn)
 		End Set
 	End Property
@@ -1621,7 +1621,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.EmergencyTelephoneColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.EmergencyTelephoneColumn)
 		End Set
 	End Property
@@ -1631,7 +1631,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.CAGEColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.CAGEColumn)
 		End Set
 	End Property
@@ -1641,7 +1641,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.PreparerNameColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.PreparerNameColumn)
 		End Set
 	End Property
@@ -1651,7 +1651,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.PreparerAddressColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.PreparerAddressColumn)
 		End Set
 	End Property
@@ -1661,7 +1661,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.PreparerTelephoneColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.PreparerTelephoneColumn)
 		End Set
 	End Property
@@ -1671,7 +1671,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ContractorNameColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ContractorNameColumn)
 		End Set
 	End Property
@@ -1681,7 +1681,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ContractorAddressColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ContractorAddressColumn)
 		End Set
 	End Property
@@ -1691,7 +1691,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ContractorTelephoneColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ContractorTelephoneColumn)
 		End Set
 	End Property
@@ -1701,7 +1701,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.CompositonInfoOnIngredientsColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.CompositonInfoOnIngredientsColumn)
 		End Set
 	End Property
@@ -1711,7 +1711,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HazardsIdentificationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.HazardsIdentificationColumn)
 		End Set
 	End Property
@@ -1721,7 +1721,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FirstAidMeasuresColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.FirstAidMeasuresColumn)
 		End Set
 	End Property
@@ -1731,7 +1731,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FireFightingMeasureColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.FireFightingMeasureColumn)
 		End Set
 	End Property
@@ -1741,7 +1741,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FireFightingProcedureColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.FireFightingProcedureColumn)
 		End Set
 	End Property
@@ -1751,7 +1751,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FireExtinguisherTypeColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.FireExtinguisherTypeColumn)
 		End Set
 	End Property
@@ -1761,7 +1761,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FireExplosionHazardsColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.FireExplosionHazardsColumn)
 		End Set
 	End Property
@@ -1771,7 +1771,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.AccidentalReleaseMeasureColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.AccidentalReleaseMeasureColumn)
 		End Set
 	End Property
@@ -1781,7 +1781,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HandlingandStorageColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.HandlingandStorageColumn)
 		End Set
 	End Property
@@ -1791,7 +1791,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ExposureControlsProtectionColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ExposureControlsProtectionColumn)
 		End Set
 	End Property
@@ -1801,7 +1801,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.RespiratoryProtectionColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.RespiratoryProtectionColumn)
 		End Set
 	End Property
@@ -1811,7 +1811,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.VentilationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.VentilationColumn)
 		End Set
 	End Property
@@ -1825,7 +1825,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.VentilationMechanicalColumn).ToBoolean()
 		End Get
 		Set(ByVal Value As Boolean)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, Boolean))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.VentilationMechanicalColumn)
 		End Set
 	End Property
@@ -1835,7 +1835,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.VentilationLocalExhaustColumn).ToBoolean()
 		End Get
 		Set(ByVal Value As Boolean)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, Boolean))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.VentilationLocalExhaustColumn)
 		End Set
 	End Property
@@ -1845,7 +1845,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HandProtectionColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.HandProtectionColumn)
 		End Set
 	End Property
@@ -1855,7 +1855,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.EyeProtectionColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.EyeProtectionColumn)
 		End Set
 	End Property
@@ -1865,7 +1865,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.OtherProtectiveEquipmentColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.OtherProtectiveEquipmentColumn)
 		End Set
 	End Property
@@ -1875,7 +1875,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.PhysicalChemicalPropertiesColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.PhysicalChemicalPropertiesColumn)
 		End Set
 	End Property
@@ -1885,7 +1885,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.MeltingPointColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.MeltingPointColumn)
 		End Set
 	End Property
@@ -1895,7 +1895,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.BoilingPointColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.BoilingPointColumn)
 		End Set
 	End Property
@@ -1905,7 +1905,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.VaporPressureColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.VaporPressureColumn)
 		End Set
 	End Property
@@ -1915,7 +1915,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.VaporDensityColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.VaporDensityColumn)
 		End Set
 	End Property
@@ -1925,7 +1925,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.SolubilityInWaterColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.SolubilityInWaterColumn)
 		End Set
 	End Property
@@ -1935,7 +1935,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.AppearanceAndOdorColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.AppearanceAndOdorColumn)
 		End Set
 	End Property
@@ -1945,7 +1945,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FlashPointColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.FlashPointColumn)
 		End Set
 	End Property
@@ -1955,7 +1955,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.SpecificGravityColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.SpecificGravityColumn)
 		End Set
 	End Property
@@ -1965,7 +1965,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.PercentVolatileByVolumeColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.PercentVolatileByVolumeColumn)
 		End Set
 	End Property
@@ -1975,7 +1975,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.EvaporationRateColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.EvaporationRateColumn)
 		End Set
 	End Property
@@ -1985,7 +1985,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.EvaporationStandardColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.EvaporationStandardColumn)
 		End Set
 	End Property
@@ -1995,7 +1995,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.AutoIgnitionTemperatureColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.AutoIgnitionTemperatureColumn)
 		End Set
 	End Property
@@ -2005,7 +2005,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.LowerFlammLimitIinAirColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.LowerFlammLimitIinAirColumn)
 		End Set
 	End Property
@@ -2015,7 +2015,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.UpperFlammLimitIinAirColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.UpperFlammLimitIinAirColumn)
 		End Set
 	End Property
@@ -2025,7 +2025,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.StabilityReactivityDataColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.StabilityReactivityDataColumn)
 		End Set
 	End Property
@@ -2035,7 +2035,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.StabilityColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.StabilityColumn)
 		End Set
 	End Property
@@ -2045,7 +2045,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.MaterialsToAvoidColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.MaterialsToAvoidColumn)
 		End Set
 	End Property
@@ -2055,7 +2055,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HazardousDecompositionProductsColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.HazardousDecompositionProductsColumn)
 		End Set
 	End Property
@@ -2065,7 +2065,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HazardousPolymerizationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.HazardousPolymerizationColumn)
 		End Set
 	End Property
@@ -2075,7 +2075,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ToxicologicalInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ToxicologicalInformationColumn)
 		End Set
 	End Property
@@ -2085,7 +2085,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ConditionToAvoidColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.ConditionToAvoidColumn)
 		End Set
 	End Property
@@ -2095,7 +2095,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.EcologicalInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.EcologicalInformationColumn)
 		End Set
 	End Property
@@ -2105,7 +2105,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.DisposalConsiderationsColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.DisposalConsiderationsColumn)
 		End Set
 	End Property
@@ -2115,7 +2115,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.TransportInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.TransportInformationColumn)
 		End Set
 	End Property
@@ -2125,7 +2125,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.RegulatoryInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.RegulatoryInformationColumn)
 		End Set
 	End Property
@@ -2135,7 +2135,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.OtherInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.OtherInformationColumn)
 		End Set
 	End Property
@@ -2145,7 +2145,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(CType(Value, String))
+			Dim c As ColumnValue = New ColumnValue(Value)
 			MyBase.SetValue(c, TableUtils.HAZCOMLabelInformationColumn)
 		End Set
 	End Property

@@ -85,10 +85,9 @@ Namespace Business
 		' Each table instance gets its own adapter, created only after the connection name is
 		' known.
 		Me.DataAdapter = new MSDS.Data.MaterialSafetyDataSheetSqlTable()
-		' The cast throws InvalidCastException unless the adapter class derives from
-		' MicrosoftDynamicSQLAdapter. The connection name must already have been read from the
+		' The connection name must already have been read from the
 		' definition, a few lines above.
-		CType(Me.DataAdapter, SqlProvider.MicrosoftDynamicSQLAdapter).ConnectionName = me.ConnectionName
+		Me.DataAdapter.ConnectionName = me.ConnectionName
 		' This is done last because the adapter's metadata exists only once the adapter has been
 		' created above.
 		me.TableDefinition.AdapterMetaData = me.DataAdapter.AdapterMetaData

@@ -50,7 +50,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Function
 
 	Public Function GetProductNumberFieldValue() As String
-		Return CType(GetValue(TableUtils.ProductNumberColumn).ToString(),String)
+		Return GetValue(TableUtils.ProductNumberColumn).ToString()
 	End Function
 
 	Public Sub SetProductNumberFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -67,7 +67,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Function
 
 	Public Function GetIngredientCASNoFieldValue() As String
-		Return CType(GetValue(TableUtils.IngredientCASNoColumn).ToString(),String)
+		Return GetValue(TableUtils.IngredientCASNoColumn).ToString()
 	End Function
 
 	Public Sub SetIngredientCASNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -84,7 +84,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Function
 
 	Public Function GetIngredientNameFieldValue() As String
-		Return CType(GetValue(TableUtils.IngredientNameColumn).ToString(),String)
+		Return GetValue(TableUtils.IngredientNameColumn).ToString()
 	End Function
 
 	Public Sub SetIngredientNameFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -105,7 +105,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	''' checking on it.
 	''' </summary>
 	Public Function GetIngredientPercentFieldValue() As String
-		Return CType(GetValue(TableUtils.IngredientPercentColumn).ToString(),String)
+		Return GetValue(TableUtils.IngredientPercentColumn).ToString()
 	End Function
 
 	Public Sub SetIngredientPercentFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -122,7 +122,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Function
 
 	Public Function GetOSHAPELFieldValue() As String
-		Return CType(GetValue(TableUtils.OSHAPELColumn).ToString(),String)
+		Return GetValue(TableUtils.OSHAPELColumn).ToString()
 	End Function
 
 	Public Sub SetOSHAPELFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -139,7 +139,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Function
 
 	Public Function GetACGIHTLVFieldValue() As String
-		Return CType(GetValue(TableUtils.ACGIHTLVColumn).ToString(),String)
+		Return GetValue(TableUtils.ACGIHTLVColumn).ToString()
 	End Function
 
 	Public Sub SetACGIHTLVFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -156,7 +156,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Function
 
 	Public Function GetIngredientDimFieldValue() As String
-		Return CType(GetValue(TableUtils.IngredientDimColumn).ToString(),String)
+		Return GetValue(TableUtils.IngredientDimColumn).ToString()
 	End Function
 
 	Public Sub SetIngredientDimFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -177,7 +177,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	''' ToString.
 	''' </summary>
 	Public Function GetSara313FieldValue() As Boolean
-		Return CType(GetValue(TableUtils.Sara313Column).ToBoolean(),Boolean)
+		Return GetValue(TableUtils.Sara313Column).ToBoolean()
 	End Function
 
 	Public Sub SetSara313FieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -205,7 +205,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Function
 
 	Public Function GetExposureLimitsFieldValue() As String
-		Return CType(GetValue(TableUtils.ExposureLimitsColumn).ToString(),String)
+		Return GetValue(TableUtils.ExposureLimitsColumn).ToString()
 	End Function
 
 	Public Sub SetExposureLimitsFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -222,7 +222,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Function
 
 	Public Function GetOzoneDepletingChemicalFieldValue() As Boolean
-		Return CType(GetValue(TableUtils.OzoneDepletingChemicalColumn).ToBoolean(),Boolean)
+		Return GetValue(TableUtils.OzoneDepletingChemicalColumn).ToBoolean()
 	End Function
 
 	Public Sub SetOzoneDepletingChemicalFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -254,7 +254,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	''' </summary>
 	Public Property ProductNumber() As String
 		Get
-			Return CType(GetValue(TableUtils.ProductNumberColumn).ToString(),String)
+			Return GetValue(TableUtils.ProductNumberColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -264,7 +264,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	
 	Public Property IngredientCASNo() As String
 		Get
-			Return CType(GetValue(TableUtils.IngredientCASNoColumn).ToString(),String)
+			Return GetValue(TableUtils.IngredientCASNoColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -274,7 +274,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	
 	Public Property IngredientName() As String
 		Get
-			Return CType(GetValue(TableUtils.IngredientNameColumn).ToString(),String)
+			Return GetValue(TableUtils.IngredientNameColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -284,7 +284,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	
 	Public Property IngredientPercent() As String
 		Get
-			Return CType(GetValue(TableUtils.IngredientPercentColumn).ToString(),String)
+			Return GetValue(TableUtils.IngredientPercentColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -294,7 +294,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	
 	Public Property OSHAPEL() As String
 		Get
-			Return CType(GetValue(TableUtils.OSHAPELColumn).ToString(),String)
+			Return GetValue(TableUtils.OSHAPELColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -304,7 +304,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	
 	Public Property ACGIHTLV() As String
 		Get
-			Return CType(GetValue(TableUtils.ACGIHTLVColumn).ToString(),String)
+			Return GetValue(TableUtils.ACGIHTLVColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -314,7 +314,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	
 	Public Property IngredientDim() As String
 		Get
-			Return CType(GetValue(TableUtils.IngredientDimColumn).ToString(),String)
+			Return GetValue(TableUtils.IngredientDimColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -328,7 +328,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	''' </summary>
 	Public Property Sara313() As Boolean
 		Get
-			Return CType(GetValue(TableUtils.Sara313Column).ToBoolean(),Boolean)
+			Return GetValue(TableUtils.Sara313Column).ToBoolean()
 		End Get
 		Set(ByVal val As Boolean)
 			Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -338,7 +338,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	
 	Public Property ExposureLimits() As String
 		Get
-			Return CType(GetValue(TableUtils.ExposureLimitsColumn).ToString(),String)
+			Return GetValue(TableUtils.ExposureLimitsColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -348,7 +348,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	
 	Public Property OzoneDepletingChemical() As Boolean
 		Get
-			Return CType(GetValue(TableUtils.OzoneDepletingChemicalColumn).ToBoolean(),Boolean)
+			Return GetValue(TableUtils.OzoneDepletingChemicalColumn).ToBoolean()
 		End Get
 		Set(ByVal val As Boolean)
 			Dim colValue As New BaseClasses.Data.ColumnValue(val)
