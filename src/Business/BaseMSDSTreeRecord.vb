@@ -86,8 +86,7 @@ Public class BaseMSDSTreeRecord
   Public Sub SetID0FieldValue(val As Double)
     ' The column is int in MSDSTreeDefinition, and the Double is passed on unrounded. Any
     ' fractional part is handled by the framework, not here.
-    Dim colValue as ColumnValue = new ColumnValue(val)
-    MyBase.SetValue(colValue, TableUtils.ID0Column)
+    MyBase.SetValue(new ColumnValue(val), TableUtils.ID0Column)
   End Sub
 
 
@@ -96,8 +95,7 @@ Public class BaseMSDSTreeRecord
 ' Set the record's ID0Column column to the specified Decimal value.
 
   Public Sub SetID0FieldValue(val As Decimal)
-    Dim colValue as ColumnValue = new ColumnValue(val)
-    MyBase.SetValue(colValue, TableUtils.ID0Column)
+    MyBase.SetValue(new ColumnValue(val), TableUtils.ID0Column)
   End Sub
 
 
@@ -108,8 +106,7 @@ Public class BaseMSDSTreeRecord
   Public Sub SetID0FieldValue(val As Long)
     ' There is no range check here, so a Long outside the Integer range is left to the framework
     ' or the database to reject.
-    Dim colValue as ColumnValue = new ColumnValue(val)
-    MyBase.SetValue(colValue, TableUtils.ID0Column)
+    MyBase.SetValue(new ColumnValue(val), TableUtils.ID0Column)
   End Sub
 
 
@@ -166,8 +163,7 @@ Public class BaseMSDSTreeRecord
   Public Sub SetPARENT_IDFieldValue(val As Double)
     ' This writes the same int column as the other PARENT_ID setters, and no fractional part is
     ' removed here.
-    Dim colValue as ColumnValue = new ColumnValue(val)
-    MyBase.SetValue(colValue, TableUtils.PARENT_IDColumn)
+    MyBase.SetValue(new ColumnValue(val), TableUtils.PARENT_IDColumn)
   End Sub
 
 
@@ -176,8 +172,7 @@ Public class BaseMSDSTreeRecord
 ' Set the record's PARENT_IDColumn column to the specified Decimal value.
 
   Public Sub SetPARENT_IDFieldValue(val As Decimal)
-    Dim colValue as ColumnValue = new ColumnValue(val)
-    MyBase.SetValue(colValue, TableUtils.PARENT_IDColumn)
+    MyBase.SetValue(new ColumnValue(val), TableUtils.PARENT_IDColumn)
   End Sub
 
 
@@ -186,8 +181,7 @@ Public class BaseMSDSTreeRecord
 ' Set the record's PARENT_IDColumn column to the specified Long value.
 
   Public Sub SetPARENT_IDFieldValue(val As Long)
-    Dim colValue as ColumnValue = new ColumnValue(val)
-    MyBase.SetValue(colValue, TableUtils.PARENT_IDColumn)
+    MyBase.SetValue(new ColumnValue(val), TableUtils.PARENT_IDColumn)
   End Sub
 
 
@@ -233,8 +227,7 @@ Public class BaseMSDSTreeRecord
 
   Public Sub SetCategoryFieldValue(val As String)
         ' The length is not checked here, although the column holds at most 150 characters.
-        Dim colValue as ColumnValue = new ColumnValue(val)
-    MyBase.SetValue(colValue, TableUtils.CategoryColumn)       
+    MyBase.SetValue(new ColumnValue(val), TableUtils.CategoryColumn)       
   End Sub
 
 
@@ -250,8 +243,7 @@ Public class BaseMSDSTreeRecord
             Return MyBase.GetValue(TableUtils.ID0Column).ToInt32()
         End Get
         Set
-            Dim colValue as ColumnValue = new ColumnValue(Value)
-            MyBase.SetValue(colValue, TableUtils.ID0Column)
+            MyBase.SetValue(new ColumnValue(Value), TableUtils.ID0Column)
         End Set
     End Property
 
@@ -266,8 +258,7 @@ Public class BaseMSDSTreeRecord
             Return MyBase.GetValue(TableUtils.PARENT_IDColumn).ToInt32()
         End Get
         Set
-            Dim colValue as ColumnValue = new ColumnValue(Value)
-            MyBase.SetValue(colValue, TableUtils.PARENT_IDColumn)
+            MyBase.SetValue(new ColumnValue(Value), TableUtils.PARENT_IDColumn)
         End Set
     End Property
 
@@ -282,8 +273,7 @@ Public class BaseMSDSTreeRecord
             Return MyBase.GetValue(TableUtils.CategoryColumn).ToString()
         End Get
         Set
-            Dim colValue as ColumnValue = new ColumnValue(Value)
-            MyBase.SetValue(colValue, TableUtils.CategoryColumn)
+            MyBase.SetValue(new ColumnValue(Value), TableUtils.CategoryColumn)
         End Set
     End Property
 

@@ -75,8 +75,7 @@ Return MyBase.GetValue(TableUtils.ProductNumberColumn).ToString()
 	''' check here.
 	''' </summary>
 	Public Sub SetProductNumberFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ProductNumberColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ProductNumberColumn)
 	End Sub
 
 
@@ -93,8 +92,7 @@ Return MyBase.GetValue(TableUtils.ProductNameColumn).ToString()
 	End Sub
 
 	Public Sub SetProductNameFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ProductNameColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ProductNameColumn)
 	End Sub
 
 
@@ -130,18 +128,15 @@ Return MyBase.GetValue(TableUtils.CategoryIDColumn).ToInt32()
 	''' version.
 	''' </summary>
 	Public Sub SetCategoryIDFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.CategoryIDColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 
 	Public Sub SetCategoryIDFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.CategoryIDColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 
 	Public Sub SetCategoryIDFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.CategoryIDColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 
 
@@ -169,8 +164,7 @@ Return MyBase.GetValue(TableUtils.DateofMSDSColumn).ToDateTime()
 	End Sub
 
 	Public Sub SetDateofMSDSFieldValue(ByVal val As System.DateTime)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.DateofMSDSColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.DateofMSDSColumn)
 	End Sub
 
 
@@ -191,8 +185,7 @@ Return MyBase.GetValue(TableUtils.TechnicalReviewDateColumn).ToDateTime()
 	End Sub
 
 	Public Sub SetTechnicalReviewDateFieldValue(ByVal val As System.DateTime)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.TechnicalReviewDateColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.TechnicalReviewDateColumn)
 	End Sub
 
 
@@ -209,8 +202,7 @@ Return MyBase.GetValue(TableUtils.SubmitterColumn).ToString()
 	End Sub
 
 	Public Sub SetSubmitterFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.SubmitterColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.SubmitterColumn)
 	End Sub
 
 
@@ -227,8 +219,7 @@ Return MyBase.GetValue(TableUtils.TradeChemicalSynonymsColumn).ToString()
 	End Sub
 
 	Public Sub SetTradeChemicalSynonymsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.TradeChemicalSynonymsColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.TradeChemicalSynonymsColumn)
 	End Sub
 
 
@@ -245,8 +236,7 @@ Return MyBase.GetValue(TableUtils.FormulaColumn).ToString()
 	End Sub
 
 	Public Sub SetFormulaFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.FormulaColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.FormulaColumn)
 	End Sub
 
 
@@ -263,8 +253,7 @@ Return MyBase.GetValue(TableUtils.RTECSColumn).ToString()
 	End Sub
 
 	Public Sub SetRTECSFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.RTECSColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.RTECSColumn)
 	End Sub
 
 
@@ -281,8 +270,7 @@ Return MyBase.GetValue(TableUtils.CASNumberColumn).ToString()
 	End Sub
 
 	Public Sub SetCASNumberFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.CASNumberColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.CASNumberColumn)
 	End Sub
 
 
@@ -308,18 +296,15 @@ Return MyBase.GetValue(TableUtils.HealthColumn).ToInt16()
 	End Sub
 
 	Public Sub SetHealthFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.HealthColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.HealthColumn)
 	End Sub
 
 	Public Sub SetHealthFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.HealthColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.HealthColumn)
 	End Sub
 
 	Public Sub SetHealthFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.HealthColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.HealthColumn)
 	End Sub
 
 
@@ -340,18 +325,15 @@ Return MyBase.GetValue(TableUtils.FlammabilityColumn).ToInt16()
 	End Sub
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.FlammabilityColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.FlammabilityColumn)
 	End Sub
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.FlammabilityColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.FlammabilityColumn)
 	End Sub
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.FlammabilityColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.FlammabilityColumn)
 	End Sub
 
 
@@ -372,18 +354,15 @@ Return MyBase.GetValue(TableUtils.ReactivityColumn).ToInt16()
 	End Sub
 
 	Public Sub SetReactivityFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ReactivityColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ReactivityColumn)
 	End Sub
 
 	Public Sub SetReactivityFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ReactivityColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ReactivityColumn)
 	End Sub
 
 	Public Sub SetReactivityFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ReactivityColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ReactivityColumn)
 	End Sub
 
 
@@ -400,8 +379,7 @@ Return MyBase.GetValue(TableUtils.ManufacturerNameColumn).ToString()
 	End Sub
 
 	Public Sub SetManufacturerNameFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ManufacturerNameColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ManufacturerNameColumn)
 	End Sub
 
 
@@ -418,8 +396,7 @@ Return MyBase.GetValue(TableUtils.ManufacturerAddressColumn).ToString()
 	End Sub
 
 	Public Sub SetManufacturerAddressFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ManufacturerAddressColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ManufacturerAddressColumn)
 	End Sub
 
 
@@ -436,8 +413,7 @@ Return MyBase.GetValue(TableUtils.ManufacturerCountryColumn).ToString()
 	End Sub
 
 	Public Sub SetManufacturerCountryFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ManufacturerCountryColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ManufacturerCountryColumn)
 	End Sub
 
 
@@ -454,8 +430,7 @@ Return MyBase.GetValue(TableUtils.GeneralInfoTelephoneColumn).ToString()
 	End Sub
 
 	Public Sub SetGeneralInfoTelephoneFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.GeneralInfoTelephoneColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.GeneralInfoTelephoneColumn)
 	End Sub
 
 
@@ -472,8 +447,7 @@ Return MyBase.GetValue(TableUtils.EmergencyTelephoneColumn).ToString()
 	End Sub
 
 	Public Sub SetEmergencyTelephoneFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.EmergencyTelephoneColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.EmergencyTelephoneColumn)
 	End Sub
 
 
@@ -490,8 +464,7 @@ Return MyBase.GetValue(TableUtils.CAGEColumn).ToString()
 	End Sub
 
 	Public Sub SetCAGEFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.CAGEColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.CAGEColumn)
 	End Sub
 
 
@@ -508,8 +481,7 @@ Return MyBase.GetValue(TableUtils.PreparerNameColumn).ToString()
 	End Sub
 
 	Public Sub SetPreparerNameFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.PreparerNameColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.PreparerNameColumn)
 	End Sub
 
 
@@ -526,8 +498,7 @@ Return MyBase.GetValue(TableUtils.PreparerAddressColumn).ToString()
 	End Sub
 
 	Public Sub SetPreparerAddressFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.PreparerAddressColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.PreparerAddressColumn)
 	End Sub
 
 
@@ -544,8 +515,7 @@ Return MyBase.GetValue(TableUtils.PreparerTelephoneColumn).ToString()
 	End Sub
 
 	Public Sub SetPreparerTelephoneFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.PreparerTelephoneColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.PreparerTelephoneColumn)
 	End Sub
 
 
@@ -562,8 +532,7 @@ Return MyBase.GetValue(TableUtils.ContractorNameColumn).ToString()
 	End Sub
 
 	Public Sub SetContractorNameFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ContractorNameColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ContractorNameColumn)
 	End Sub
 
 
@@ -580,8 +549,7 @@ Return MyBase.GetValue(TableUtils.ContractorAddressColumn).ToString()
 	End Sub
 
 	Public Sub SetContractorAddressFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ContractorAddressColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ContractorAddressColumn)
 	End Sub
 
 
@@ -598,8 +566,7 @@ Return MyBase.GetValue(TableUtils.ContractorTelephoneColumn).ToString()
 	End Sub
 
 	Public Sub SetContractorTelephoneFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ContractorTelephoneColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ContractorTelephoneColumn)
 	End Sub
 
 
@@ -616,8 +583,7 @@ Return MyBase.GetValue(TableUtils.CompositonInfoOnIngredientsColumn).ToString()
 	End Sub
 
 	Public Sub SetCompositonInfoOnIngredientsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.CompositonInfoOnIngredientsColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.CompositonInfoOnIngredientsColumn)
 	End Sub
 
 
@@ -634,8 +600,7 @@ Return MyBase.GetValue(TableUtils.HazardsIdentificationColumn).ToString()
 	End Sub
 
 	Public Sub SetHazardsIdentificationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.HazardsIdentificationColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.HazardsIdentificationColumn)
 	End Sub
 
 
@@ -652,8 +617,7 @@ Return MyBase.GetValue(TableUtils.FirstAidMeasuresColumn).ToString()
 	End Sub
 
 	Public Sub SetFirstAidMeasuresFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.FirstAidMeasuresColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.FirstAidMeasuresColumn)
 	End Sub
 
 
@@ -670,8 +634,7 @@ Return MyBase.GetValue(TableUtils.FireFightingMeasureColumn).ToString()
 	End Sub
 
 	Public Sub SetFireFightingMeasureFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.FireFightingMeasureColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.FireFightingMeasureColumn)
 	End Sub
 
 
@@ -688,8 +651,7 @@ Return MyBase.GetValue(TableUtils.FireFightingProcedureColumn).ToString()
 	End Sub
 
 	Public Sub SetFireFightingProcedureFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.FireFightingProcedureColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.FireFightingProcedureColumn)
 	End Sub
 
 
@@ -706,8 +668,7 @@ Return MyBase.GetValue(TableUtils.FireExtinguisherTypeColumn).ToString()
 	End Sub
 
 	Public Sub SetFireExtinguisherTypeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.FireExtinguisherTypeColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.FireExtinguisherTypeColumn)
 	End Sub
 
 
@@ -724,8 +685,7 @@ Return MyBase.GetValue(TableUtils.FireExplosionHazardsColumn).ToString()
 	End Sub
 
 	Public Sub SetFireExplosionHazardsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.FireExplosionHazardsColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.FireExplosionHazardsColumn)
 	End Sub
 
 
@@ -742,8 +702,7 @@ Return MyBase.GetValue(TableUtils.AccidentalReleaseMeasureColumn).ToString()
 	End Sub
 
 	Public Sub SetAccidentalReleaseMeasureFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.AccidentalReleaseMeasureColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.AccidentalReleaseMeasureColumn)
 	End Sub
 
 
@@ -760,8 +719,7 @@ Return MyBase.GetValue(TableUtils.HandlingandStorageColumn).ToString()
 	End Sub
 
 	Public Sub SetHandlingandStorageFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.HandlingandStorageColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.HandlingandStorageColumn)
 	End Sub
 
 
@@ -778,8 +736,7 @@ Return MyBase.GetValue(TableUtils.ExposureControlsProtectionColumn).ToString()
 	End Sub
 
 	Public Sub SetExposureControlsProtectionFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ExposureControlsProtectionColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ExposureControlsProtectionColumn)
 	End Sub
 
 
@@ -796,8 +753,7 @@ Return MyBase.GetValue(TableUtils.RespiratoryProtectionColumn).ToString()
 	End Sub
 
 	Public Sub SetRespiratoryProtectionFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.RespiratoryProtectionColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.RespiratoryProtectionColumn)
 	End Sub
 
 
@@ -814,8 +770,7 @@ Return MyBase.GetValue(TableUtils.VentilationColumn).ToString()
 	End Sub
 
 	Public Sub SetVentilationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.VentilationColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.VentilationColumn)
 	End Sub
 
 
@@ -840,8 +795,7 @@ Return MyBase.GetValue(TableUtils.VentilationMechanicalColumn).ToBoolean()
 	End Sub
 
 	Public Sub SetVentilationMechanicalFieldValue(ByVal val As Boolean)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.VentilationMechanicalColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.VentilationMechanicalColumn)
 	End Sub
 
 
@@ -862,8 +816,7 @@ Return MyBase.GetValue(TableUtils.VentilationLocalExhaustColumn).ToBoolean()
 	End Sub
 
 	Public Sub SetVentilationLocalExhaustFieldValue(ByVal val As Boolean)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.VentilationLocalExhaustColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.VentilationLocalExhaustColumn)
 	End Sub
 
 
@@ -880,8 +833,7 @@ Return MyBase.GetValue(TableUtils.HandProtectionColumn).ToString()
 	End Sub
 
 	Public Sub SetHandProtectionFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.HandProtectionColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.HandProtectionColumn)
 	End Sub
 
 
@@ -898,8 +850,7 @@ Return MyBase.GetValue(TableUtils.EyeProtectionColumn).ToString()
 	End Sub
 
 	Public Sub SetEyeProtectionFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.EyeProtectionColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.EyeProtectionColumn)
 	End Sub
 
 
@@ -916,8 +867,7 @@ Return MyBase.GetValue(TableUtils.OtherProtectiveEquipmentColumn).ToString()
 	End Sub
 
 	Public Sub SetOtherProtectiveEquipmentFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.OtherProtectiveEquipmentColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.OtherProtectiveEquipmentColumn)
 	End Sub
 
 
@@ -934,8 +884,7 @@ Return MyBase.GetValue(TableUtils.PhysicalChemicalPropertiesColumn).ToString()
 	End Sub
 
 	Public Sub SetPhysicalChemicalPropertiesFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.PhysicalChemicalPropertiesColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.PhysicalChemicalPropertiesColumn)
 	End Sub
 
 
@@ -952,8 +901,7 @@ Return MyBase.GetValue(TableUtils.MeltingPointColumn).ToString()
 	End Sub
 
 	Public Sub SetMeltingPointFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.MeltingPointColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.MeltingPointColumn)
 	End Sub
 
 
@@ -970,8 +918,7 @@ Return MyBase.GetValue(TableUtils.BoilingPointColumn).ToString()
 	End Sub
 
 	Public Sub SetBoilingPointFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.BoilingPointColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.BoilingPointColumn)
 	End Sub
 
 
@@ -988,8 +935,7 @@ Return MyBase.GetValue(TableUtils.VaporPressureColumn).ToString()
 	End Sub
 
 	Public Sub SetVaporPressureFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.VaporPressureColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.VaporPressureColumn)
 	End Sub
 
 
@@ -1006,8 +952,7 @@ Return MyBase.GetValue(TableUtils.VaporDensityColumn).ToString()
 	End Sub
 
 	Public Sub SetVaporDensityFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.VaporDensityColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.VaporDensityColumn)
 	End Sub
 
 
@@ -1024,8 +969,7 @@ Return MyBase.GetValue(TableUtils.SolubilityInWaterColumn).ToString()
 	End Sub
 
 	Public Sub SetSolubilityInWaterFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.SolubilityInWaterColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.SolubilityInWaterColumn)
 	End Sub
 
 
@@ -1042,8 +986,7 @@ Return MyBase.GetValue(TableUtils.AppearanceAndOdorColumn).ToString()
 	End Sub
 
 	Public Sub SetAppearanceAndOdorFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.AppearanceAndOdorColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.AppearanceAndOdorColumn)
 	End Sub
 
 
@@ -1060,8 +1003,7 @@ Return MyBase.GetValue(TableUtils.FlashPointColumn).ToString()
 	End Sub
 
 	Public Sub SetFlashPointFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.FlashPointColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.FlashPointColumn)
 	End Sub
 
 
@@ -1078,8 +1020,7 @@ Return MyBase.GetValue(TableUtils.SpecificGravityColumn).ToString()
 	End Sub
 
 	Public Sub SetSpecificGravityFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.SpecificGravityColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.SpecificGravityColumn)
 	End Sub
 
 
@@ -1096,8 +1037,7 @@ Return MyBase.GetValue(TableUtils.PercentVolatileByVolumeColumn).ToString()
 	End Sub
 
 	Public Sub SetPercentVolatileByVolumeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.PercentVolatileByVolumeColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.PercentVolatileByVolumeColumn)
 	End Sub
 
 
@@ -1114,8 +1054,7 @@ Return MyBase.GetValue(TableUtils.EvaporationRateColumn).ToString()
 	End Sub
 
 	Public Sub SetEvaporationRateFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.EvaporationRateColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.EvaporationRateColumn)
 	End Sub
 
 
@@ -1132,8 +1071,7 @@ Return MyBase.GetValue(TableUtils.EvaporationStandardColumn).ToString()
 	End Sub
 
 	Public Sub SetEvaporationStandardFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.EvaporationStandardColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.EvaporationStandardColumn)
 	End Sub
 
 
@@ -1150,8 +1088,7 @@ Return MyBase.GetValue(TableUtils.AutoIgnitionTemperatureColumn).ToString()
 	End Sub
 
 	Public Sub SetAutoIgnitionTemperatureFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.AutoIgnitionTemperatureColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.AutoIgnitionTemperatureColumn)
 	End Sub
 
 
@@ -1168,8 +1105,7 @@ Return MyBase.GetValue(TableUtils.LowerFlammLimitIinAirColumn).ToString()
 	End Sub
 
 	Public Sub SetLowerFlammLimitIinAirFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.LowerFlammLimitIinAirColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.LowerFlammLimitIinAirColumn)
 	End Sub
 
 
@@ -1186,8 +1122,7 @@ Return MyBase.GetValue(TableUtils.UpperFlammLimitIinAirColumn).ToString()
 	End Sub
 
 	Public Sub SetUpperFlammLimitIinAirFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.UpperFlammLimitIinAirColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.UpperFlammLimitIinAirColumn)
 	End Sub
 
 
@@ -1204,8 +1139,7 @@ Return MyBase.GetValue(TableUtils.StabilityReactivityDataColumn).ToString()
 	End Sub
 
 	Public Sub SetStabilityReactivityDataFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.StabilityReactivityDataColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.StabilityReactivityDataColumn)
 	End Sub
 
 
@@ -1222,8 +1156,7 @@ Return MyBase.GetValue(TableUtils.StabilityColumn).ToString()
 	End Sub
 
 	Public Sub SetStabilityFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.StabilityColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.StabilityColumn)
 	End Sub
 
 
@@ -1240,8 +1173,7 @@ Return MyBase.GetValue(TableUtils.MaterialsToAvoidColumn).ToString()
 	End Sub
 
 	Public Sub SetMaterialsToAvoidFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.MaterialsToAvoidColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.MaterialsToAvoidColumn)
 	End Sub
 
 
@@ -1258,8 +1190,7 @@ Return MyBase.GetValue(TableUtils.HazardousDecompositionProductsColumn).ToString
 	End Sub
 
 	Public Sub SetHazardousDecompositionProductsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.HazardousDecompositionProductsColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.HazardousDecompositionProductsColumn)
 	End Sub
 
 
@@ -1276,8 +1207,7 @@ Return MyBase.GetValue(TableUtils.HazardousPolymerizationColumn).ToString()
 	End Sub
 
 	Public Sub SetHazardousPolymerizationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.HazardousPolymerizationColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.HazardousPolymerizationColumn)
 	End Sub
 
 
@@ -1294,8 +1224,7 @@ Return MyBase.GetValue(TableUtils.ToxicologicalInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetToxicologicalInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ToxicologicalInformationColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ToxicologicalInformationColumn)
 	End Sub
 
 
@@ -1312,8 +1241,7 @@ Return MyBase.GetValue(TableUtils.ConditionToAvoidColumn).ToString()
 	End Sub
 
 	Public Sub SetConditionToAvoidFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.ConditionToAvoidColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.ConditionToAvoidColumn)
 	End Sub
 
 
@@ -1330,8 +1258,7 @@ Return MyBase.GetValue(TableUtils.EcologicalInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetEcologicalInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.EcologicalInformationColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.EcologicalInformationColumn)
 	End Sub
 
 
@@ -1348,8 +1275,7 @@ Return MyBase.GetValue(TableUtils.DisposalConsiderationsColumn).ToString()
 	End Sub
 
 	Public Sub SetDisposalConsiderationsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.DisposalConsiderationsColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.DisposalConsiderationsColumn)
 	End Sub
 
 
@@ -1366,8 +1292,7 @@ Return MyBase.GetValue(TableUtils.TransportInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetTransportInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.TransportInformationColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.TransportInformationColumn)
 	End Sub
 
 
@@ -1384,8 +1309,7 @@ Return MyBase.GetValue(TableUtils.RegulatoryInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetRegulatoryInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.RegulatoryInformationColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.RegulatoryInformationColumn)
 	End Sub
 
 
@@ -1402,8 +1326,7 @@ Return MyBase.GetValue(TableUtils.OtherInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetOtherInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.OtherInformationColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.OtherInformationColumn)
 	End Sub
 
 
@@ -1420,8 +1343,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 	End Sub
 
 	Public Sub SetHAZCOMLabelInformationFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.setValue(c, TableUtils.HAZCOMLabelInformationColumn)
+		MyBase.setValue(New ColumnValue(val), TableUtils.HAZCOMLabelInformationColumn)
 	End Sub
 
 				
@@ -1439,8 +1361,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ProductNumberColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ProductNumberColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ProductNumberColumn)
 		End Set
 	End Property
 		
@@ -1449,8 +1370,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ProductNameColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ProductNameColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ProductNameColumn)
 		End Set
 	End Property
 		
@@ -1463,8 +1383,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.CategoryIDColumn).ToInt32()
 		End Get
 		Set(ByVal Value As Integer)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.CategoryIDColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.CategoryIDColumn)
 		End Set
 	End Property
 		
@@ -1477,8 +1396,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.DateofMSDSColumn).ToDateTime()
 		End Get
 		Set(ByVal Value As System.DateTime)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.DateofMSDSColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.DateofMSDSColumn)
 		End Set
 	End Property
 		
@@ -1487,8 +1405,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.TechnicalReviewDateColumn).ToDateTime()
 		End Get
 		Set(ByVal Value As System.DateTime)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.TechnicalReviewDateColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.TechnicalReviewDateColumn)
 		End Set
 	End Property
 		
@@ -1497,8 +1414,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.SubmitterColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.SubmitterColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.SubmitterColumn)
 		End Set
 	End Property
 		
@@ -1507,8 +1423,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.TradeChemicalSynonymsColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.TradeChemicalSynonymsColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.TradeChemicalSynonymsColumn)
 		End Set
 	End Property
 		
@@ -1517,8 +1432,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FormulaColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.FormulaColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.FormulaColumn)
 		End Set
 	End Property
 		
@@ -1527,8 +1441,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.RTECSColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.RTECSColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.RTECSColumn)
 		End Set
 	End Property
 		
@@ -1537,8 +1450,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.CASNumberColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.CASNumberColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.CASNumberColumn)
 		End Set
 	End Property
 		
@@ -1551,8 +1463,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HealthColumn).ToInt16()
 		End Get
 		Set(ByVal Value As Short)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.HealthColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.HealthColumn)
 		End Set
 	End Property
 		
@@ -1561,8 +1472,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FlammabilityColumn).ToInt16()
 		End Get
 		Set(ByVal Value As Short)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.FlammabilityColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.FlammabilityColumn)
 		End Set
 	End Property
 		
@@ -1571,8 +1481,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ReactivityColumn).ToInt16()
 		End Get
 		Set(ByVal Value As Short)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ReactivityColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ReactivityColumn)
 		End Set
 	End Property
 		
@@ -1581,8 +1490,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ManufacturerNameColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ManufacturerNameColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ManufacturerNameColumn)
 		End Set
 	End Property
 		
@@ -1591,8 +1499,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ManufacturerAddressColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ManufacturerAddressColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ManufacturerAddressColumn)
 		End Set
 	End Property
 		
@@ -1601,8 +1508,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ManufacturerCountryColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ManufacturerCountryColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ManufacturerCountryColumn)
 		End Set
 	End Property
 		
@@ -1611,8 +1517,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.GeneralInfoTelephoneColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.GeneralInfoTelephoneColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.GeneralInfoTelephoneColumn)
 		End Set
 	End Property
 		
@@ -1621,8 +1526,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.EmergencyTelephoneColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.EmergencyTelephoneColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.EmergencyTelephoneColumn)
 		End Set
 	End Property
 		
@@ -1631,8 +1535,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.CAGEColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.CAGEColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.CAGEColumn)
 		End Set
 	End Property
 		
@@ -1641,8 +1544,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.PreparerNameColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.PreparerNameColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.PreparerNameColumn)
 		End Set
 	End Property
 		
@@ -1651,8 +1553,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.PreparerAddressColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.PreparerAddressColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.PreparerAddressColumn)
 		End Set
 	End Property
 		
@@ -1661,8 +1562,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.PreparerTelephoneColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.PreparerTelephoneColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.PreparerTelephoneColumn)
 		End Set
 	End Property
 		
@@ -1671,8 +1571,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ContractorNameColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ContractorNameColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ContractorNameColumn)
 		End Set
 	End Property
 		
@@ -1681,8 +1580,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ContractorAddressColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ContractorAddressColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ContractorAddressColumn)
 		End Set
 	End Property
 		
@@ -1691,8 +1589,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ContractorTelephoneColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ContractorTelephoneColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ContractorTelephoneColumn)
 		End Set
 	End Property
 		
@@ -1701,8 +1598,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.CompositonInfoOnIngredientsColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.CompositonInfoOnIngredientsColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.CompositonInfoOnIngredientsColumn)
 		End Set
 	End Property
 		
@@ -1711,8 +1607,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HazardsIdentificationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.HazardsIdentificationColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.HazardsIdentificationColumn)
 		End Set
 	End Property
 		
@@ -1721,8 +1616,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FirstAidMeasuresColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.FirstAidMeasuresColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.FirstAidMeasuresColumn)
 		End Set
 	End Property
 		
@@ -1731,8 +1625,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FireFightingMeasureColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.FireFightingMeasureColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.FireFightingMeasureColumn)
 		End Set
 	End Property
 		
@@ -1741,8 +1634,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FireFightingProcedureColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.FireFightingProcedureColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.FireFightingProcedureColumn)
 		End Set
 	End Property
 		
@@ -1751,8 +1643,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FireExtinguisherTypeColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.FireExtinguisherTypeColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.FireExtinguisherTypeColumn)
 		End Set
 	End Property
 		
@@ -1761,8 +1652,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FireExplosionHazardsColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.FireExplosionHazardsColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.FireExplosionHazardsColumn)
 		End Set
 	End Property
 		
@@ -1771,8 +1661,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.AccidentalReleaseMeasureColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.AccidentalReleaseMeasureColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.AccidentalReleaseMeasureColumn)
 		End Set
 	End Property
 		
@@ -1781,8 +1670,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HandlingandStorageColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.HandlingandStorageColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.HandlingandStorageColumn)
 		End Set
 	End Property
 		
@@ -1791,8 +1679,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ExposureControlsProtectionColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ExposureControlsProtectionColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ExposureControlsProtectionColumn)
 		End Set
 	End Property
 		
@@ -1801,8 +1688,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.RespiratoryProtectionColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.RespiratoryProtectionColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.RespiratoryProtectionColumn)
 		End Set
 	End Property
 		
@@ -1811,8 +1697,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.VentilationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.VentilationColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.VentilationColumn)
 		End Set
 	End Property
 		
@@ -1825,8 +1710,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.VentilationMechanicalColumn).ToBoolean()
 		End Get
 		Set(ByVal Value As Boolean)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.VentilationMechanicalColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.VentilationMechanicalColumn)
 		End Set
 	End Property
 		
@@ -1835,8 +1719,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.VentilationLocalExhaustColumn).ToBoolean()
 		End Get
 		Set(ByVal Value As Boolean)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.VentilationLocalExhaustColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.VentilationLocalExhaustColumn)
 		End Set
 	End Property
 		
@@ -1845,8 +1728,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HandProtectionColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.HandProtectionColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.HandProtectionColumn)
 		End Set
 	End Property
 		
@@ -1855,8 +1737,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.EyeProtectionColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.EyeProtectionColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.EyeProtectionColumn)
 		End Set
 	End Property
 		
@@ -1865,8 +1746,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.OtherProtectiveEquipmentColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.OtherProtectiveEquipmentColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.OtherProtectiveEquipmentColumn)
 		End Set
 	End Property
 		
@@ -1875,8 +1755,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.PhysicalChemicalPropertiesColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.PhysicalChemicalPropertiesColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.PhysicalChemicalPropertiesColumn)
 		End Set
 	End Property
 		
@@ -1885,8 +1764,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.MeltingPointColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.MeltingPointColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.MeltingPointColumn)
 		End Set
 	End Property
 		
@@ -1895,8 +1773,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.BoilingPointColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.BoilingPointColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.BoilingPointColumn)
 		End Set
 	End Property
 		
@@ -1905,8 +1782,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.VaporPressureColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.VaporPressureColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.VaporPressureColumn)
 		End Set
 	End Property
 		
@@ -1915,8 +1791,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.VaporDensityColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.VaporDensityColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.VaporDensityColumn)
 		End Set
 	End Property
 		
@@ -1925,8 +1800,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.SolubilityInWaterColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.SolubilityInWaterColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.SolubilityInWaterColumn)
 		End Set
 	End Property
 		
@@ -1935,8 +1809,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.AppearanceAndOdorColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.AppearanceAndOdorColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.AppearanceAndOdorColumn)
 		End Set
 	End Property
 		
@@ -1945,8 +1818,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.FlashPointColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.FlashPointColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.FlashPointColumn)
 		End Set
 	End Property
 		
@@ -1955,8 +1827,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.SpecificGravityColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.SpecificGravityColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.SpecificGravityColumn)
 		End Set
 	End Property
 		
@@ -1965,8 +1836,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.PercentVolatileByVolumeColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.PercentVolatileByVolumeColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.PercentVolatileByVolumeColumn)
 		End Set
 	End Property
 		
@@ -1975,8 +1845,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.EvaporationRateColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.EvaporationRateColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.EvaporationRateColumn)
 		End Set
 	End Property
 		
@@ -1985,8 +1854,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.EvaporationStandardColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.EvaporationStandardColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.EvaporationStandardColumn)
 		End Set
 	End Property
 		
@@ -1995,8 +1863,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.AutoIgnitionTemperatureColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.AutoIgnitionTemperatureColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.AutoIgnitionTemperatureColumn)
 		End Set
 	End Property
 		
@@ -2005,8 +1872,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.LowerFlammLimitIinAirColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.LowerFlammLimitIinAirColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.LowerFlammLimitIinAirColumn)
 		End Set
 	End Property
 		
@@ -2015,8 +1881,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.UpperFlammLimitIinAirColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.UpperFlammLimitIinAirColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.UpperFlammLimitIinAirColumn)
 		End Set
 	End Property
 		
@@ -2025,8 +1890,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.StabilityReactivityDataColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.StabilityReactivityDataColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.StabilityReactivityDataColumn)
 		End Set
 	End Property
 		
@@ -2035,8 +1899,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.StabilityColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.StabilityColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.StabilityColumn)
 		End Set
 	End Property
 		
@@ -2045,8 +1908,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.MaterialsToAvoidColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.MaterialsToAvoidColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.MaterialsToAvoidColumn)
 		End Set
 	End Property
 		
@@ -2055,8 +1917,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HazardousDecompositionProductsColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.HazardousDecompositionProductsColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.HazardousDecompositionProductsColumn)
 		End Set
 	End Property
 		
@@ -2065,8 +1926,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HazardousPolymerizationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.HazardousPolymerizationColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.HazardousPolymerizationColumn)
 		End Set
 	End Property
 		
@@ -2075,8 +1935,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ToxicologicalInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ToxicologicalInformationColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ToxicologicalInformationColumn)
 		End Set
 	End Property
 		
@@ -2085,8 +1944,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.ConditionToAvoidColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.ConditionToAvoidColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.ConditionToAvoidColumn)
 		End Set
 	End Property
 		
@@ -2095,8 +1953,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.EcologicalInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.EcologicalInformationColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.EcologicalInformationColumn)
 		End Set
 	End Property
 		
@@ -2105,8 +1962,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.DisposalConsiderationsColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.DisposalConsiderationsColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.DisposalConsiderationsColumn)
 		End Set
 	End Property
 		
@@ -2115,8 +1971,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.TransportInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.TransportInformationColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.TransportInformationColumn)
 		End Set
 	End Property
 		
@@ -2125,8 +1980,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.RegulatoryInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.RegulatoryInformationColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.RegulatoryInformationColumn)
 		End Set
 	End Property
 		
@@ -2135,8 +1989,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.OtherInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.OtherInformationColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.OtherInformationColumn)
 		End Set
 	End Property
 		
@@ -2145,8 +1998,7 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 				Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 		End Get
 		Set(ByVal Value As String)
-			Dim c As ColumnValue = New ColumnValue(Value)
-			MyBase.SetValue(c, TableUtils.HAZCOMLabelInformationColumn)
+			MyBase.SetValue(New ColumnValue(Value), TableUtils.HAZCOMLabelInformationColumn)
 		End Set
 	End Property
 		

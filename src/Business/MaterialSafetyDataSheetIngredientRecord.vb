@@ -58,8 +58,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Sub
 	
 	Public Sub SetProductNumberFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		SetValue(colValue, TableUtils.ProductNumberColumn)
+		SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ProductNumberColumn)
 	End Sub
 	
 	Public Function GetIngredientCASNoValue() As BaseClasses.Data.ColumnValue
@@ -75,8 +74,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Sub
 	
 	Public Sub SetIngredientCASNoFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		SetValue(colValue, TableUtils.IngredientCASNoColumn)
+		SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.IngredientCASNoColumn)
 	End Sub
 	
 	Public Function GetIngredientNameValue() As BaseClasses.Data.ColumnValue
@@ -92,8 +90,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Sub
 	
 	Public Sub SetIngredientNameFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		SetValue(colValue, TableUtils.IngredientNameColumn)
+		SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.IngredientNameColumn)
 	End Sub
 	
 	Public Function GetIngredientPercentValue() As BaseClasses.Data.ColumnValue
@@ -113,8 +110,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Sub
 	
 	Public Sub SetIngredientPercentFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		SetValue(colValue, TableUtils.IngredientPercentColumn)
+		SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.IngredientPercentColumn)
 	End Sub
 	
 	Public Function GetOSHAPELValue() As BaseClasses.Data.ColumnValue
@@ -130,8 +126,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Sub
 	
 	Public Sub SetOSHAPELFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		SetValue(colValue, TableUtils.OSHAPELColumn)
+		SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.OSHAPELColumn)
 	End Sub
 	
 	Public Function GetACGIHTLVValue() As BaseClasses.Data.ColumnValue
@@ -147,8 +142,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Sub
 	
 	Public Sub SetACGIHTLVFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		SetValue(colValue, TableUtils.ACGIHTLVColumn)
+		SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ACGIHTLVColumn)
 	End Sub
 	
 	Public Function GetIngredientDimValue() As BaseClasses.Data.ColumnValue
@@ -164,8 +158,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Sub
 	
 	Public Sub SetIngredientDimFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		SetValue(colValue, TableUtils.IngredientDimColumn)
+		SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.IngredientDimColumn)
 	End Sub
 	
 	Public Function GetSara313Value() As BaseClasses.Data.ColumnValue
@@ -196,8 +189,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	''' The Boolean overload wraps the value as it is, so no text conversion takes place.
 	''' </summary>
 	Public Sub SetSara313FieldValue(ByVal val As Boolean)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		SetValue(colValue, TableUtils.Sara313Column)
+		SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.Sara313Column)
 	End Sub
 	
 	Public Function GetExposureLimitsValue() As BaseClasses.Data.ColumnValue
@@ -213,8 +205,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Sub
 	
 	Public Sub SetExposureLimitsFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		SetValue(colValue, TableUtils.ExposureLimitsColumn)
+		SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ExposureLimitsColumn)
 	End Sub
 	
 	Public Function GetOzoneDepletingChemicalValue() As BaseClasses.Data.ColumnValue
@@ -238,8 +229,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 	End Sub
 	
 	Public Sub SetOzoneDepletingChemicalFieldValue(ByVal val As Boolean)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		SetValue(colValue, TableUtils.OzoneDepletingChemicalColumn)
+		SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.OzoneDepletingChemicalColumn)
 	End Sub
 	
 #End Region
@@ -257,8 +247,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 			Return GetValue(TableUtils.ProductNumberColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim colValue As New BaseClasses.Data.ColumnValue(val)
-			SetValue(colValue, TableUtils.ProductNumberColumn)
+			SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ProductNumberColumn)
 		End Set
 	End Property
 	
@@ -267,8 +256,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 			Return GetValue(TableUtils.IngredientCASNoColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim colValue As New BaseClasses.Data.ColumnValue(val)
-			SetValue(colValue, TableUtils.IngredientCASNoColumn)
+			SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.IngredientCASNoColumn)
 		End Set
 	End Property
 	
@@ -277,8 +265,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 			Return GetValue(TableUtils.IngredientNameColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim colValue As New BaseClasses.Data.ColumnValue(val)
-			SetValue(colValue, TableUtils.IngredientNameColumn)
+			SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.IngredientNameColumn)
 		End Set
 	End Property
 	
@@ -287,8 +274,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 			Return GetValue(TableUtils.IngredientPercentColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim colValue As New BaseClasses.Data.ColumnValue(val)
-			SetValue(colValue, TableUtils.IngredientPercentColumn)
+			SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.IngredientPercentColumn)
 		End Set
 	End Property
 	
@@ -297,8 +283,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 			Return GetValue(TableUtils.OSHAPELColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim colValue As New BaseClasses.Data.ColumnValue(val)
-			SetValue(colValue, TableUtils.OSHAPELColumn)
+			SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.OSHAPELColumn)
 		End Set
 	End Property
 	
@@ -307,8 +292,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 			Return GetValue(TableUtils.ACGIHTLVColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim colValue As New BaseClasses.Data.ColumnValue(val)
-			SetValue(colValue, TableUtils.ACGIHTLVColumn)
+			SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ACGIHTLVColumn)
 		End Set
 	End Property
 	
@@ -317,8 +301,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 			Return GetValue(TableUtils.IngredientDimColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim colValue As New BaseClasses.Data.ColumnValue(val)
-			SetValue(colValue, TableUtils.IngredientDimColumn)
+			SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.IngredientDimColumn)
 		End Set
 	End Property
 	
@@ -331,8 +314,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 			Return GetValue(TableUtils.Sara313Column).ToBoolean()
 		End Get
 		Set(ByVal val As Boolean)
-			Dim colValue As New BaseClasses.Data.ColumnValue(val)
-			SetValue(colValue, TableUtils.Sara313Column)
+			SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.Sara313Column)
 		End Set
 	End Property
 	
@@ -341,8 +323,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 			Return GetValue(TableUtils.ExposureLimitsColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim colValue As New BaseClasses.Data.ColumnValue(val)
-			SetValue(colValue, TableUtils.ExposureLimitsColumn)
+			SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ExposureLimitsColumn)
 		End Set
 	End Property
 	
@@ -351,8 +332,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientRecord
 			Return GetValue(TableUtils.OzoneDepletingChemicalColumn).ToBoolean()
 		End Get
 		Set(ByVal val As Boolean)
-			Dim colValue As New BaseClasses.Data.ColumnValue(val)
-			SetValue(colValue, TableUtils.OzoneDepletingChemicalColumn)
+			SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.OzoneDepletingChemicalColumn)
 		End Set
 	End Property
 	
