@@ -17,7 +17,7 @@ Namespace Business
   '/ <summary>
 '/ The BaseMSDSTreeRecord type implements the base record of the 'MSDSTree' table.
 '/ </summary>
-Public class BaseMSDSTreeRecord 
+Public Class BaseMSDSTreeRecord 
   Inherits PrimaryKeyRecord
     
       ''' <summary>
@@ -86,7 +86,7 @@ Public class BaseMSDSTreeRecord
   Public Sub SetID0FieldValue(val As Double)
     ' The column is int in MSDSTreeDefinition, and the Double is passed on unrounded. Any
     ' fractional part is handled by the framework, not here.
-    MyBase.SetValue(new ColumnValue(val), TableUtils.ID0Column)
+    MyBase.SetValue(New ColumnValue(val), TableUtils.ID0Column)
   End Sub
 
 
@@ -95,7 +95,7 @@ Public class BaseMSDSTreeRecord
 ' Set the record's ID0Column column to the specified Decimal value.
 
   Public Sub SetID0FieldValue(val As Decimal)
-    MyBase.SetValue(new ColumnValue(val), TableUtils.ID0Column)
+    MyBase.SetValue(New ColumnValue(val), TableUtils.ID0Column)
   End Sub
 
 
@@ -106,7 +106,7 @@ Public class BaseMSDSTreeRecord
   Public Sub SetID0FieldValue(val As Long)
     ' There is no range check here, so a Long outside the Integer range is left to the framework
     ' or the database to reject.
-    MyBase.SetValue(new ColumnValue(val), TableUtils.ID0Column)
+    MyBase.SetValue(New ColumnValue(val), TableUtils.ID0Column)
   End Sub
 
 
@@ -163,7 +163,7 @@ Public class BaseMSDSTreeRecord
   Public Sub SetPARENT_IDFieldValue(val As Double)
     ' This writes the same int column as the other PARENT_ID setters, and no fractional part is
     ' removed here.
-    MyBase.SetValue(new ColumnValue(val), TableUtils.PARENT_IDColumn)
+    MyBase.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
   End Sub
 
 
@@ -172,7 +172,7 @@ Public class BaseMSDSTreeRecord
 ' Set the record's PARENT_IDColumn column to the specified Decimal value.
 
   Public Sub SetPARENT_IDFieldValue(val As Decimal)
-    MyBase.SetValue(new ColumnValue(val), TableUtils.PARENT_IDColumn)
+    MyBase.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
   End Sub
 
 
@@ -181,7 +181,7 @@ Public class BaseMSDSTreeRecord
 ' Set the record's PARENT_IDColumn column to the specified Long value.
 
   Public Sub SetPARENT_IDFieldValue(val As Long)
-    MyBase.SetValue(new ColumnValue(val), TableUtils.PARENT_IDColumn)
+    MyBase.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
   End Sub
 
 
@@ -227,7 +227,7 @@ Public class BaseMSDSTreeRecord
 
   Public Sub SetCategoryFieldValue(val As String)
         ' The length is not checked here, although the column holds at most 150 characters.
-    MyBase.SetValue(new ColumnValue(val), TableUtils.CategoryColumn)       
+    MyBase.SetValue(New ColumnValue(val), TableUtils.CategoryColumn)       
   End Sub
 
 
@@ -243,7 +243,7 @@ Public class BaseMSDSTreeRecord
             Return MyBase.GetValue(TableUtils.ID0Column).ToInt32()
         End Get
         Set
-            MyBase.SetValue(new ColumnValue(Value), TableUtils.ID0Column)
+            MyBase.SetValue(New ColumnValue(Value), TableUtils.ID0Column)
         End Set
     End Property
 
@@ -258,7 +258,7 @@ Public class BaseMSDSTreeRecord
             Return MyBase.GetValue(TableUtils.PARENT_IDColumn).ToInt32()
         End Get
         Set
-            MyBase.SetValue(new ColumnValue(Value), TableUtils.PARENT_IDColumn)
+            MyBase.SetValue(New ColumnValue(Value), TableUtils.PARENT_IDColumn)
         End Set
     End Property
 
@@ -273,7 +273,7 @@ Public class BaseMSDSTreeRecord
             Return MyBase.GetValue(TableUtils.CategoryColumn).ToString()
         End Get
         Set
-            MyBase.SetValue(new ColumnValue(Value), TableUtils.CategoryColumn)
+            MyBase.SetValue(New ColumnValue(Value), TableUtils.CategoryColumn)
         End Set
     End Property
 
@@ -283,7 +283,7 @@ Public class BaseMSDSTreeRecord
   ''' All records share this one table object. Shared field initialization sets it before any
   ''' constructor passes it to the base class.
   ''' </summary>
-  Public Shared ReadOnly TableUtils as MSDSTreeTable = MSDSTreeTable.Instance
+  Public Shared ReadOnly TableUtils As MSDSTreeTable = MSDSTreeTable.Instance
 
 End Class
 

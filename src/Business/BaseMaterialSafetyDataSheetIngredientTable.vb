@@ -276,7 +276,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' <param name="Sara313Value"></param>
     ''' <param name="ExposureLimitsValue"></param>
     ''' <param name="OzoneDepletingChemicalValue"></param>
-    Public Overridable Function NewRecord(ByVal ProductNumberValue as String, ByVal IngredientCASNoValue as String, ByVal IngredientNameValue as String, ByVal IngredientPercentValue as String, ByVal OSHAPELValue as String, ByVal ACGIHTLVValue as String, ByVal IngredientDimValue as String, ByVal Sara313Value as String, ByVal ExposureLimitsValue as String, ByVal OzoneDepletingChemicalValue as String) As KeyValue
+    Public Overridable Function NewRecord(ByVal ProductNumberValue As String, ByVal IngredientCASNoValue As String, ByVal IngredientNameValue As String, ByVal IngredientPercentValue As String, ByVal OSHAPELValue As String, ByVal ACGIHTLVValue As String, ByVal IngredientDimValue As String, ByVal Sara313Value As String, ByVal ExposureLimitsValue As String, ByVal OzoneDepletingChemicalValue As String) As KeyValue
         
         ' Every value goes through SetString as text, including the two BooleanColumn flags
         ' Sara313 and OzoneDepletingChemical.
@@ -314,26 +314,26 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' Gets a record from the Database given its ID.
     ''' </summary>
     ''' <param name="id"></param>
-    Public Overloads Function GetRecord(ByVal id as String, ByVal bMutable as Boolean) As MaterialSafetyDataSheetIngredientRecord
-        return CType(Me.GetRecordData(id, bMutable), MaterialSafetyDataSheetIngredientRecord)
+    Public Overloads Function GetRecord(ByVal id As String, ByVal bMutable As Boolean) As MaterialSafetyDataSheetIngredientRecord
+        Return CType(Me.GetRecordData(id, bMutable), MaterialSafetyDataSheetIngredientRecord)
     End Function
 
     ''' <summary>
     ''' Gets a record from the Database given its ID.
     ''' </summary>
     ''' <param name="id"></param>
-    Public Overloads Function GetRecord(ByVal id as KeyValue, ByVal bMutable as Boolean) As MaterialSafetyDataSheetIngredientRecord
-        return CType(Me.GetRecordData(id, bMutable), MaterialSafetyDataSheetIngredientRecord)
+    Public Overloads Function GetRecord(ByVal id As KeyValue, ByVal bMutable As Boolean) As MaterialSafetyDataSheetIngredientRecord
+        Return CType(Me.GetRecordData(id, bMutable), MaterialSafetyDataSheetIngredientRecord)
     End Function
 
     ''' <summary>
     ''' Gets a collection of records from the database given a WHERE clause.
     ''' </summary>
     ''' <param name="where"></param>
-    Public Overloads Shared Function GetRecords(ByVal where as String) As MaterialSafetyDataSheetIngredientRecord()
+    Public Overloads Shared Function GetRecords(ByVal where As String) As MaterialSafetyDataSheetIngredientRecord()
         ' Asks for the first page with a page size of MAX_BATCH_SIZE; callers wanting more rows
         ' must use the paged overload.
-        return GetRecords(where, Nothing, BaseTable.MIN_PAGE_NUMBER, BaseTable.MAX_BATCH_SIZE)
+        Return GetRecords(where, Nothing, BaseTable.MIN_PAGE_NUMBER, BaseTable.MAX_BATCH_SIZE)
     End Function
 		
     ''' <summary>
@@ -341,8 +341,8 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     ''' <param name="where"></param>
     ''' <param name="orderBy"></param>
-    Public Overloads Shared Function GetRecords(ByVal where as String, ByVal orderBy as SqlBuilderSortOrder) As MaterialSafetyDataSheetIngredientRecord()
-        return GetRecords(where, orderBy, BaseTable.MIN_PAGE_NUMBER, BaseTable.MAX_BATCH_SIZE)
+    Public Overloads Shared Function GetRecords(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As MaterialSafetyDataSheetIngredientRecord()
+        Return GetRecords(where, orderBy, BaseTable.MIN_PAGE_NUMBER, BaseTable.MAX_BATCH_SIZE)
     End Function
 
     ''' <summary>
@@ -352,11 +352,11 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' <param name="orderBy"></param>
     ''' <param name="pageIndex"></param>
     ''' <param name="pageSize"></param>
-    Public Overloads Shared Function GetRecords(ByVal where as String, ByVal orderBy as SqlBuilderSortOrder, ByVal pageIndex as Integer, ByVal pageSize as Integer) As MaterialSafetyDataSheetIngredientRecord()
+    Public Overloads Shared Function GetRecords(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As MaterialSafetyDataSheetIngredientRecord()
         
         ' A Nothing, empty or whitespace-only clause is passed on as a Nothing filter rather than
         ' as an empty SqlFilter.
-        Dim whereFilter as SqlFilter = Nothing
+        Dim whereFilter As SqlFilter = Nothing
         If Not where Is Nothing AndAlso where.Trim() <> "" Then
             whereFilter = New SqlFilter(where)
         End If
@@ -364,7 +364,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
         Dim recList As ArrayList = MaterialSafetyDataSheetIngredientTable.Instance.GetRecordList(whereFilter, orderBy, pageIndex, pageSize)
         ' Type.GetType with a bare type name searches only the executing assembly and mscorlib, so
         ' the record class must be in the same assembly as this one.
-        return CType(recList.ToArray(Type.GetType("MSDS.Business.MaterialSafetyDataSheetIngredientRecord")), MaterialSafetyDataSheetIngredientRecord())
+        Return CType(recList.ToArray(Type.GetType("MSDS.Business.MaterialSafetyDataSheetIngredientRecord")), MaterialSafetyDataSheetIngredientRecord())
 
     End Function
 
@@ -372,15 +372,15 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' Gets the number of records in the database given a WHERE clause.
     ''' </summary>
     ''' <param name="where"></param>
-    Public Overloads Shared Function GetRecordCount(ByVal where as String) As Long
+    Public Overloads Shared Function GetRecordCount(ByVal where As String) As Long
         
-        Dim whereFilter as SqlFilter = Nothing
+        Dim whereFilter As SqlFilter = Nothing
         If Not where Is Nothing AndAlso where.Trim() <> "" Then
             whereFilter = New SqlFilter(where)
         End If
             
         ' No sort order is passed because it cannot change a count.
-        return MaterialSafetyDataSheetIngredientTable.Instance.GetRecordListCount(whereFilter,Nothing)
+        Return MaterialSafetyDataSheetIngredientTable.Instance.GetRecordListCount(whereFilter,Nothing)
     
     End Function
 		
@@ -388,7 +388,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' Gets a single record from the database given a WHERE clause.
     ''' </summary>
     ''' <param name="where"></param>
-    Public Overloads Shared function GetRecord(ByVal where as String) As MaterialSafetyDataSheetIngredientRecord
+    Public Overloads Shared Function GetRecord(ByVal where As String) As MaterialSafetyDataSheetIngredientRecord
         ' The typed local picks the (String, SqlBuilderSortOrder) overload; a bare Nothing would
         ' be ambiguous with GetRecord(String, Boolean).
         Dim orderBy As SqlBuilderSortOrder = Nothing
@@ -400,9 +400,9 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     ''' <param name="where"></param>
     ''' <param name="orderBy"></param>
-    Public Overloads Shared function GetRecord(ByVal where as String, ByVal orderBy as SqlBuilderSortOrder) As MaterialSafetyDataSheetIngredientRecord
+    Public Overloads Shared Function GetRecord(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As MaterialSafetyDataSheetIngredientRecord
 
-        Dim whereFilter as SqlFilter = Nothing
+        Dim whereFilter As SqlFilter = Nothing
         If Not where Is Nothing AndAlso where.Trim() <> "" Then
             whereFilter = New SqlFilter(where)
         End If
@@ -423,7 +423,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' Creates a data table with the specified records from the database for a WHERE clause.
     ''' </summary>
     ''' <param name="where"></param>
-    Public Overloads Shared Function GetDataTable(ByVal where as String) As DataTable
+    Public Overloads Shared Function GetDataTable(ByVal where As String) As DataTable
         
         Dim recs As MaterialSafetyDataSheetIngredientRecord() = GetRecords(where)
         ' Goes through GetRecords, so the same MAX_BATCH_SIZE page applies to the table.
@@ -436,7 +436,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     ''' <param name="where"></param>
     ''' <param name="orderBy"></param>
-    Public Overloads Shared Function GetDataTable(ByVal where as String, ByVal orderBy as SqlBuilderSortOrder) As DataTable
+    Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
         
         Dim recs As MaterialSafetyDataSheetIngredientRecord() = GetRecords(where, orderBy)
         Return MaterialSafetyDataSheetIngredientTable.Instance.CreateDataTable(recs, Nothing)
@@ -450,7 +450,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' <param name="orderBy"></param>
     ''' <param name="pageIndex"></param>
     ''' <param name="pageSize"></param>
-    Public Overloads Shared Function GetDataTable(ByVal where as String, ByVal orderBy as SqlBuilderSortOrder, ByVal pageIndex as Integer, ByVal pageSize as Integer) As DataTable
+    Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
         
         Dim recs As MaterialSafetyDataSheetIngredientRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
         Return MaterialSafetyDataSheetIngredientTable.Instance.CreateDataTable(recs, Nothing)
@@ -461,7 +461,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' Deletes a set of records from the Database, given a WHERE clause.
     ''' </summary>
     ''' <param name="where"></param>
-    Public Overloads Shared Sub DeleteRecords(ByVal where as String)
+    Public Overloads Shared Sub DeleteRecords(ByVal where As String)
 
         If where Is Nothing OrElse where.Trim() = ""  Then
             ' Do not allow accidently deleting all the records.
@@ -480,9 +480,9 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' Exports the specified records from the database given a WHERE clause.
     ''' </summary>
     ''' <param name="where"></param>
-    Public Overloads Shared Function Export(ByVal where as String) As String
+    Public Overloads Shared Function Export(ByVal where As String) As String
         
-        Dim whereFilter as SqlFilter = Nothing
+        Dim whereFilter As SqlFilter = Nothing
         ' A blank clause is not rejected here; it is passed on as a Nothing filter, the same as in
         ' GetRecords.
         If Not where Is Nothing AndAlso where.Trim() <> "" Then

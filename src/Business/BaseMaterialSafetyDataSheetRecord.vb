@@ -40,8 +40,8 @@ Public Class BaseMaterialSafetyDataSheetRecord
 	''' Builds this record from an existing PrimaryKeyRecord, paired with the same shared table
 	''' object as the parameterless constructor.
 	''' </summary>
-	Protected Sub New(Byval Record As PrimaryKeyRecord)
-		MyBase.new(Record, TableUtils)
+	Protected Sub New(ByVal Record As PrimaryKeyRecord)
+		MyBase.New(Record, TableUtils)
 	End Sub
 	
 #End Region
@@ -65,9 +65,7 @@ Return MyBase.GetValue(TableUtils.ProductNumberColumn).ToString()
 	End Function				
 
 	Public Sub SetProductNumberFieldValue(ByVal val As ColumnValue)
-		' Visual Basic ignores case in identifiers, so setValue here and SetValue in the
-		' properties name the same base method.
-		MyBase.setValue(val, TableUtils.ProductNumberColumn)
+		MyBase.SetValue(val, TableUtils.ProductNumberColumn)
 	End Sub
 
 	''' <summary>
@@ -75,7 +73,7 @@ Return MyBase.GetValue(TableUtils.ProductNumberColumn).ToString()
 	''' check here.
 	''' </summary>
 	Public Sub SetProductNumberFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ProductNumberColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ProductNumberColumn)
 	End Sub
 
 
@@ -88,11 +86,11 @@ Return MyBase.GetValue(TableUtils.ProductNameColumn).ToString()
 	End Function				
 
 	Public Sub SetProductNameFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ProductNameColumn)
+		MyBase.SetValue(val, TableUtils.ProductNameColumn)
 	End Sub
 
 	Public Sub SetProductNameFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ProductNameColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ProductNameColumn)
 	End Sub
 
 
@@ -109,16 +107,16 @@ Return MyBase.GetValue(TableUtils.CategoryIDColumn).ToInt32()
 	End Function				
 
 	Public Sub SetCategoryIDFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.CategoryIDColumn)
+		MyBase.SetValue(val, TableUtils.CategoryIDColumn)
 	End Sub
 
 	''' <summary>
-	''' Numeric, date and Boolean columns hand strings to the base class's setstring, so the base
+	''' Numeric, date and Boolean columns hand strings to the base class's SetString, so the base
 	''' class parses the text, not this class. Text columns instead wrap the string directly in a
 	''' ColumnValue.
 	''' </summary>
 	Public Sub SetCategoryIDFieldValue(ByVal val As String)
-		MyBase.setstring(val, TableUtils.CategoryIDColumn)
+		MyBase.SetString(val, TableUtils.CategoryIDColumn)
 	End Sub
 
 	''' <summary>
@@ -128,15 +126,15 @@ Return MyBase.GetValue(TableUtils.CategoryIDColumn).ToInt32()
 	''' version.
 	''' </summary>
 	Public Sub SetCategoryIDFieldValue(ByVal val As Double)
-		MyBase.setValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 
 	Public Sub SetCategoryIDFieldValue(ByVal val As Decimal)
-		MyBase.setValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 
 	Public Sub SetCategoryIDFieldValue(ByVal val As Long)
-		MyBase.setValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 
 
@@ -152,19 +150,19 @@ Return MyBase.GetValue(TableUtils.DateofMSDSColumn).ToDateTime()
 	End Function				
 
 	Public Sub SetDateofMSDSFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.DateofMSDSColumn)
+		MyBase.SetValue(val, TableUtils.DateofMSDSColumn)
 	End Sub
 
 	''' <summary>
-	''' Like the numeric columns, string input goes to setstring, so the base class parses the date
+	''' Like the numeric columns, string input goes to SetString, so the base class parses the date
 	''' text.
 	''' </summary>
 	Public Sub SetDateofMSDSFieldValue(ByVal val As String)
-		MyBase.setstring(val, TableUtils.DateofMSDSColumn)
+		MyBase.SetString(val, TableUtils.DateofMSDSColumn)
 	End Sub
 
 	Public Sub SetDateofMSDSFieldValue(ByVal val As System.DateTime)
-		MyBase.setValue(New ColumnValue(val), TableUtils.DateofMSDSColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.DateofMSDSColumn)
 	End Sub
 
 
@@ -177,15 +175,15 @@ Return MyBase.GetValue(TableUtils.TechnicalReviewDateColumn).ToDateTime()
 	End Function				
 
 	Public Sub SetTechnicalReviewDateFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.TechnicalReviewDateColumn)
+		MyBase.SetValue(val, TableUtils.TechnicalReviewDateColumn)
 	End Sub
 
 	Public Sub SetTechnicalReviewDateFieldValue(ByVal val As String)
-		MyBase.setstring(val, TableUtils.TechnicalReviewDateColumn)
+		MyBase.SetString(val, TableUtils.TechnicalReviewDateColumn)
 	End Sub
 
 	Public Sub SetTechnicalReviewDateFieldValue(ByVal val As System.DateTime)
-		MyBase.setValue(New ColumnValue(val), TableUtils.TechnicalReviewDateColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.TechnicalReviewDateColumn)
 	End Sub
 
 
@@ -198,11 +196,11 @@ Return MyBase.GetValue(TableUtils.SubmitterColumn).ToString()
 	End Function				
 
 	Public Sub SetSubmitterFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.SubmitterColumn)
+		MyBase.SetValue(val, TableUtils.SubmitterColumn)
 	End Sub
 
 	Public Sub SetSubmitterFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.SubmitterColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.SubmitterColumn)
 	End Sub
 
 
@@ -215,11 +213,11 @@ Return MyBase.GetValue(TableUtils.TradeChemicalSynonymsColumn).ToString()
 	End Function				
 
 	Public Sub SetTradeChemicalSynonymsFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.TradeChemicalSynonymsColumn)
+		MyBase.SetValue(val, TableUtils.TradeChemicalSynonymsColumn)
 	End Sub
 
 	Public Sub SetTradeChemicalSynonymsFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.TradeChemicalSynonymsColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.TradeChemicalSynonymsColumn)
 	End Sub
 
 
@@ -232,11 +230,11 @@ Return MyBase.GetValue(TableUtils.FormulaColumn).ToString()
 	End Function				
 
 	Public Sub SetFormulaFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.FormulaColumn)
+		MyBase.SetValue(val, TableUtils.FormulaColumn)
 	End Sub
 
 	Public Sub SetFormulaFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.FormulaColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FormulaColumn)
 	End Sub
 
 
@@ -249,11 +247,11 @@ Return MyBase.GetValue(TableUtils.RTECSColumn).ToString()
 	End Function				
 
 	Public Sub SetRTECSFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.RTECSColumn)
+		MyBase.SetValue(val, TableUtils.RTECSColumn)
 	End Sub
 
 	Public Sub SetRTECSFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.RTECSColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.RTECSColumn)
 	End Sub
 
 
@@ -266,11 +264,11 @@ Return MyBase.GetValue(TableUtils.CASNumberColumn).ToString()
 	End Function				
 
 	Public Sub SetCASNumberFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.CASNumberColumn)
+		MyBase.SetValue(val, TableUtils.CASNumberColumn)
 	End Sub
 
 	Public Sub SetCASNumberFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.CASNumberColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CASNumberColumn)
 	End Sub
 
 
@@ -288,23 +286,23 @@ Return MyBase.GetValue(TableUtils.HealthColumn).ToInt16()
 	End Function				
 
 	Public Sub SetHealthFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.HealthColumn)
+		MyBase.SetValue(val, TableUtils.HealthColumn)
 	End Sub
 
 	Public Sub SetHealthFieldValue(ByVal val As String)
-		MyBase.setstring(val, TableUtils.HealthColumn)
+		MyBase.SetString(val, TableUtils.HealthColumn)
 	End Sub
 
 	Public Sub SetHealthFieldValue(ByVal val As Double)
-		MyBase.setValue(New ColumnValue(val), TableUtils.HealthColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.HealthColumn)
 	End Sub
 
 	Public Sub SetHealthFieldValue(ByVal val As Decimal)
-		MyBase.setValue(New ColumnValue(val), TableUtils.HealthColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.HealthColumn)
 	End Sub
 
 	Public Sub SetHealthFieldValue(ByVal val As Long)
-		MyBase.setValue(New ColumnValue(val), TableUtils.HealthColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.HealthColumn)
 	End Sub
 
 
@@ -317,23 +315,23 @@ Return MyBase.GetValue(TableUtils.FlammabilityColumn).ToInt16()
 	End Function				
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.FlammabilityColumn)
+		MyBase.SetValue(val, TableUtils.FlammabilityColumn)
 	End Sub
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As String)
-		MyBase.setstring(val, TableUtils.FlammabilityColumn)
+		MyBase.SetString(val, TableUtils.FlammabilityColumn)
 	End Sub
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As Double)
-		MyBase.setValue(New ColumnValue(val), TableUtils.FlammabilityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FlammabilityColumn)
 	End Sub
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As Decimal)
-		MyBase.setValue(New ColumnValue(val), TableUtils.FlammabilityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FlammabilityColumn)
 	End Sub
 
 	Public Sub SetFlammabilityFieldValue(ByVal val As Long)
-		MyBase.setValue(New ColumnValue(val), TableUtils.FlammabilityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FlammabilityColumn)
 	End Sub
 
 
@@ -346,23 +344,23 @@ Return MyBase.GetValue(TableUtils.ReactivityColumn).ToInt16()
 	End Function				
 
 	Public Sub SetReactivityFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ReactivityColumn)
+		MyBase.SetValue(val, TableUtils.ReactivityColumn)
 	End Sub
 
 	Public Sub SetReactivityFieldValue(ByVal val As String)
-		MyBase.setstring(val, TableUtils.ReactivityColumn)
+		MyBase.SetString(val, TableUtils.ReactivityColumn)
 	End Sub
 
 	Public Sub SetReactivityFieldValue(ByVal val As Double)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ReactivityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ReactivityColumn)
 	End Sub
 
 	Public Sub SetReactivityFieldValue(ByVal val As Decimal)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ReactivityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ReactivityColumn)
 	End Sub
 
 	Public Sub SetReactivityFieldValue(ByVal val As Long)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ReactivityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ReactivityColumn)
 	End Sub
 
 
@@ -375,11 +373,11 @@ Return MyBase.GetValue(TableUtils.ManufacturerNameColumn).ToString()
 	End Function				
 
 	Public Sub SetManufacturerNameFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ManufacturerNameColumn)
+		MyBase.SetValue(val, TableUtils.ManufacturerNameColumn)
 	End Sub
 
 	Public Sub SetManufacturerNameFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ManufacturerNameColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ManufacturerNameColumn)
 	End Sub
 
 
@@ -392,11 +390,11 @@ Return MyBase.GetValue(TableUtils.ManufacturerAddressColumn).ToString()
 	End Function				
 
 	Public Sub SetManufacturerAddressFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ManufacturerAddressColumn)
+		MyBase.SetValue(val, TableUtils.ManufacturerAddressColumn)
 	End Sub
 
 	Public Sub SetManufacturerAddressFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ManufacturerAddressColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ManufacturerAddressColumn)
 	End Sub
 
 
@@ -409,11 +407,11 @@ Return MyBase.GetValue(TableUtils.ManufacturerCountryColumn).ToString()
 	End Function				
 
 	Public Sub SetManufacturerCountryFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ManufacturerCountryColumn)
+		MyBase.SetValue(val, TableUtils.ManufacturerCountryColumn)
 	End Sub
 
 	Public Sub SetManufacturerCountryFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ManufacturerCountryColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ManufacturerCountryColumn)
 	End Sub
 
 
@@ -426,11 +424,11 @@ Return MyBase.GetValue(TableUtils.GeneralInfoTelephoneColumn).ToString()
 	End Function				
 
 	Public Sub SetGeneralInfoTelephoneFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.GeneralInfoTelephoneColumn)
+		MyBase.SetValue(val, TableUtils.GeneralInfoTelephoneColumn)
 	End Sub
 
 	Public Sub SetGeneralInfoTelephoneFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.GeneralInfoTelephoneColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.GeneralInfoTelephoneColumn)
 	End Sub
 
 
@@ -443,11 +441,11 @@ Return MyBase.GetValue(TableUtils.EmergencyTelephoneColumn).ToString()
 	End Function				
 
 	Public Sub SetEmergencyTelephoneFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.EmergencyTelephoneColumn)
+		MyBase.SetValue(val, TableUtils.EmergencyTelephoneColumn)
 	End Sub
 
 	Public Sub SetEmergencyTelephoneFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.EmergencyTelephoneColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.EmergencyTelephoneColumn)
 	End Sub
 
 
@@ -460,11 +458,11 @@ Return MyBase.GetValue(TableUtils.CAGEColumn).ToString()
 	End Function				
 
 	Public Sub SetCAGEFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.CAGEColumn)
+		MyBase.SetValue(val, TableUtils.CAGEColumn)
 	End Sub
 
 	Public Sub SetCAGEFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.CAGEColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CAGEColumn)
 	End Sub
 
 
@@ -477,11 +475,11 @@ Return MyBase.GetValue(TableUtils.PreparerNameColumn).ToString()
 	End Function				
 
 	Public Sub SetPreparerNameFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.PreparerNameColumn)
+		MyBase.SetValue(val, TableUtils.PreparerNameColumn)
 	End Sub
 
 	Public Sub SetPreparerNameFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.PreparerNameColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PreparerNameColumn)
 	End Sub
 
 
@@ -494,11 +492,11 @@ Return MyBase.GetValue(TableUtils.PreparerAddressColumn).ToString()
 	End Function				
 
 	Public Sub SetPreparerAddressFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.PreparerAddressColumn)
+		MyBase.SetValue(val, TableUtils.PreparerAddressColumn)
 	End Sub
 
 	Public Sub SetPreparerAddressFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.PreparerAddressColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PreparerAddressColumn)
 	End Sub
 
 
@@ -511,11 +509,11 @@ Return MyBase.GetValue(TableUtils.PreparerTelephoneColumn).ToString()
 	End Function				
 
 	Public Sub SetPreparerTelephoneFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.PreparerTelephoneColumn)
+		MyBase.SetValue(val, TableUtils.PreparerTelephoneColumn)
 	End Sub
 
 	Public Sub SetPreparerTelephoneFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.PreparerTelephoneColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PreparerTelephoneColumn)
 	End Sub
 
 
@@ -528,11 +526,11 @@ Return MyBase.GetValue(TableUtils.ContractorNameColumn).ToString()
 	End Function				
 
 	Public Sub SetContractorNameFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ContractorNameColumn)
+		MyBase.SetValue(val, TableUtils.ContractorNameColumn)
 	End Sub
 
 	Public Sub SetContractorNameFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ContractorNameColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ContractorNameColumn)
 	End Sub
 
 
@@ -545,11 +543,11 @@ Return MyBase.GetValue(TableUtils.ContractorAddressColumn).ToString()
 	End Function				
 
 	Public Sub SetContractorAddressFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ContractorAddressColumn)
+		MyBase.SetValue(val, TableUtils.ContractorAddressColumn)
 	End Sub
 
 	Public Sub SetContractorAddressFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ContractorAddressColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ContractorAddressColumn)
 	End Sub
 
 
@@ -562,11 +560,11 @@ Return MyBase.GetValue(TableUtils.ContractorTelephoneColumn).ToString()
 	End Function				
 
 	Public Sub SetContractorTelephoneFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ContractorTelephoneColumn)
+		MyBase.SetValue(val, TableUtils.ContractorTelephoneColumn)
 	End Sub
 
 	Public Sub SetContractorTelephoneFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ContractorTelephoneColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ContractorTelephoneColumn)
 	End Sub
 
 
@@ -579,11 +577,11 @@ Return MyBase.GetValue(TableUtils.CompositonInfoOnIngredientsColumn).ToString()
 	End Function				
 
 	Public Sub SetCompositonInfoOnIngredientsFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.CompositonInfoOnIngredientsColumn)
+		MyBase.SetValue(val, TableUtils.CompositonInfoOnIngredientsColumn)
 	End Sub
 
 	Public Sub SetCompositonInfoOnIngredientsFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.CompositonInfoOnIngredientsColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CompositonInfoOnIngredientsColumn)
 	End Sub
 
 
@@ -596,11 +594,11 @@ Return MyBase.GetValue(TableUtils.HazardsIdentificationColumn).ToString()
 	End Function				
 
 	Public Sub SetHazardsIdentificationFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.HazardsIdentificationColumn)
+		MyBase.SetValue(val, TableUtils.HazardsIdentificationColumn)
 	End Sub
 
 	Public Sub SetHazardsIdentificationFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.HazardsIdentificationColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.HazardsIdentificationColumn)
 	End Sub
 
 
@@ -613,11 +611,11 @@ Return MyBase.GetValue(TableUtils.FirstAidMeasuresColumn).ToString()
 	End Function				
 
 	Public Sub SetFirstAidMeasuresFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.FirstAidMeasuresColumn)
+		MyBase.SetValue(val, TableUtils.FirstAidMeasuresColumn)
 	End Sub
 
 	Public Sub SetFirstAidMeasuresFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.FirstAidMeasuresColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FirstAidMeasuresColumn)
 	End Sub
 
 
@@ -630,11 +628,11 @@ Return MyBase.GetValue(TableUtils.FireFightingMeasureColumn).ToString()
 	End Function				
 
 	Public Sub SetFireFightingMeasureFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.FireFightingMeasureColumn)
+		MyBase.SetValue(val, TableUtils.FireFightingMeasureColumn)
 	End Sub
 
 	Public Sub SetFireFightingMeasureFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.FireFightingMeasureColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FireFightingMeasureColumn)
 	End Sub
 
 
@@ -647,11 +645,11 @@ Return MyBase.GetValue(TableUtils.FireFightingProcedureColumn).ToString()
 	End Function				
 
 	Public Sub SetFireFightingProcedureFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.FireFightingProcedureColumn)
+		MyBase.SetValue(val, TableUtils.FireFightingProcedureColumn)
 	End Sub
 
 	Public Sub SetFireFightingProcedureFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.FireFightingProcedureColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FireFightingProcedureColumn)
 	End Sub
 
 
@@ -664,11 +662,11 @@ Return MyBase.GetValue(TableUtils.FireExtinguisherTypeColumn).ToString()
 	End Function				
 
 	Public Sub SetFireExtinguisherTypeFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.FireExtinguisherTypeColumn)
+		MyBase.SetValue(val, TableUtils.FireExtinguisherTypeColumn)
 	End Sub
 
 	Public Sub SetFireExtinguisherTypeFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.FireExtinguisherTypeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FireExtinguisherTypeColumn)
 	End Sub
 
 
@@ -681,11 +679,11 @@ Return MyBase.GetValue(TableUtils.FireExplosionHazardsColumn).ToString()
 	End Function				
 
 	Public Sub SetFireExplosionHazardsFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.FireExplosionHazardsColumn)
+		MyBase.SetValue(val, TableUtils.FireExplosionHazardsColumn)
 	End Sub
 
 	Public Sub SetFireExplosionHazardsFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.FireExplosionHazardsColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FireExplosionHazardsColumn)
 	End Sub
 
 
@@ -698,11 +696,11 @@ Return MyBase.GetValue(TableUtils.AccidentalReleaseMeasureColumn).ToString()
 	End Function				
 
 	Public Sub SetAccidentalReleaseMeasureFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.AccidentalReleaseMeasureColumn)
+		MyBase.SetValue(val, TableUtils.AccidentalReleaseMeasureColumn)
 	End Sub
 
 	Public Sub SetAccidentalReleaseMeasureFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.AccidentalReleaseMeasureColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.AccidentalReleaseMeasureColumn)
 	End Sub
 
 
@@ -715,11 +713,11 @@ Return MyBase.GetValue(TableUtils.HandlingandStorageColumn).ToString()
 	End Function				
 
 	Public Sub SetHandlingandStorageFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.HandlingandStorageColumn)
+		MyBase.SetValue(val, TableUtils.HandlingandStorageColumn)
 	End Sub
 
 	Public Sub SetHandlingandStorageFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.HandlingandStorageColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.HandlingandStorageColumn)
 	End Sub
 
 
@@ -732,11 +730,11 @@ Return MyBase.GetValue(TableUtils.ExposureControlsProtectionColumn).ToString()
 	End Function				
 
 	Public Sub SetExposureControlsProtectionFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ExposureControlsProtectionColumn)
+		MyBase.SetValue(val, TableUtils.ExposureControlsProtectionColumn)
 	End Sub
 
 	Public Sub SetExposureControlsProtectionFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ExposureControlsProtectionColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ExposureControlsProtectionColumn)
 	End Sub
 
 
@@ -749,11 +747,11 @@ Return MyBase.GetValue(TableUtils.RespiratoryProtectionColumn).ToString()
 	End Function				
 
 	Public Sub SetRespiratoryProtectionFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.RespiratoryProtectionColumn)
+		MyBase.SetValue(val, TableUtils.RespiratoryProtectionColumn)
 	End Sub
 
 	Public Sub SetRespiratoryProtectionFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.RespiratoryProtectionColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.RespiratoryProtectionColumn)
 	End Sub
 
 
@@ -766,11 +764,11 @@ Return MyBase.GetValue(TableUtils.VentilationColumn).ToString()
 	End Function				
 
 	Public Sub SetVentilationFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.VentilationColumn)
+		MyBase.SetValue(val, TableUtils.VentilationColumn)
 	End Sub
 
 	Public Sub SetVentilationFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.VentilationColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.VentilationColumn)
 	End Sub
 
 
@@ -780,22 +778,22 @@ Return MyBase.GetValue(TableUtils.VentilationColumn).ToString()
 
 	''' <summary>
 	''' The two ventilation flags are the only Boolean columns. Besides Boolean they accept a string
-	''' through setstring, leaving the text-to-Boolean parsing to the base class.
+	''' through SetString, leaving the text-to-Boolean parsing to the base class.
 	''' </summary>
 	Public Function GetVentilationMechanicalFieldValue() As Boolean
 Return MyBase.GetValue(TableUtils.VentilationMechanicalColumn).ToBoolean()
 	End Function				
 
 	Public Sub SetVentilationMechanicalFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.VentilationMechanicalColumn)
+		MyBase.SetValue(val, TableUtils.VentilationMechanicalColumn)
 	End Sub
 
 	Public Sub SetVentilationMechanicalFieldValue(ByVal val As String)
-		MyBase.setstring(val, TableUtils.VentilationMechanicalColumn)
+		MyBase.SetString(val, TableUtils.VentilationMechanicalColumn)
 	End Sub
 
 	Public Sub SetVentilationMechanicalFieldValue(ByVal val As Boolean)
-		MyBase.setValue(New ColumnValue(val), TableUtils.VentilationMechanicalColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.VentilationMechanicalColumn)
 	End Sub
 
 
@@ -808,15 +806,15 @@ Return MyBase.GetValue(TableUtils.VentilationLocalExhaustColumn).ToBoolean()
 	End Function				
 
 	Public Sub SetVentilationLocalExhaustFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.VentilationLocalExhaustColumn)
+		MyBase.SetValue(val, TableUtils.VentilationLocalExhaustColumn)
 	End Sub
 
 	Public Sub SetVentilationLocalExhaustFieldValue(ByVal val As String)
-		MyBase.setstring(val, TableUtils.VentilationLocalExhaustColumn)
+		MyBase.SetString(val, TableUtils.VentilationLocalExhaustColumn)
 	End Sub
 
 	Public Sub SetVentilationLocalExhaustFieldValue(ByVal val As Boolean)
-		MyBase.setValue(New ColumnValue(val), TableUtils.VentilationLocalExhaustColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.VentilationLocalExhaustColumn)
 	End Sub
 
 
@@ -829,11 +827,11 @@ Return MyBase.GetValue(TableUtils.HandProtectionColumn).ToString()
 	End Function				
 
 	Public Sub SetHandProtectionFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.HandProtectionColumn)
+		MyBase.SetValue(val, TableUtils.HandProtectionColumn)
 	End Sub
 
 	Public Sub SetHandProtectionFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.HandProtectionColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.HandProtectionColumn)
 	End Sub
 
 
@@ -846,11 +844,11 @@ Return MyBase.GetValue(TableUtils.EyeProtectionColumn).ToString()
 	End Function				
 
 	Public Sub SetEyeProtectionFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.EyeProtectionColumn)
+		MyBase.SetValue(val, TableUtils.EyeProtectionColumn)
 	End Sub
 
 	Public Sub SetEyeProtectionFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.EyeProtectionColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.EyeProtectionColumn)
 	End Sub
 
 
@@ -863,11 +861,11 @@ Return MyBase.GetValue(TableUtils.OtherProtectiveEquipmentColumn).ToString()
 	End Function				
 
 	Public Sub SetOtherProtectiveEquipmentFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.OtherProtectiveEquipmentColumn)
+		MyBase.SetValue(val, TableUtils.OtherProtectiveEquipmentColumn)
 	End Sub
 
 	Public Sub SetOtherProtectiveEquipmentFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.OtherProtectiveEquipmentColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.OtherProtectiveEquipmentColumn)
 	End Sub
 
 
@@ -880,11 +878,11 @@ Return MyBase.GetValue(TableUtils.PhysicalChemicalPropertiesColumn).ToString()
 	End Function				
 
 	Public Sub SetPhysicalChemicalPropertiesFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.PhysicalChemicalPropertiesColumn)
+		MyBase.SetValue(val, TableUtils.PhysicalChemicalPropertiesColumn)
 	End Sub
 
 	Public Sub SetPhysicalChemicalPropertiesFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.PhysicalChemicalPropertiesColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PhysicalChemicalPropertiesColumn)
 	End Sub
 
 
@@ -897,11 +895,11 @@ Return MyBase.GetValue(TableUtils.MeltingPointColumn).ToString()
 	End Function				
 
 	Public Sub SetMeltingPointFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.MeltingPointColumn)
+		MyBase.SetValue(val, TableUtils.MeltingPointColumn)
 	End Sub
 
 	Public Sub SetMeltingPointFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.MeltingPointColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.MeltingPointColumn)
 	End Sub
 
 
@@ -914,11 +912,11 @@ Return MyBase.GetValue(TableUtils.BoilingPointColumn).ToString()
 	End Function				
 
 	Public Sub SetBoilingPointFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.BoilingPointColumn)
+		MyBase.SetValue(val, TableUtils.BoilingPointColumn)
 	End Sub
 
 	Public Sub SetBoilingPointFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.BoilingPointColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.BoilingPointColumn)
 	End Sub
 
 
@@ -931,11 +929,11 @@ Return MyBase.GetValue(TableUtils.VaporPressureColumn).ToString()
 	End Function				
 
 	Public Sub SetVaporPressureFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.VaporPressureColumn)
+		MyBase.SetValue(val, TableUtils.VaporPressureColumn)
 	End Sub
 
 	Public Sub SetVaporPressureFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.VaporPressureColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.VaporPressureColumn)
 	End Sub
 
 
@@ -948,11 +946,11 @@ Return MyBase.GetValue(TableUtils.VaporDensityColumn).ToString()
 	End Function				
 
 	Public Sub SetVaporDensityFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.VaporDensityColumn)
+		MyBase.SetValue(val, TableUtils.VaporDensityColumn)
 	End Sub
 
 	Public Sub SetVaporDensityFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.VaporDensityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.VaporDensityColumn)
 	End Sub
 
 
@@ -965,11 +963,11 @@ Return MyBase.GetValue(TableUtils.SolubilityInWaterColumn).ToString()
 	End Function				
 
 	Public Sub SetSolubilityInWaterFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.SolubilityInWaterColumn)
+		MyBase.SetValue(val, TableUtils.SolubilityInWaterColumn)
 	End Sub
 
 	Public Sub SetSolubilityInWaterFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.SolubilityInWaterColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.SolubilityInWaterColumn)
 	End Sub
 
 
@@ -982,11 +980,11 @@ Return MyBase.GetValue(TableUtils.AppearanceAndOdorColumn).ToString()
 	End Function				
 
 	Public Sub SetAppearanceAndOdorFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.AppearanceAndOdorColumn)
+		MyBase.SetValue(val, TableUtils.AppearanceAndOdorColumn)
 	End Sub
 
 	Public Sub SetAppearanceAndOdorFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.AppearanceAndOdorColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.AppearanceAndOdorColumn)
 	End Sub
 
 
@@ -999,11 +997,11 @@ Return MyBase.GetValue(TableUtils.FlashPointColumn).ToString()
 	End Function				
 
 	Public Sub SetFlashPointFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.FlashPointColumn)
+		MyBase.SetValue(val, TableUtils.FlashPointColumn)
 	End Sub
 
 	Public Sub SetFlashPointFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.FlashPointColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FlashPointColumn)
 	End Sub
 
 
@@ -1016,11 +1014,11 @@ Return MyBase.GetValue(TableUtils.SpecificGravityColumn).ToString()
 	End Function				
 
 	Public Sub SetSpecificGravityFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.SpecificGravityColumn)
+		MyBase.SetValue(val, TableUtils.SpecificGravityColumn)
 	End Sub
 
 	Public Sub SetSpecificGravityFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.SpecificGravityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.SpecificGravityColumn)
 	End Sub
 
 
@@ -1033,11 +1031,11 @@ Return MyBase.GetValue(TableUtils.PercentVolatileByVolumeColumn).ToString()
 	End Function				
 
 	Public Sub SetPercentVolatileByVolumeFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.PercentVolatileByVolumeColumn)
+		MyBase.SetValue(val, TableUtils.PercentVolatileByVolumeColumn)
 	End Sub
 
 	Public Sub SetPercentVolatileByVolumeFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.PercentVolatileByVolumeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PercentVolatileByVolumeColumn)
 	End Sub
 
 
@@ -1050,11 +1048,11 @@ Return MyBase.GetValue(TableUtils.EvaporationRateColumn).ToString()
 	End Function				
 
 	Public Sub SetEvaporationRateFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.EvaporationRateColumn)
+		MyBase.SetValue(val, TableUtils.EvaporationRateColumn)
 	End Sub
 
 	Public Sub SetEvaporationRateFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.EvaporationRateColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.EvaporationRateColumn)
 	End Sub
 
 
@@ -1067,11 +1065,11 @@ Return MyBase.GetValue(TableUtils.EvaporationStandardColumn).ToString()
 	End Function				
 
 	Public Sub SetEvaporationStandardFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.EvaporationStandardColumn)
+		MyBase.SetValue(val, TableUtils.EvaporationStandardColumn)
 	End Sub
 
 	Public Sub SetEvaporationStandardFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.EvaporationStandardColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.EvaporationStandardColumn)
 	End Sub
 
 
@@ -1084,11 +1082,11 @@ Return MyBase.GetValue(TableUtils.AutoIgnitionTemperatureColumn).ToString()
 	End Function				
 
 	Public Sub SetAutoIgnitionTemperatureFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.AutoIgnitionTemperatureColumn)
+		MyBase.SetValue(val, TableUtils.AutoIgnitionTemperatureColumn)
 	End Sub
 
 	Public Sub SetAutoIgnitionTemperatureFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.AutoIgnitionTemperatureColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.AutoIgnitionTemperatureColumn)
 	End Sub
 
 
@@ -1101,11 +1099,11 @@ Return MyBase.GetValue(TableUtils.LowerFlammLimitIinAirColumn).ToString()
 	End Function				
 
 	Public Sub SetLowerFlammLimitIinAirFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.LowerFlammLimitIinAirColumn)
+		MyBase.SetValue(val, TableUtils.LowerFlammLimitIinAirColumn)
 	End Sub
 
 	Public Sub SetLowerFlammLimitIinAirFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.LowerFlammLimitIinAirColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.LowerFlammLimitIinAirColumn)
 	End Sub
 
 
@@ -1118,11 +1116,11 @@ Return MyBase.GetValue(TableUtils.UpperFlammLimitIinAirColumn).ToString()
 	End Function				
 
 	Public Sub SetUpperFlammLimitIinAirFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.UpperFlammLimitIinAirColumn)
+		MyBase.SetValue(val, TableUtils.UpperFlammLimitIinAirColumn)
 	End Sub
 
 	Public Sub SetUpperFlammLimitIinAirFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.UpperFlammLimitIinAirColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.UpperFlammLimitIinAirColumn)
 	End Sub
 
 
@@ -1135,11 +1133,11 @@ Return MyBase.GetValue(TableUtils.StabilityReactivityDataColumn).ToString()
 	End Function				
 
 	Public Sub SetStabilityReactivityDataFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.StabilityReactivityDataColumn)
+		MyBase.SetValue(val, TableUtils.StabilityReactivityDataColumn)
 	End Sub
 
 	Public Sub SetStabilityReactivityDataFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.StabilityReactivityDataColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.StabilityReactivityDataColumn)
 	End Sub
 
 
@@ -1152,11 +1150,11 @@ Return MyBase.GetValue(TableUtils.StabilityColumn).ToString()
 	End Function				
 
 	Public Sub SetStabilityFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.StabilityColumn)
+		MyBase.SetValue(val, TableUtils.StabilityColumn)
 	End Sub
 
 	Public Sub SetStabilityFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.StabilityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.StabilityColumn)
 	End Sub
 
 
@@ -1169,11 +1167,11 @@ Return MyBase.GetValue(TableUtils.MaterialsToAvoidColumn).ToString()
 	End Function				
 
 	Public Sub SetMaterialsToAvoidFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.MaterialsToAvoidColumn)
+		MyBase.SetValue(val, TableUtils.MaterialsToAvoidColumn)
 	End Sub
 
 	Public Sub SetMaterialsToAvoidFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.MaterialsToAvoidColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.MaterialsToAvoidColumn)
 	End Sub
 
 
@@ -1186,11 +1184,11 @@ Return MyBase.GetValue(TableUtils.HazardousDecompositionProductsColumn).ToString
 	End Function				
 
 	Public Sub SetHazardousDecompositionProductsFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.HazardousDecompositionProductsColumn)
+		MyBase.SetValue(val, TableUtils.HazardousDecompositionProductsColumn)
 	End Sub
 
 	Public Sub SetHazardousDecompositionProductsFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.HazardousDecompositionProductsColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.HazardousDecompositionProductsColumn)
 	End Sub
 
 
@@ -1203,11 +1201,11 @@ Return MyBase.GetValue(TableUtils.HazardousPolymerizationColumn).ToString()
 	End Function				
 
 	Public Sub SetHazardousPolymerizationFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.HazardousPolymerizationColumn)
+		MyBase.SetValue(val, TableUtils.HazardousPolymerizationColumn)
 	End Sub
 
 	Public Sub SetHazardousPolymerizationFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.HazardousPolymerizationColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.HazardousPolymerizationColumn)
 	End Sub
 
 
@@ -1220,11 +1218,11 @@ Return MyBase.GetValue(TableUtils.ToxicologicalInformationColumn).ToString()
 	End Function				
 
 	Public Sub SetToxicologicalInformationFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ToxicologicalInformationColumn)
+		MyBase.SetValue(val, TableUtils.ToxicologicalInformationColumn)
 	End Sub
 
 	Public Sub SetToxicologicalInformationFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ToxicologicalInformationColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ToxicologicalInformationColumn)
 	End Sub
 
 
@@ -1237,11 +1235,11 @@ Return MyBase.GetValue(TableUtils.ConditionToAvoidColumn).ToString()
 	End Function				
 
 	Public Sub SetConditionToAvoidFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.ConditionToAvoidColumn)
+		MyBase.SetValue(val, TableUtils.ConditionToAvoidColumn)
 	End Sub
 
 	Public Sub SetConditionToAvoidFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.ConditionToAvoidColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ConditionToAvoidColumn)
 	End Sub
 
 
@@ -1254,11 +1252,11 @@ Return MyBase.GetValue(TableUtils.EcologicalInformationColumn).ToString()
 	End Function				
 
 	Public Sub SetEcologicalInformationFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.EcologicalInformationColumn)
+		MyBase.SetValue(val, TableUtils.EcologicalInformationColumn)
 	End Sub
 
 	Public Sub SetEcologicalInformationFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.EcologicalInformationColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.EcologicalInformationColumn)
 	End Sub
 
 
@@ -1271,11 +1269,11 @@ Return MyBase.GetValue(TableUtils.DisposalConsiderationsColumn).ToString()
 	End Function				
 
 	Public Sub SetDisposalConsiderationsFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.DisposalConsiderationsColumn)
+		MyBase.SetValue(val, TableUtils.DisposalConsiderationsColumn)
 	End Sub
 
 	Public Sub SetDisposalConsiderationsFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.DisposalConsiderationsColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.DisposalConsiderationsColumn)
 	End Sub
 
 
@@ -1288,11 +1286,11 @@ Return MyBase.GetValue(TableUtils.TransportInformationColumn).ToString()
 	End Function				
 
 	Public Sub SetTransportInformationFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.TransportInformationColumn)
+		MyBase.SetValue(val, TableUtils.TransportInformationColumn)
 	End Sub
 
 	Public Sub SetTransportInformationFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.TransportInformationColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.TransportInformationColumn)
 	End Sub
 
 
@@ -1305,11 +1303,11 @@ Return MyBase.GetValue(TableUtils.RegulatoryInformationColumn).ToString()
 	End Function				
 
 	Public Sub SetRegulatoryInformationFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.RegulatoryInformationColumn)
+		MyBase.SetValue(val, TableUtils.RegulatoryInformationColumn)
 	End Sub
 
 	Public Sub SetRegulatoryInformationFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.RegulatoryInformationColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.RegulatoryInformationColumn)
 	End Sub
 
 
@@ -1322,11 +1320,11 @@ Return MyBase.GetValue(TableUtils.OtherInformationColumn).ToString()
 	End Function				
 
 	Public Sub SetOtherInformationFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.OtherInformationColumn)
+		MyBase.SetValue(val, TableUtils.OtherInformationColumn)
 	End Sub
 
 	Public Sub SetOtherInformationFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.OtherInformationColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.OtherInformationColumn)
 	End Sub
 
 
@@ -1339,11 +1337,11 @@ Return MyBase.GetValue(TableUtils.HAZCOMLabelInformationColumn).ToString()
 	End Function				
 
 	Public Sub SetHAZCOMLabelInformationFieldValue(ByVal val As ColumnValue)
-		MyBase.setValue(val, TableUtils.HAZCOMLabelInformationColumn)
+		MyBase.SetValue(val, TableUtils.HAZCOMLabelInformationColumn)
 	End Sub
 
 	Public Sub SetHAZCOMLabelInformationFieldValue(ByVal val As String)
-		MyBase.setValue(New ColumnValue(val), TableUtils.HAZCOMLabelInformationColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.HAZCOMLabelInformationColumn)
 	End Sub
 
 				

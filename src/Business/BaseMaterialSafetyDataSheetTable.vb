@@ -28,7 +28,7 @@ Namespace Business
 	''' initializers after MyBase.New and before the rest of the constructor, so the string is
 	''' already set when Initialize runs.
 	''' </summary>
-	Private ReadOnly TableDefinitionString as string = MaterialSafetyDataSheetDefinition.GetXMLString()
+	Private ReadOnly TableDefinitionString As String = MaterialSafetyDataSheetDefinition.GetXMLString()
 	
 	
 #Region "Constructor"
@@ -37,7 +37,7 @@ Namespace Business
 	' Protected constructor to prevent any object instantiation of this class.  This table is a "singleton" and
 	' the Instance property (defined in the subclass but initialized in this class) should be used instead.
 	'
-	protected sub New()
+	Protected Sub New()
 		' MyBase.New must be the first statement, so PrimaryKeyTable is set up before Initialize
 		' assigns TableDefinition, ConnectionName and DataAdapter.
 		MyBase.New()
@@ -45,38 +45,38 @@ Namespace Business
 		' therefore runs before that subclass's own field initializers and constructor body, and
 		' it must not depend on either of them.
 		Initialize()
-	End sub
+	End Sub
 	
 	''' <summary>
 	''' Builds the table metadata in a fixed order: the XML definition, then the TableDefinition it
 	''' fills, then the connection name, then the data adapter that uses that name. Each step reads
 	''' what the step before it set, so the statements cannot be reordered.
 	''' </summary>
-	protected overridable sub Initialize()
+	Protected Overridable Sub Initialize()
 		
 		' All column and connection metadata come from this one string. The column order it
 		' defines is what the index-based column properties rely on.
-		Dim definition as XmlTableDefinition = new XmlTableDefinition(TableDefinitionString)
+		Dim definition As XmlTableDefinition = New XmlTableDefinition(TableDefinitionString)
 		' A new TableDefinition is assigned on every call, so running Initialize again discards
 		' the definition this instance held before.
-		me.TableDefinition = new TableDefinition()
+		Me.TableDefinition = New TableDefinition()
 		' CreateQualifiedName joins its arguments as "MSDS.Business.MaterialSafetyDataSheetTable,
 		' App_Code", an assembly-qualified type name. Renaming the subclass or moving it out of
 		' App_Code requires changing this string.
-		me.TableDefinition.TableClassName =  System.Reflection.Assembly.CreateQualifiedName("App_Code", "MSDS.Business.MaterialSafetyDataSheetTable")
+		Me.TableDefinition.TableClassName =  System.Reflection.Assembly.CreateQualifiedName("App_Code", "MSDS.Business.MaterialSafetyDataSheetTable")
 		
 		
 	
 		' The column properties below index into what this call puts into TableDefinition. It must
 		' follow the creation of TableDefinition and the setting of its class name, and it must
 		' run before any column property is read.
-		definition.InitializeTableDefinition(me.TableDefinition)
+		definition.InitializeTableDefinition(Me.TableDefinition)
 		' This is read from the same definition. The adapter created below receives it, so it has
 		' to be set first.
-		me.ConnectionName = definition.GetConnectionName()
+		Me.ConnectionName = definition.GetConnectionName()
 		' This name has the same form: "MSDS.Business.MaterialSafetyDataSheetRecord, App_Code". It
 		' must name the record class that the shared methods below cast their results to.
-		me.RecordClassName =System.Reflection.Assembly.CreateQualifiedName("App_Code", "MSDS.Business.MaterialSafetyDataSheetRecord")
+		Me.RecordClassName =System.Reflection.Assembly.CreateQualifiedName("App_Code", "MSDS.Business.MaterialSafetyDataSheetRecord")
 
 		' This value matches the assembly name used in the two qualified type names above, so the
 		' three must be changed together.
@@ -84,15 +84,15 @@ Namespace Business
 		
 		' Each table instance gets its own adapter, created only after the connection name is
 		' known.
-		Me.DataAdapter = new MSDS.Data.MaterialSafetyDataSheetSqlTable()
+		Me.DataAdapter = New MSDS.Data.MaterialSafetyDataSheetSqlTable()
 		' The connection name must already have been read from the
 		' definition, a few lines above.
-		Me.DataAdapter.ConnectionName = me.ConnectionName
+		Me.DataAdapter.ConnectionName = Me.ConnectionName
 		' This is done last because the adapter's metadata exists only once the adapter has been
 		' created above.
-		me.TableDefinition.AdapterMetaData = me.DataAdapter.AdapterMetaData
+		Me.TableDefinition.AdapterMetaData = Me.DataAdapter.AdapterMetaData
 		
-	End sub
+	End Sub
 	
 #End Region
 	
