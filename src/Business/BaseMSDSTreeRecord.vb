@@ -9,7 +9,7 @@ Imports BaseClasses.Client
 Imports BaseClasses.Utils
 
 Imports MSDS.Business
-Imports MSDS.DataAccess
+Imports MSDS.Data
 
 
 Namespace Business
