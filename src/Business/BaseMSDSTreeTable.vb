@@ -96,7 +96,7 @@ Public Class BaseMSDSTreeTable
         Get
             ' Reading this shared property goes through Instance. The first access therefore runs
             ' the whole table initialization.
-            Return MSDSTreeTable.Instance.TableDefinition.ColumnList(0).UniqueName
+            Return CType(MSDSTreeTable.Instance.TableDefinition.ColumnList(0), BaseClasses.Data.BaseColumn).UniqueName
         End Get
     End Property
 
@@ -116,7 +116,7 @@ Public Class BaseMSDSTreeTable
     ''' </summary>
     Public Shared ReadOnly Property PARENT_IDName() As String
         Get
-            Return MSDSTreeTable.Instance.TableDefinition.ColumnList(1).UniqueName
+            Return CType(MSDSTreeTable.Instance.TableDefinition.ColumnList(1), BaseClasses.Data.BaseColumn).UniqueName
         End Get
     End Property
 
@@ -136,7 +136,7 @@ Public Class BaseMSDSTreeTable
     ''' </summary>
     Public Shared ReadOnly Property CategoryName() As String
         Get
-            Return MSDSTreeTable.Instance.TableDefinition.ColumnList(2).UniqueName
+            Return CType(MSDSTreeTable.Instance.TableDefinition.ColumnList(2), BaseClasses.Data.BaseColumn).UniqueName
         End Get
     End Property
 

@@ -66,7 +66,9 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
         Me.ApplicationName = "App_Code"
     
         Me.DataAdapter = New MSDS.Data.MaterialSafetyDataSheetIngredientSqlTable()
-        Me.DataAdapter.ConnectionName = Me.ConnectionName
+        ' The cast throws InvalidCastException if the adapter does not derive from
+        ' MicrosoftDynamicSQLAdapter.
+        CType(Me.DataAdapter, SqlProvider.MicrosoftDynamicSQLAdapter).ConnectionName = Me.ConnectionName
         ' Copied last so the definition carries the metadata of the adapter just configured.
         Me.TableDefinition.AdapterMetaData = Me.DataAdapter.AdapterMetaData
     
@@ -94,7 +96,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
         Get
             ' The shared name accessors read from the singleton Instance rather than Me, so they
             ' work without an instance but create Instance on first use.
-            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(0).UniqueName
+            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
         End Get
     End Property
 
@@ -111,7 +113,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property IngredientCASNoName() As String
         Get
-            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(1).UniqueName
+            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
         End Get
     End Property
 
@@ -128,7 +130,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property IngredientNameName() As String
         Get
-            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(2).UniqueName
+            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
         End Get
     End Property
 
@@ -145,7 +147,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property IngredientPercentName() As String
         Get
-            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(3).UniqueName
+            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
         End Get
     End Property
 
@@ -162,7 +164,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property OSHAPELName() As String
         Get
-            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(4).UniqueName
+            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
         End Get
     End Property
 
@@ -179,7 +181,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property ACGIHTLVName() As String
         Get
-            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(5).UniqueName
+            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
         End Get
     End Property
 
@@ -196,7 +198,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property IngredientDimName() As String
         Get
-            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(6).UniqueName
+            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
         End Get
     End Property
 
@@ -216,7 +218,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property Sara313Name() As String
         Get
-            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(7).UniqueName
+            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(7), BaseColumn).UniqueName
         End Get
     End Property
 
@@ -233,7 +235,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property ExposureLimitsName() As String
         Get
-            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(8).UniqueName
+            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(8), BaseColumn).UniqueName
         End Get
     End Property
 
@@ -250,7 +252,7 @@ Public Class BaseMaterialSafetyDataSheetIngredientTable
     ''' </summary>
     Public Shared ReadOnly Property OzoneDepletingChemicalName() As String
         Get
-            Return MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(9).UniqueName
+            Return CType(MaterialSafetyDataSheetIngredientTable.Instance.TableDefinition.ColumnList(9), BaseColumn).UniqueName
         End Get
     End Property
 

@@ -85,9 +85,10 @@ Namespace Business
 		' Each table instance gets its own adapter, created only after the connection name is
 		' known.
 		Me.DataAdapter = New MSDS.Data.MaterialSafetyDataSheetSqlTable()
-		' The connection name must already have been read from the
+		' The cast throws InvalidCastException unless the adapter class derives from
+		' MicrosoftDynamicSQLAdapter. The connection name must already have been read from the
 		' definition, a few lines above.
-		Me.DataAdapter.ConnectionName = Me.ConnectionName
+		CType(Me.DataAdapter, SqlProvider.MicrosoftDynamicSQLAdapter).ConnectionName = Me.ConnectionName
 		' This is done last because the adapter's metadata exists only once the adapter has been
 		' created above.
 		Me.TableDefinition.AdapterMetaData = Me.DataAdapter.AdapterMetaData
